@@ -1,0 +1,27 @@
+using System;
+using System.Collections.Generic;
+using System.Windows.Forms;
+
+namespace EasySetup
+{
+    static class Program
+    {
+        // Nome della parte (cartella senza numero) -> la sua finestra principale, pronta per l'avvio.
+        static readonly Dictionary<string, Func<Form>> Parti = new Dictionary<string, Func<Form>>
+        {
+        };
+
+        [STAThread]
+        static int Main(string[] args)
+        {
+            Func<Form> crea;
+            if (args.Length == 0 || !Parti.TryGetValue(args[0], out crea))
+            {
+                Console.Error.WriteLine("EasySetup <nome>: " + string.Join(", ", Parti.Keys));
+                return 1;
+            }
+            Application.Run(crea());
+            return 0;
+        }
+    }
+}

@@ -1,0 +1,64 @@
+using System;
+using System.Diagnostics;
+using System.IO;
+using System.Threading;
+using Xunit;
+
+// I test non girano in parallelo: condividono le porte /dev/ttyUSB<N> e lo schermo.
+[assembly: CollectionBehavior(DisableTestParallelization = true)]
+
+namespace CSTests
+{
+    /// <summary>
+    /// Avvia il sostituto del modulo (stubs/modbus_slave.py) con una tabella di registri su /dev/ttyUSB&lt;n&gt;
+    /// e lo ferma a Dispose; Registro legge la tabella salvata dopo le scritture.
+    /// </summary>
+    public sealed class Dispositivo : IDisposable
+    {
+        public readonly string Porta;
+        readonly string salvataggio = Path.GetTempFileName();
+        readonly Process processo;
+
+        public static string Radice
+        {
+            get
+            {
+                string d = AppDomain.CurrentDomain.BaseDirectory;
+                while (!Directory.Exists(Path.Combine(d, "stubs")))
+                    d = Path.GetDirectoryName(d.TrimEnd('/'));
+                return d;
+            }
+        }
+
+        public Dispositivo(string tabella, int n = 0, int indirizzo = 1)
+        {
+            Porta = "/dev/ttyUSB" + n;
+            string file = File.Exists(tabella) ? tabella : Path.Combine(Radice, "stubs", "devices", tabella);
+            processo = Process.Start(new ProcessStartInfo("python3", string.Format("\"{0}\" --table \"{1}\" --link {2} --address {3} --save \"{4}\"",
+                Path.Combine(Radice, "stubs", "modbus_slave.py"), file, Porta, indirizzo, salvataggio)) { UseShellExecute = false });
+            for (int i = 0; i < 100 && (!File.Exists(Porta) || new FileInfo(salvataggio).Length == 0); i++)
+                Thread.Sleep(50);
+        }
+
+        /// <summary>Valore del registro nella tabella salvata dal sostituto (-1 se manca).</summary>
+        public int Registro(int indirizzo)
+        {
+            foreach (string riga in File.ReadAllLines(salvataggio))
+            {
+                string[] campi = riga.Split(' ');
+                if (int.Parse(campi[0]) == indirizzo) return int.Parse(campi[1]);
+            }
+            return -1;
+        }
+
+        public void Dispose()
+        {
+            if (!processo.HasExited)
+            {
+                Process.Start("kill", processo.Id.ToString()).WaitForExit();
+                processo.WaitForExit(3000);
+            }
+            File.Delete(salvataggio);
+        }
+    }
+}

@@ -1,0 +1,58 @@
+Imports System.IO
+
+' I test non girano in parallelo: condividono le porte /dev/ttyUSB<N> e lo schermo.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Avvia il sostituto del modulo (stubs/modbus_slave.py) con una tabella di registri su /dev/ttyUSB&lt;n&gt;
+''' e lo ferma a Dispose; Registro legge la tabella salvata dopo le scritture.
+''' </summary>
+Public Class Dispositivo
+    Implements IDisposable
+
+    Public ReadOnly Porta As String
+    Private ReadOnly mSalvataggio As String = Path.GetTempFileName()
+    Private ReadOnly mProcesso As Process
+
+    Public Shared ReadOnly Property Radice() As String
+        Get
+            Dim d As String = AppDomain.CurrentDomain.BaseDirectory
+            While Not Directory.Exists(Path.Combine(d, "stubs"))
+                d = Path.GetDirectoryName(d.TrimEnd("/"c))
+            End While
+            Return d
+        End Get
+    End Property
+
+    Public Sub New(ByVal tabella As String, Optional ByVal n As Integer = 0, Optional ByVal indirizzo As Integer = 1)
+        Porta = "/dev/ttyUSB" & n
+        Dim tabellaFile As String = If(IO.File.Exists(tabella), tabella, Path.Combine(Radice, "stubs", "devices", tabella))
+        mProcesso = Process.Start(New ProcessStartInfo("python3", String.Format("""{0}"" --table ""{1}"" --link {2} --address {3} --save ""{4}""",
+            Path.Combine(Radice, "stubs", "modbus_slave.py"), tabellaFile, Porta, indirizzo, mSalvataggio)) With {.UseShellExecute = False})
+        Dim attesa As Integer = 0
+        While (Not IO.File.Exists(Porta) OrElse New FileInfo(mSalvataggio).Length = 0) AndAlso attesa < 100
+            Threading.Thread.Sleep(50)
+            attesa += 1
+        End While
+    End Sub
+
+    ''' <summary>
+    ''' Valore del registro nella tabella salvata dal sostituto (-1 se manca).
+    ''' </summary>
+    Public Function Registro(ByVal indirizzo As Integer) As Integer
+        For Each riga As String In File.ReadAllLines(mSalvataggio)
+            Dim campi() As String = riga.Split(" "c)
+            If CInt(campi(0)) = indirizzo Then Return CInt(campi(1))
+        Next
+        Return -1
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If Not mProcesso.HasExited Then
+            Process.Start("kill", mProcesso.Id.ToString()).WaitForExit()
+            mProcesso.WaitForExit(3000)
+        End If
+        File.Delete(mSalvataggio)
+    End Sub
+
+End Class
