@@ -42,6 +42,13 @@ Public Class frmVisualizzaMessaggio
 
     End Sub
 
+    ''' <summary>
+    ''' As above, with the area's width and height as a Size.
+    ''' </summary>
+    Public Sub New(ByVal mode As Integer, ByVal m As String, ByVal pos As Drawing.Point, ByVal size As Drawing.Size)
+        Me.New(mode, m, pos, New Drawing.Point(size.Width, size.Height))
+    End Sub
+
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
         DialogResult = Windows.Forms.DialogResult.OK
         Hide()
