@@ -1,6 +1,8 @@
 using System;
 using System.Diagnostics;
 using System.IO;
+using System.Linq;
+using System.Reflection;
 using System.Threading;
 using Xunit;
 
@@ -23,10 +25,8 @@ namespace CSTests
         {
             get
             {
-                string d = AppDomain.CurrentDomain.BaseDirectory;
-                while (!Directory.Exists(Path.Combine(d, "stubs")))
-                    d = Path.GetDirectoryName(d.TrimEnd('/'));
-                return d;
+                return typeof(Dispositivo).Assembly.GetCustomAttributes(typeof(AssemblyMetadataAttribute), false)
+                    .Cast<AssemblyMetadataAttribute>().First(a => a.Key == "Radice").Value;
             }
         }
 

@@ -16,11 +16,8 @@ Public Class Dispositivo
 
     Public Shared ReadOnly Property Radice() As String
         Get
-            Dim d As String = AppDomain.CurrentDomain.BaseDirectory
-            While Not Directory.Exists(Path.Combine(d, "stubs"))
-                d = Path.GetDirectoryName(d.TrimEnd("/"c))
-            End While
-            Return d
+            Return GetType(Dispositivo).Assembly.GetCustomAttributes(GetType(Reflection.AssemblyMetadataAttribute), False).
+                Cast(Of Reflection.AssemblyMetadataAttribute).First(Function(a) a.Key = "Radice").Value
         End Get
     End Property
 
