@@ -1135,6 +1135,7 @@ Partial Class Procedura_guidata
         InitializeComponentPart4()
     End Sub
 
+    Private components As System.ComponentModel.IContainer
     Friend WithEvents Timer3 As System.Windows.Forms.Timer
     Friend WithEvents Timer4 As System.Windows.Forms.Timer
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
