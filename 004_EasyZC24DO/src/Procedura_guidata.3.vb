@@ -128,7 +128,7 @@ Partial Public Class Procedura_guidata
     ''' Modbus or 7 for CAN, and 14 to 7. Any other state keeps its page, which is then reloaded by
     ''' nuovaTab.
     ''' </summary>
-    Private Sub btnAvanti_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnAvanti_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAvanti.Click
 
         'uscita stato 0
         If stato = 0 Then
@@ -308,8 +308,14 @@ Partial Public Class Procedura_guidata
             For i As Integer = 0 To coms.Length - 1
                 ' Each port is probed at 2400 baud, no parity, address 1.
                 If checkConnected(coms(i), 2400, 0, 1) Then
-                    txtStato.Text = My.Resources.StNonConnesso
-                    Return False
+                    ' The module that answered is selected with the probe settings, so the send
+                    ' that follows uses them.
+                    cmbModbusCom.SelectedIndex = i
+                    cmbModbusBaud.SelectedIndex = 0
+                    cmbModbusParity.SelectedIndex = 0
+                    numModbusAddr.Value = 1
+                    showStatoConnesso()
+                    Return True
                 End If
             Next
         End If
@@ -388,7 +394,7 @@ Partial Public Class Procedura_guidata
         setOffline(False)
     End Sub
 
-    Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
         Timer2_action()
     End Sub
 
@@ -440,7 +446,7 @@ Partial Public Class Procedura_guidata
     ''' Backward moves mirror btnAvanti. From 7 the previous page depends on the protocol, 14 for
     ''' Modbus and 13 for CAN.
     ''' </summary>
-    Private Sub btnIndietro_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnIndietro_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIndietro.Click
         'ritorna allo stato precedente
         If stato = 0 Then
             stato = 0

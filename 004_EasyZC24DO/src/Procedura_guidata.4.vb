@@ -6,7 +6,7 @@ Partial Public Class Procedura_guidata
     ''' "baudIndex,parityIndex,firstAddr-lastAddr", e.g. "3,0,1-10". The scan nests address inside
     ''' entry inside COM port.
     ''' </summary>
-    Private Sub Timer3_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer3_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer3.Tick
         ' Stopped first so a slow checkConnected cannot overlap the next tick. It restarts only
         ' while candidates remain.
         Timer3.Stop()
@@ -102,7 +102,7 @@ Partial Public Class Procedura_guidata
         End If
     End Sub
 
-    Private Sub btnNuovaCfg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnNuovaCfg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNuovaCfg.Click
         ' State 6 is set and shown before the defaults are loaded, so loadCfgDefFromFile fills
         ' controls already on that tab.
         stato = 6
@@ -116,7 +116,7 @@ Partial Public Class Procedura_guidata
         nuovaTab()
     End Sub
 
-    Private Sub btnSaveCfgFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSaveCfgFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveCfgFile.Click
         Try
             Dim saveDlg As New SaveFileDialog
             saveDlg.Title = My.Resources.SelSaveFile
@@ -213,7 +213,7 @@ Partial Public Class Procedura_guidata
         c.SelectedIndex = t1
     End Sub
 
-    Private Sub btnLoadFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnLoadFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLoadFile.Click
         Try
             Dim loadDlg As New OpenFileDialog
             loadDlg.CheckFileExists = True

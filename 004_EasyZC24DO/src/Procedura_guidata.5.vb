@@ -51,7 +51,7 @@ Partial Public Class Procedura_guidata
         End Try
     End Sub
 
-    Private Sub btnTestCfg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnTestCfg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTestCfg.Click
         ' Step 12 starts Timer4. Going forward is disabled until that step allows it.
         stato = 12
         nuovaTab()
@@ -179,7 +179,7 @@ Partial Public Class Procedura_guidata
     ''' Both load buttons stay disabled while the read blocks the form, so a second read cannot
     ''' start. A failed read returns the wizard to step 1.
     ''' </summary>
-    Private Sub btnLoadStrum_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnLoadStrum_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLoadStrum.Click
         btnLoadFile.Enabled = False
         btnLoadStrum.Enabled = False
         pBar2.Value = 0
@@ -222,7 +222,7 @@ Partial Public Class Procedura_guidata
             Dim p As IO.Ports.Parity
             If cmbModbusParity.SelectedIndex = 0 Then
                 p = IO.Ports.Parity.None
-            ElseIf cmbModbusParity.SelectedIndex = 1 Then
+            ElseIf cmbModbusParity.SelectedIndex = 2 Then
                 p = IO.Ports.Parity.Even
             Else
                 p = IO.Ports.Parity.Odd
@@ -420,7 +420,7 @@ Partial Public Class Procedura_guidata
         If mCom.Serial_isOpen() Then mCom.Serial_Close()
         visualizzaMsgErrore(My.Resources.ReadErr, ex)
     End Sub
-    Private Sub btnSendStrum_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSendStrum_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSendStrum.Click
         ' In offline mode, if no module is found, the wizard returns to step 1 with the first
         ' speed and parity selected. It runs the Timer2 action once right away, then keeps it
         ' running, and nothing is sent.

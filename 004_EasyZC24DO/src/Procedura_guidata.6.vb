@@ -7,7 +7,7 @@ Imports System.Globalization
 Partial Public Class Procedura_guidata
    Inherits System.Windows.Forms.Form
 
-   Private Sub Timer4_Tick(sender As System.Object, e As System.EventArgs)
+   Private Sub Timer4_Tick(sender As System.Object, e As System.EventArgs) Handles Timer4.Tick
       Try
          Dim pari As System.IO.Ports.Parity
          Dim tempStr2 As String = cmbModbusBaud.Items.Item(cmbModbusBaud.SelectedIndex)
@@ -44,7 +44,6 @@ Partial Public Class Procedura_guidata
          End If
          pBarReading.Value = 0
 
-         If mCom.Serial_isOpen Then mCom.Serial_Close()
          pBarReading.Value = 20
 
 
@@ -181,7 +180,6 @@ Partial Public Class Procedura_guidata
 
          pBarReading.Value = 60
          pBarReading.Value = 100
-         mCom.Serial_Close()
       Catch ex As Exception
          If mCom.Serial_isOpen Then mCom.Serial_Close()
 
@@ -290,7 +288,7 @@ Partial Public Class Procedura_guidata
       Me.UpdateStyles()
    End Sub
 
-   Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+   Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
       ' The stored folder is offered as the start path, and the INI file is updated only when the
       ' dialog ends with OK.
       wkdir = INI_LEGGI(inifile, sezGenerale, keyWkDir, "")
@@ -317,7 +315,7 @@ Partial Public Class Procedura_guidata
       btnAvanti.Enabled = False
    End Sub
 
-   Private Sub btnSendMultipleStrum_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+   Private Sub btnSendMultipleStrum_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSendMultipleStrum.Click
       stato = 11
       stato_11()
       nuovaTab()
@@ -325,11 +323,15 @@ Partial Public Class Procedura_guidata
       btnAvanti.Enabled = False
    End Sub
 
-   Private Sub btnHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+   Private Sub btnHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHelp.Click
       showHelp()
    End Sub
 
-   Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+   Private Sub HelpToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpToolStripMenuItem1.Click
+      showHelp()
+   End Sub
+
+   Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonHome.Click
       ' All polling timers are stopped before returning to state 1, so none of them touches the
       ' serial port afterwards.
       Timer4.Stop()
@@ -453,7 +455,7 @@ Partial Public Class Procedura_guidata
       Timer2_action()
    End Sub
 
-   Private Sub Btn_InviaCfg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+   Private Sub Btn_InviaCfg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_InviaCfg.Click
       ' In offline mode a device must first be found. If none is, the wizard goes back to the port
       ' selection state with parity and baud defaulted to the first entry when unset, and COM
       ' polling restarts.
@@ -490,7 +492,7 @@ Partial Public Class Procedura_guidata
       pBar1.Visible = False
    End Sub
 
-   Private Sub btnModCfg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+   Private Sub btnModCfg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnModCfg.Click
       stato = 9
       btnAvanti.Enabled = False
       btnIndietro.Enabled = True
@@ -498,7 +500,7 @@ Partial Public Class Procedura_guidata
    End Sub
 
    ' invia il clone modbus
-   Private Sub btn_sendClone_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+   Private Sub btn_sendClone_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_sendClone.Click
       Dim ok As Boolean
       If offline Then
          If Not ricercaOffline() Then
@@ -515,9 +517,9 @@ Partial Public Class Procedura_guidata
       pBarMult.Value = 0
       pBarMult.Visible = False
       If Not ok Then
-         ' After a failed clone the wizard returns to state 2 with fixed parity and baud
-         ' selections and restarts COM polling.
-         stato = 2
+         ' After a failed clone the wizard returns to the manual port page (state 4) with fixed
+         ' parity and baud selections and restarts COM polling.
+         stato = 4
          txtStato.Text = My.Resources.StNonConnesso
          nuovaTab()
          btnIndietro.Enabled = True
@@ -544,6 +546,14 @@ Partial Public Class Procedura_guidata
 
    Private Sub ComboBoxParamFrom_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxParamFrom.SelectedIndexChanged
       Stato6()
+   End Sub
+
+   Private Sub ComboBoxErrorMode_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxErrorMode.SelectedIndexChanged
+      stato13()
+   End Sub
+
+   Private Sub ComboBoxModbusFailMode_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxModbusFailMode.SelectedIndexChanged
+      stato14()
    End Sub
 
 
@@ -731,6 +741,217 @@ Partial Public Class Procedura_guidata
          PictureOUT10.BackgroundImage = My.Resources.led_acceso
       End If
       mRtu.Write_Single_Register(3, readArray(0))
+      Timer4.Start()
+   End Sub
+
+   Private Sub ButtonOut11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonOut11.Click
+      Dim readArray(1) As Integer
+      Timer4.Stop()
+      readArray = mRtu.Read_Holding_Registers(3, 1)
+      If readArray(0) And 4 Then
+         readArray(0) = readArray(0) And &HFFFFFFFB
+         PictureOUT11.BackgroundImage = My.Resources.led_spento
+      Else
+         readArray(0) = readArray(0) Or 4
+         PictureOUT11.BackgroundImage = My.Resources.led_acceso
+      End If
+      mRtu.Write_Single_Register(3, readArray(0))
+      Timer4.Start()
+   End Sub
+
+   Private Sub ButtonOut12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonOut12.Click
+      Dim readArray(1) As Integer
+      Timer4.Stop()
+      readArray = mRtu.Read_Holding_Registers(3, 1)
+      If readArray(0) And 8 Then
+         readArray(0) = readArray(0) And &HFFFFFFF7
+         PictureOUT12.BackgroundImage = My.Resources.led_spento
+      Else
+         readArray(0) = readArray(0) Or 8
+         PictureOUT12.BackgroundImage = My.Resources.led_acceso
+      End If
+      mRtu.Write_Single_Register(3, readArray(0))
+      Timer4.Start()
+   End Sub
+
+   Private Sub ButtonOut13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonOut13.Click
+      Dim readArray(1) As Integer
+      Timer4.Stop()
+      readArray = mRtu.Read_Holding_Registers(3, 1)
+      If readArray(0) And 16 Then
+         readArray(0) = readArray(0) And &HFFFFFFEF
+         PictureOUT13.BackgroundImage = My.Resources.led_spento
+      Else
+         readArray(0) = readArray(0) Or 16
+         PictureOUT13.BackgroundImage = My.Resources.led_acceso
+      End If
+      mRtu.Write_Single_Register(3, readArray(0))
+      Timer4.Start()
+   End Sub
+
+   Private Sub ButtonOut14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonOut14.Click
+      Dim readArray(1) As Integer
+      Timer4.Stop()
+      readArray = mRtu.Read_Holding_Registers(3, 1)
+      If readArray(0) And 32 Then
+         readArray(0) = readArray(0) And &HFFFFFFDF
+         PictureOUT14.BackgroundImage = My.Resources.led_spento
+      Else
+         readArray(0) = readArray(0) Or 32
+         PictureOUT14.BackgroundImage = My.Resources.led_acceso
+      End If
+      mRtu.Write_Single_Register(3, readArray(0))
+      Timer4.Start()
+   End Sub
+
+   Private Sub ButtonOut15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonOut15.Click
+      Dim readArray(1) As Integer
+      Timer4.Stop()
+      readArray = mRtu.Read_Holding_Registers(3, 1)
+      If readArray(0) And 64 Then
+         readArray(0) = readArray(0) And &HFFFFFFBF
+         PictureOUT15.BackgroundImage = My.Resources.led_spento
+      Else
+         readArray(0) = readArray(0) Or 64
+         PictureOUT15.BackgroundImage = My.Resources.led_acceso
+      End If
+      mRtu.Write_Single_Register(3, readArray(0))
+      Timer4.Start()
+   End Sub
+
+   Private Sub ButtonOut16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonOut16.Click
+      Dim readArray(1) As Integer
+      Timer4.Stop()
+      readArray = mRtu.Read_Holding_Registers(3, 1)
+      If readArray(0) And 128 Then
+         readArray(0) = readArray(0) And &HFFFFFF7F
+         PictureOUT16.BackgroundImage = My.Resources.led_spento
+      Else
+         readArray(0) = readArray(0) Or 128
+         PictureOUT16.BackgroundImage = My.Resources.led_acceso
+      End If
+      mRtu.Write_Single_Register(3, readArray(0))
+      Timer4.Start()
+   End Sub
+
+   Private Sub ButtonOut17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonOut17.Click
+      Dim readArray(1) As Integer
+      Timer4.Stop()
+      ' OUT17-24 live in register 4, so the bit masks restart at 1 here.
+      readArray = mRtu.Read_Holding_Registers(4, 1)
+      If readArray(0) And 1 Then
+         readArray(0) = readArray(0) And &HFFFFFFFE
+         PictureOUT17.BackgroundImage = My.Resources.led_spento
+      Else
+         readArray(0) = readArray(0) Or 1
+         PictureOUT17.BackgroundImage = My.Resources.led_acceso
+      End If
+      mRtu.Write_Single_Register(4, readArray(0))
+      Timer4.Start()
+   End Sub
+
+   Private Sub ButtonOut18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonOut18.Click
+      Dim readArray(1) As Integer
+      Timer4.Stop()
+      readArray = mRtu.Read_Holding_Registers(4, 1)
+      If readArray(0) And 2 Then
+         readArray(0) = readArray(0) And &HFFFFFFFD
+         PictureOUT18.BackgroundImage = My.Resources.led_spento
+      Else
+         readArray(0) = readArray(0) Or 2
+         PictureOUT18.BackgroundImage = My.Resources.led_acceso
+      End If
+      mRtu.Write_Single_Register(4, readArray(0))
+      Timer4.Start()
+   End Sub
+
+   Private Sub ButtonOut19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonOut19.Click
+      Dim readArray(1) As Integer
+      Timer4.Stop()
+      readArray = mRtu.Read_Holding_Registers(4, 1)
+      If readArray(0) And 4 Then
+         readArray(0) = readArray(0) And &HFFFFFFFB
+         PictureOUT19.BackgroundImage = My.Resources.led_spento
+      Else
+         readArray(0) = readArray(0) Or 4
+         PictureOUT19.BackgroundImage = My.Resources.led_acceso
+      End If
+      mRtu.Write_Single_Register(4, readArray(0))
+      Timer4.Start()
+   End Sub
+
+   Private Sub ButtonOut20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonOut20.Click
+      Dim readArray(1) As Integer
+      Timer4.Stop()
+      readArray = mRtu.Read_Holding_Registers(4, 1)
+      If readArray(0) And 8 Then
+         readArray(0) = readArray(0) And &HFFFFFFF7
+         PictureOUT20.BackgroundImage = My.Resources.led_spento
+      Else
+         readArray(0) = readArray(0) Or 8
+         PictureOUT20.BackgroundImage = My.Resources.led_acceso
+      End If
+      mRtu.Write_Single_Register(4, readArray(0))
+      Timer4.Start()
+   End Sub
+
+   Private Sub ButtonOut21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonOut21.Click
+      Dim readArray(1) As Integer
+      Timer4.Stop()
+      readArray = mRtu.Read_Holding_Registers(4, 1)
+      If readArray(0) And 16 Then
+         readArray(0) = readArray(0) And &HFFFFFFEF
+         PictureOUT21.BackgroundImage = My.Resources.led_spento
+      Else
+         readArray(0) = readArray(0) Or 16
+         PictureOUT21.BackgroundImage = My.Resources.led_acceso
+      End If
+      mRtu.Write_Single_Register(4, readArray(0))
+      Timer4.Start()
+   End Sub
+
+   Private Sub ButtonOut22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonOut22.Click
+      Dim readArray(1) As Integer
+      Timer4.Stop()
+      readArray = mRtu.Read_Holding_Registers(4, 1)
+      If readArray(0) And 32 Then
+         readArray(0) = readArray(0) And &HFFFFFFDF
+         PictureOUT22.BackgroundImage = My.Resources.led_spento
+      Else
+         readArray(0) = readArray(0) Or 32
+         PictureOUT22.BackgroundImage = My.Resources.led_acceso
+      End If
+      mRtu.Write_Single_Register(4, readArray(0))
+      Timer4.Start()
+   End Sub
+
+   Private Sub ButtonOut23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonOut23.Click
+      Dim readArray(1) As Integer
+      Timer4.Stop()
+      readArray = mRtu.Read_Holding_Registers(4, 1)
+      If readArray(0) And 64 Then
+         readArray(0) = readArray(0) And &HFFFFFFBF
+         PictureOUT23.BackgroundImage = My.Resources.led_spento
+      Else
+         readArray(0) = readArray(0) Or 64
+         PictureOUT23.BackgroundImage = My.Resources.led_acceso
+      End If
+      mRtu.Write_Single_Register(4, readArray(0))
+      Timer4.Start()
+   End Sub
+
+   Private Sub ButtonOut24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonOut24.Click
+      Dim readArray(1) As Integer
+      Timer4.Stop()
+      readArray = mRtu.Read_Holding_Registers(4, 1)
+      If readArray(0) And 128 Then
+         readArray(0) = readArray(0) And &HFFFFFF7F
+         PictureOUT24.BackgroundImage = My.Resources.led_spento
+      Else
+         readArray(0) = readArray(0) Or 128
+         PictureOUT24.BackgroundImage = My.Resources.led_acceso
+      End If
+      mRtu.Write_Single_Register(4, readArray(0))
       Timer4.Start()
    End Sub
 
