@@ -12,6 +12,7 @@ namespace EasySetup
             { "EasyZC24DO", () => { var f = new EasyZC24DO.Procedura_guidata(); f.EasySetupInit(); return f; } },
             { "EasyZ113", () => new EasyZ113.Procedura_guidata() },
             { "EasyZCSG", () => new EasyZCSG.Procedura_guidata() },
+            { "EasyZC8AI", () => { var f = new EasyZC8AI.Procedura_guidata(); f.EasySetupInit(); return f; } },
         };
 
         [STAThread]

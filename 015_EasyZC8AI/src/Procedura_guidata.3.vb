@@ -423,7 +423,7 @@ Partial Public Class Procedura_guidata
 
             If cmbModbusParity.SelectedIndex = 0 Then
                 Parity = Parity.None
-            ElseIf cmbModbusParity.SelectedIndex = 1 Then
+            ElseIf cmbModbusParity.SelectedIndex = 2 Then
                 Parity = Parity.Even
             Else
                 Parity = Parity.Odd
@@ -464,8 +464,8 @@ Partial Public Class Procedura_guidata
             End If
 
             For i = 0 To 7
-                ' Registers hold thousandths, so 2500 becomes 2.5.
-                inVinizioScala(i) = reply(i) / 1000
+                ' Registers hold signed thousandths, so 2500 becomes 2.5 and 65036 becomes -0.5.
+                inVinizioScala(i) = getint(reply(i)) / 1000
             Next i
 
             pBar2.Value = 28
@@ -478,7 +478,7 @@ Partial Public Class Procedura_guidata
             End If
 
             For i = 0 To 7
-                inVfineScala(i) = reply(i) / 1000
+                inVfineScala(i) = getint(reply(i)) / 1000
             Next i
 
             ' Low and high are not read from the module. They are reset to 0 and 10000 after every
@@ -683,6 +683,39 @@ Partial Public Class Procedura_guidata
             Return val - (65536)
         End If
         Return val
+    End Function
+
+    ''' <summary>
+    ''' Pausa tra una scrittura e la successiva, perche' il modulo completi la precedente.
+    ''' </summary>
+    Private ritardoMs As Integer = 1000
+    Private Sub RitardoBloccante()
+        System.Threading.Thread.Sleep(ritardoMs)
+    End Sub
+
+    Private Function Int32_To_UnsignedShort(ByVal val As Int32) As Int32
+        ' restituisce valore unsigned a 16 bit per poterlo scrivere in un registro: -1 diventa 65535
+        If val < 0 Then
+            Return (&H10000 + val)
+        Else
+            Return (val)
+        End If
+    End Function
+
+    ''' <summary>
+    ''' Inizio scala in mV: l'ingresso a cui il valore convertito vale 0, sulla retta che passa per
+    ''' (inizio, low) e (fine, high). Con low 0 e high 10000 vale inizio * 1000.
+    ''' </summary>
+    Private Function scaleBegin(ByVal fine As Double, ByVal inizio As Double, ByVal high As Double, ByVal low As Double) As Integer
+        Return CInt(Math.Round((inizio - low * (fine - inizio) / (high - low)) * 1000))
+    End Function
+
+    ''' <summary>
+    ''' Fine scala in mV: l'ingresso a cui il valore convertito vale 10000, sulla stessa retta. Con
+    ''' low 0 e high 10000 vale fine * 1000.
+    ''' </summary>
+    Private Function scaleEnd(ByVal fine As Double, ByVal inizio As Double, ByVal high As Double, ByVal low As Double) As Integer
+        Return CInt(Math.Round((inizio + (10000 - low) * (fine - inizio) / (high - low)) * 1000))
     End Function
 
 End Class

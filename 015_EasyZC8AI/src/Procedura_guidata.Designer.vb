@@ -1161,4 +1161,6 @@ Partial Class Procedura_guidata
         InitializeComponentPart3()
         InitializeComponentPart4()
     End Sub
+
+    Private components As System.ComponentModel.IContainer
 End Class

@@ -91,7 +91,93 @@ Partial Public Class Procedura_guidata
 
     End Sub
 
-    Private Sub Procedura_guidata_Load(sender As System.Object, e As System.EventArgs)
+    Public Sub New()
+        ' oggetti della seriale e del protocollo Modbus
+        mCom = New clsSeriale
+        mRtu = New clsModbus
+        ' inizio e fine scala per ingresso, indice 0 = IN1
+        ReDim inVinizioScala(7)
+        ReDim inVfineScala(7)
+        stato = 0
+        enChange = True
+
+        sezMain = "CONFIGURATION"
+        KeyIn1mode = "IN1 MODE"
+        KeyIn1inizioScala = "IN1 SCALE BEGIN"
+        KeyIn1fineScala = "IN1 SCALE END"
+        KeyIn1lowScala = "IN1 LOW"
+        KeyIn1highScala = "IN1 HIGH"
+        KeyIn1filter = "IN1 FILTER"
+        KeyIn1Rej = "IN1 REJECTION"
+        KeyIn2mode = "IN2 MODE"
+        KeyIn2inizioScala = "IN2 SCALE BEGIN"
+        KeyIn2fineScala = "IN2 SCALE END"
+        KeyIn2lowScala = "IN2 LOW"
+        KeyIn2highScala = "IN2 HIGH"
+        KeyIn3mode = "IN3 MODE"
+        KeyIn3inizioScala = "IN3 SCALE BEGIN"
+        KeyIn3fineScala = "IN3 SCALE END"
+        KeyIn3lowScala = "IN3 LOW"
+        KeyIn3highScala = "IN3 HIGH"
+        KeyIn3filter = "IN3 FILTER"
+        KeyIn3Rej = "IN3 REJECTION"
+        KeyIn4mode = "IN4 MODE"
+        KeyIn4inizioScala = "IN4 SCALE BEGIN"
+        KeyIn4fineScala = "IN4 SCALE END"
+        KeyIn4lowScala = "IN4 LOW"
+        KeyIn4highScala = "IN4 HIGH"
+        KeyIn5mode = "IN5 MODE"
+        KeyIn5inizioScala = "IN5 SCALE BEGIN"
+        KeyIn5fineScala = "IN5 SCALE END"
+        KeyIn5lowScala = "IN5 LOW"
+        KeyIn5highScala = "IN5 HIGH"
+        KeyIn5filter = "IN5 FILTER"
+        KeyIn5Rej = "IN5 REJECTION"
+        KeyIn6mode = "IN6 MODE"
+        KeyIn6inizioScala = "IN6 SCALE BEGIN"
+        KeyIn6fineScala = "IN6 SCALE END"
+        KeyIn6lowScala = "IN6 LOW"
+        KeyIn6highScala = "IN6 HIGH"
+        KeyIn7mode = "IN7 MODE"
+        KeyIn7inizioScala = "IN7 SCALE BEGIN"
+        KeyIn7fineScala = "IN7 SCALE END"
+        KeyIn7lowScala = "IN7 LOW"
+        KeyIn7highScala = "IN7 HIGH"
+        KeyIn7filter = "IN7 FILTER"
+        KeyIn7Rej = "IN7 REJECTION"
+        KeyIn8mode = "IN8 MODE"
+        KeyIn8inizioScala = "IN8 SCALE BEGIN"
+        KeyIn8fineScala = "IN8 SCALE END"
+        KeyIn8lowScala = "IN8 LOW"
+        KeyIn8highScala = "IN8 HIGH"
+        keyModConfiguration = "MODBUS CONFIGURATION"
+        keyModAddr = "MODBUS ADDRESS"
+        keyModBaud = "MODBUS BAUD"
+
+        ' ricerca automatica: "indice baud,parita',indirizzo minimo-massimo"
+        ra_values = {"0,0,1-15", "4,0,1-15", "2,0,1-15", "6,0,1-15"}
+
+        inifile = System.Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments)
+        inifile = Path.Combine(inifile, "Dratefen")
+        inifile = Path.Combine(inifile, "Easy_ZC_8AI")
+        inifile = Path.Combine(inifile, "Easy_ZC_8AI.ini")
+        ' La lingua va impostata prima di InitializeComponent, che carica le risorse della form;
+        ' un ini mancante o una lingua non valida danno "en".
+        Try
+            cult = clsINI.INI_LEGGI(inifile, sezGenerale, keyLang, "en")
+            Threading.Thread.CurrentThread.CurrentCulture = Globalization.CultureInfo.CreateSpecificCulture(cult)
+            Threading.Thread.CurrentThread.CurrentUICulture = Globalization.CultureInfo.CreateSpecificCulture(cult)
+        Catch ex As Exception
+            cult = "en"
+            Threading.Thread.CurrentThread.CurrentCulture = Globalization.CultureInfo.CreateSpecificCulture(cult)
+            Threading.Thread.CurrentThread.CurrentUICulture = Globalization.CultureInfo.CreateSpecificCulture(cult)
+        End Try
+
+        ' questa chiamata e' richiesta da progettazione Windows Form.
+        InitializeComponent()
+    End Sub
+
+    Private Sub Procedura_guidata_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ' Each page is taken from index 0 and removed, so tabs(i) ends up holding page i and the
         ' control is left empty; from here on stato is the index into tabs and exactly one page is
         ' shown at a time.
@@ -160,7 +246,7 @@ Partial Public Class Procedura_guidata
         ' UInt32.MaxValue throws OverflowException. Left_Shift(&H12, 8) = &H1200.
         Left_Shift = valore * (2 ^ nr_bit)
     End Function
-    Private Sub Procedura_guidata_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub Procedura_guidata_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' checkConnected leaves the port open after a successful probe, so it is closed here on
         ' exit.
         If mCom.Serial_isOpen Then mCom.Serial_Close()
@@ -199,6 +285,7 @@ Partial Public Class Procedura_guidata
             btnIndietro.Enabled = True
         ElseIf (stato = 13) Then
             stato = 12
+            stato12()
             btnAvanti.Enabled = True
             btnIndietro.Enabled = True
 
@@ -265,6 +352,37 @@ Partial Public Class Procedura_guidata
             DratefenGroupBoxProtocol.Enabled = True
         End If
     End Sub
+    ''' <summary>
+    ''' Pagine degli ingressi IN1-2, IN3-4, IN5-6 e IN7-8: il gruppo di scala di un canale e' attivo
+    ''' solo con i tipi 0-10 VDC e 2-10 VDC (indice 0 e 1); l'indice 2 e' "non usato".
+    ''' </summary>
+    Private Sub setStato3()
+        gbIN1.Enabled = (cmbIN1tipo.SelectedIndex = 0 Or cmbIN1tipo.SelectedIndex = 1)
+        gbIN2.Enabled = (cmbIN2tipo.SelectedIndex = 0 Or cmbIN2tipo.SelectedIndex = 1)
+    End Sub
+    Private Sub setStato4()
+        gbIN3.Enabled = (cmbIN3tipo.SelectedIndex = 0 Or cmbIN3tipo.SelectedIndex = 1)
+        gbIN4.Enabled = (cmbIN4tipo.SelectedIndex = 0 Or cmbIN4tipo.SelectedIndex = 1)
+    End Sub
+    Private Sub setStato5()
+        gbIN5.Enabled = (cmbIN5tipo.SelectedIndex = 0 Or cmbIN5tipo.SelectedIndex = 1)
+        gbIN6.Enabled = (cmbIN6tipo.SelectedIndex = 0 Or cmbIN6tipo.SelectedIndex = 1)
+    End Sub
+    Private Sub setStato13()
+        gbIN7.Enabled = (cmbIN7tipo.SelectedIndex = 0 Or cmbIN7tipo.SelectedIndex = 1)
+        gbIN8.Enabled = (cmbIN8tipo.SelectedIndex = 0 Or cmbIN8tipo.SelectedIndex = 1)
+    End Sub
+    Private Sub stato6()
+        ' With index 0 of cmbMBon address and baud come from the DIP switches: the two labels take
+        ' the place of the switch pictures.
+        Dim dip As Boolean = (cmbMBon.SelectedIndex <> 0)
+        For i = 1 To 10
+            DratefenGroupBox1.Controls("picSwitchAddr" & i).Visible = dip
+            DratefenGroupBox1.Controls("labelSwitchAddr" & i).Visible = dip
+        Next
+        LabelAddr.Visible = Not dip
+        LabelBaud.Visible = Not dip
+    End Sub
     Private Sub showStatoConnesso()
         txtStato.Text = My.Resources.StConnesso
         ' fw is appended as a decimal integer, e.g. &H0102 shows as 258.
@@ -298,8 +416,12 @@ Partial Public Class Procedura_guidata
                 ' Probes each port only at 2400 baud, no parity, address 1.
                 If (checkConnected(coms(k), 2400, 0, 1)) Then
 
-                    txtStato.Text = My.Resources.StNonConnesso
-                    Return (False)
+                    cmbModbusCom.SelectedIndex = k
+                    cmbModbusBaud.SelectedIndex = 0
+                    cmbModbusParity.SelectedIndex = 0
+                    numModbusAddr.Value = 1
+                    showStatoConnesso()
+                    Return (True)
                 End If
             Next
         End If
@@ -364,9 +486,55 @@ Partial Public Class Procedura_guidata
 
     End Sub
 
-    Private Sub Timer2_Tick(sender As System.Object, e As System.EventArgs)
+    Private Sub btnStopRicAut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStopRicAut.Click
+        ' Stopping the automatic search returns to state 1 with both navigation buttons disabled.
+        Timer3.Stop()
+        stato = 1
+        txtStato.Text = My.Resources.StNonConnesso
+        nuovaTab()
+        btnIndietro.Enabled = False
+        btnAvanti.Enabled = False
+    End Sub
+
+    Private Sub btnRicercaMan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRicercaMan.Click
+        stato = 11
+        nuovaTab()
+        btnIndietro.Enabled = True
+        btnAvanti.Enabled = True
+
+        ' Runs once right away so the port list is filled before the first Timer2 interval passes.
+        Timer2_action()
+        Timer2.Start()
+
+        setOffline(False)
+    End Sub
+
+    Private Sub Timer2_Tick(sender As System.Object, e As System.EventArgs) Handles Timer2.Tick
 
         Timer2_action()
+    End Sub
+
+    Private Sub Timer2_action()
+        Try
+            Dim i, j As Integer
+            j = cmbModbusCom.SelectedIndex
+            Dim T As String()
+            T = mCom.Get_Serial
+            ' Names are sorted as text and then reversed, so the order is descending by text, not by
+            ' port number ("COM9" comes before "COM10").
+            System.Array.Sort(T)
+            System.Array.Reverse(T)
+            cmbModbusCom.Items.Clear()
+            For i = 0 To T.Length - 1
+                cmbModbusCom.Items.Add(T.GetValue(i))
+            Next
+
+            ' The previous index is restored, not the previous port name; an index past the end
+            ' throws and leaves nothing selected.
+            If T.Length > 0 Then cmbModbusCom.SelectedIndex = j
+        Catch ex As Exception
+
+        End Try
     End Sub
 
     Private Function checkConnected(ByVal com As String, ByVal baud As Integer, ByVal p As Integer, ByVal addr As Integer) As Boolean
@@ -693,5 +861,289 @@ Partial Public Class Procedura_guidata
 
     End Sub
 
+    Private Sub cmbIN1tipo_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbIN1tipo.SelectedIndexChanged
+        If enChange Then setStato3()
+    End Sub
+    Private Sub cmbIN2tipo_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbIN2tipo.SelectedIndexChanged
+        If enChange Then setStato3()
+    End Sub
+    Private Sub cmbIN3tipo_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbIN3tipo.SelectedIndexChanged
+        If enChange Then setStato4()
+    End Sub
+    Private Sub cmbIN4tipo_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbIN4tipo.SelectedIndexChanged
+        If enChange Then setStato4()
+    End Sub
+    Private Sub cmbIN5tipo_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbIN5tipo.SelectedIndexChanged
+        If enChange Then setStato5()
+    End Sub
+    Private Sub cmbIN6tipo_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbIN6tipo.SelectedIndexChanged
+        If enChange Then setStato5()
+    End Sub
+    Private Sub cmbIN7tipo_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbIN7tipo.SelectedIndexChanged
+        If enChange Then setStato13()
+    End Sub
+    Private Sub cmbIN8tipo_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbIN8tipo.SelectedIndexChanged
+        If enChange Then setStato13()
+    End Sub
+    Private Sub cmbMBon_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbMBon.SelectedIndexChanged
+        If enChange Then stato12()
+    End Sub
+
+    Private Sub Btn_InviaCfg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_InviaCfg.Click
+        ' In offline mode a module must first be found; if none is, the wizard goes back to page 1
+        ' and COM polling restarts.
+        If offline Then
+            If Not ricercaOffline() Then
+                stato = 1
+                nuovaTab()
+                btnIndietro.Enabled = True
+                btnAvanti.Enabled = False
+                If cmbModbusParity.SelectedIndex = -1 Then
+                    cmbModbusParity.SelectedIndex = 0
+                End If
+                If cmbModbusBaud.SelectedIndex = -1 Then
+                    cmbModbusBaud.SelectedIndex = 0
+                End If
+                Timer2_action()
+                Timer2.Start()
+                Return
+            End If
+        End If
+
+        ' Both buttons stay disabled while the synchronous send runs.
+        btnSaveCfgFile.Enabled = False
+        Btn_InviaCfg.Enabled = False
+        pBar1.Value = 0
+        pBar1.Visible = True
+        sendModbus(pBar1, True)
+        btnSaveCfgFile.Enabled = True
+        Btn_InviaCfg.Enabled = True
+        pBar1.Value = 0
+        pBar1.Visible = False
+    End Sub
+
+    Private Sub ButtonTornaMenuCfg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonTornaMenuCfg.Click
+        stato = 7
+        btnAvanti.Enabled = False
+        btnIndietro.Enabled = True
+        nuovaTab()
+    End Sub
+
+    Private Sub btnModCfg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnModCfg.Click
+        stato = 8
+        btnAvanti.Enabled = False
+        btnIndietro.Enabled = True
+        nuovaTab()
+    End Sub
+
+    Private Sub btnSendMultipleStrum_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSendMultipleStrum.Click
+        stato = 17
+        nuovaTab()
+        btnIndietro.Enabled = True
+        btnAvanti.Enabled = False
+    End Sub
+
+    ' invia il clone modbus
+    Private Sub btn_sendClone_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_sendClone.Click
+        Dim ok As Boolean
+        If offline Then
+            If Not ricercaOffline() Then
+                visualizzaMsg(My.Resources.impostaAddrModbus1)
+                Return
+            End If
+        End If
+        ' The clone goes to the address chosen for the next module, copied into the new-address
+        ' field that sendModbus writes.
+        NumericUpDownModbusNewAddr.Value = numAddrSendMult.Value
+        pBarMult.Value = 0
+        pBarMult.Visible = True
+        ok = sendModbus(pBarMult, True)
+        pBarMult.Value = 0
+        pBarMult.Visible = False
+        If Not ok Then
+            ' After a failed clone the wizard goes to the manual connection page and restarts COM
+            ' polling.
+            stato = 11
+            txtStato.Text = My.Resources.StNonConnesso
+            nuovaTab()
+            btnIndietro.Enabled = True
+            btnAvanti.Enabled = True
+            cmbModbusParity.SelectedIndex = 0
+            cmbModbusBaud.SelectedIndex = 0
+            Timer2_action()
+            Timer2.Start()
+            Return
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Test dal vivo, una lettura al secondo: HR2 bit 0-7 guasto IN1-8 e bit 15 errore interno,
+    ''' HR10-25 le misure (float, parola alta prima), HR26-41 inizio e fine scala in mV.
+    ''' </summary>
+    Private Sub Timer4_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer4.Tick
+        Try
+            Dim tempStr2 As String = cmbModbusBaud.Items.Item(cmbModbusBaud.SelectedIndex)
+            tempStr2 = tempStr2.Substring(0, tempStr2.IndexOf(" "))
+            pBarReading.Value = 0
+            ' checkConnected opens the port and leaves it open for the reads below; it is closed
+            ' before the next opening or at exit.
+            If Not checkConnected(cmbModbusCom.Items.Item(cmbModbusCom.SelectedIndex), CInt(tempStr2), cmbModbusParity.SelectedIndex, numModbusAddr.Value) Then
+                Timer4.Stop()
+                visualizzaMsg(My.Resources.CambioParModbus)
+                stato = 1
+                txtStato.Text = My.Resources.StNonConnesso
+                btnAvanti.Enabled = False
+                btnIndietro.Enabled = False
+                nuovaTab()
+                Exit Sub
+            End If
+
+            Dim guasti() As PictureBox = {pbIN1fault, pbIN2fault, pbIN3fault, pbIN4fault, pbIN5fault, pbIN6fault, pbIN7fault, pbIN8fault}
+            Dim misure() As TextBox = {txtIN1, txtIN2, txtIN3, txtIN4, txtIN5, txtIN6, txtIN7, txtIN8}
+            Dim inizio() As TextBox = {txtTestIN1inizioScala, txtTestIN2inizioScala, txtTestIN3inizioScala, txtTestIN4inizioScala, txtTestIN5inizioScala, txtTestIN6inizioScala, txtTestIN7inizioScala, txtTestIN8inizioScala}
+            Dim fondo() As TextBox = {txtTestIN1fondoScala, txtTestIN2fondoScala, txtTestIN3fondoScala, txtTestIN4fondoScala, txtTestIN5fondoScala, txtTestIN6fondoScala, txtTestIN7fondoScala, txtTestIN8fondoScala}
+            Dim reply() As Integer
+
+            reply = mRtu.Read_Holding_Registers(2, 1)
+            For i = 0 To 7
+                If reply(0) And (1 << i) Then
+                    guasti(i).BackgroundImage = My.Resources.led_acceso
+                Else
+                    guasti(i).BackgroundImage = My.Resources.led_spento
+                End If
+            Next
+            If reply(0) And &H8000 Then
+                pbErrInt.BackgroundImage = My.Resources.led_acceso
+            Else
+                pbErrInt.BackgroundImage = My.Resources.led_spento
+            End If
+            pBarReading.Value = 33
+
+            reply = mRtu.Read_Holding_Registers(10, 16)
+            For i = 0 To 7
+                misure(i).Text = String.Format("{0:0.00}", getFloat(reply, 2 * i))
+            Next
+            pBarReading.Value = 66
+
+            reply = mRtu.Read_Holding_Registers(26, 16)
+            For i = 0 To 7
+                inizio(i).Text = String.Format("{0}", getint(reply(i)) / 1000)
+                fondo(i).Text = String.Format("{0}", getint(reply(8 + i)) / 1000)
+            Next
+            pBarReading.Value = 100
+        Catch ex As Exception
+            If mCom.Serial_isOpen Then mCom.Serial_Close()
+        End Try
+    End Sub
+
+    Private Sub ButtonHome_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonHome.Click
+        ' All polling timers are stopped before returning to state 1.
+        Timer4.Stop()
+        Timer3.Stop()
+        Timer2.Stop()
+        stato = 1
+        txtStato.Text = My.Resources.StNonConnesso
+        btnAvanti.Enabled = True
+        btnIndietro.Enabled = True
+        nuovaTab()
+    End Sub
+
+    Private Sub btnHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHelp.Click
+        showHelp()
+    End Sub
+
+    Private Sub HelpToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpToolStripMenuItem1.Click
+        showHelp()
+    End Sub
+
+    Private Sub showHelp()
+        Dim hfile As String
+        Dim kfilter As String
+        hfile = IO.Path.Combine(Path.GetDirectoryName(Application.ExecutablePath), My.Resources.HelpFile)
+
+        Try
+            ' The keyword of the current page comes from the INI file (section HELP-<language>, key = stato).
+            kfilter = clsINI.INI_LEGGI(inifile, sezHelp + cult, String.Format("{0}", stato), "")
+            Help.ShowHelp(Me, hfile, HelpNavigator.KeywordIndex, kfilter)
+        Catch ex As Exception
+            Help.ShowHelp(Me, hfile)
+        End Try
+    End Sub
+
+    Private Sub LinguaToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LinguaToolStripMenuItem1.Click
+        cambiaLingua(True)
+    End Sub
+
+    Private Sub ControllaAggiornamentoToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ControllaAggiornamentoToolStripMenuItem1.Click
+        checkVersione()
+    End Sub
+
+    Private Function convertVersionDratefen(ByVal s As String) As Version
+        Dim r As Version
+        ' The character at index 0 is skipped and the next three each become one version part, so
+        ' "v123" gives 1.2.3.0.
+        r = New Version(CInt(s.Substring(1, 1)), CInt(s.Substring(2, 1)), CInt(s.Substring(3, 1)), 0)
+
+        Return r
+    End Function
+
+    Private Sub checkVersione()
+        Dim version As Version = Nothing
+        Dim url As String = ""
+        Dim iVersion As Version
+        Dim Link As String
+        Try
+            Link = clsINI.INI_LEGGI(inifile, sezGenerale, keyUpdate, "")
+            Dim XmlReader As XmlTextReader
+            XmlReader = New XmlTextReader(Link)
+            ' With no resolver, external DTDs and entities in the update file are not fetched.
+            XmlReader.XmlResolver = Nothing
+            Dim currentNode As String
+            XmlReader.MoveToContent()
+            currentNode = ""
+
+            ' Only a document whose root element name matches the name stored in the INI file is
+            ' searched.
+            If XmlReader.NodeType = XmlNodeType.Element And XmlReader.Name = clsINI.INI_LEGGI(inifile, sezGenerale, keyUpdateName, "") Then
+                While XmlReader.Read()
+
+                    If XmlReader.NodeType = XmlNodeType.Element Then
+                        currentNode = XmlReader.Name
+
+                    ElseIf XmlReader.NodeType = XmlNodeType.Text And XmlReader.HasValue Then
+                        If currentNode = "version" Then
+                            version = convertVersionDratefen(XmlReader.Value)
+                        ElseIf currentNode = "url" Then
+                            url = XmlReader.Value
+                        End If
+                    End If
+
+                End While
+            End If
+            XmlReader.Close()
+            iVersion = System.Reflection.Assembly.GetExecutingAssembly().GetName().Version
+
+            ' Version.CompareTo(Nothing) returns 1: with no version read the program reports itself
+            ' as up to date.
+            If iVersion.CompareTo(version) < 0 Then
+                If visualizzaConfermaMsg(My.Resources.nuovaVersione) Then
+                    System.Diagnostics.Process.Start(url)
+                End If
+
+            Else
+                visualizzaMsg(My.Resources.versioneAggiornata)
+            End If
+        Catch ex As Exception
+            visualizzaMsgErrore(My.Resources.Aggiornamento, ex)
+        End Try
+    End Sub
+
+    Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
+        Me.Close()
+    End Sub
+
+    Private Sub TabPage35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabPage35.Click
+
+    End Sub
 
 End Class
