@@ -11,6 +11,7 @@ namespace EasySetup
         {
             { "EasyZC24DO", () => { var f = new EasyZC24DO.Procedura_guidata(); f.EasySetupInit(); return f; } },
             { "EasyZ113", () => new EasyZ113.Procedura_guidata() },
+            { "EasyZE4DI2AI2DO", () => { var f = new Easy_ZE_4DI2AI2DO.Procedura_guidata(); f.EasySetupInit(); return f; } },
             { "EasyZCSG", () => new EasyZCSG.Procedura_guidata() },
             { "EasyZC8AI", () => { var f = new EasyZC8AI.Procedura_guidata(); f.EasySetupInit(); return f; } },
         };

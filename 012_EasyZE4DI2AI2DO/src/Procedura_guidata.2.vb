@@ -449,7 +449,7 @@ Partial Public Class Procedura_guidata
                 btnIndietro.Enabled = True
 
             Else
-                stato = 4
+                stato = 12
                 btnAvanti.Enabled = True
                 btnIndietro.Enabled = True
             End If
@@ -770,11 +770,14 @@ Partial Public Class Procedura_guidata
 
     End Sub
 
-    Private Sub btnTestCfg_Click(sender As Object, e As EventArgs)
+    Private Sub btnTestCfg_Click(sender As Object, e As EventArgs) Handles btnTestCfg.Click
         stato = 10
         nuovaTab()
         btnAvanti.Enabled = False
         btnIndietro.Enabled = True
+        pBarTest.Visible = True
+        initStatus()
+        TimerTest.Start()
     End Sub
 
     Private Sub setUnsignedLong(ByRef reply() As Integer, ByVal ind As Integer, ByVal v As ULong)
@@ -814,7 +817,7 @@ Partial Public Class Procedura_guidata
             mRtu.Timeout = 1000
             ReDim reply(-1)
             ReDim ack(-1)
-            Me.pBar1.Value = 10
+            pBar1.Value = 10
 
 
             'baudrate ds485 etc

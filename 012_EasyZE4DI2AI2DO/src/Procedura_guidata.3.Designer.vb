@@ -32,6 +32,7 @@ Partial Class Procedura_guidata
     Friend WithEvents LinguaToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents ButtonHome As Button
     Friend WithEvents ControllaAggiornamentoToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem1 As ToolStripMenuItem
     Friend WithEvents TabPage13 As DratefenTabPage
     Friend WithEvents TabPage14 As DratefenTabPage
     Friend WithEvents TabPage15 As DratefenTabPage

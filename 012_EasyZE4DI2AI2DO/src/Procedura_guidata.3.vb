@@ -363,7 +363,7 @@ Partial Public Class Procedura_guidata
 
     End Sub
 
-    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
         ' The folder is reread each time so the dialog starts at the last saved choice. A new
         ' folder is saved only on OK.
         wkdir = INI_LEGGI(inifile, sezGenerale, keyWkDir, "")
@@ -509,12 +509,12 @@ Partial Public Class Procedura_guidata
         btnIndietro.Enabled = True
         nuovaTab()
     End Sub
-    Private Sub LinguaToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LinguaToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LinguaToolStripMenuItem.Click
         cambiaLingua(True)
     End Sub
 
 
-    Private Sub ControllaAggiornamentoToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ControllaAggiornamentoToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ControllaAggiornamentoToolStripMenuItem.Click
         checkVersione()
     End Sub
 
@@ -567,7 +567,7 @@ Partial Public Class Procedura_guidata
         End If
     End Function
 
-    Private Sub HelpToolStripMenuItem1_Click(sender As Object, e As EventArgs)
+    Private Sub HelpToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles HelpToolStripMenuItem.Click
         showHelp()
     End Sub
     Private Sub loadCfg(ByRef f As String)

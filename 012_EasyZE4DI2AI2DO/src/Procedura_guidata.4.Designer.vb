@@ -63,6 +63,7 @@ Partial Class Procedura_guidata
     Friend WithEvents Label6 As Label
     Friend WithEvents btnModCfg As Button
     Friend WithEvents btnNuovaCfg As Button
+    Friend WithEvents btnTestCfg As Button
     Friend WithEvents TabPage26 As DratefenTabPage
     Friend WithEvents pBar1 As ProgressBar
     Friend WithEvents Btn_InviaCfg As Button
@@ -74,6 +75,7 @@ Partial Class Procedura_guidata
     Friend WithEvents btnSaveCfgFile As Button
     Friend WithEvents TabPage4 As DratefenTabPage
     Friend WithEvents TabPage3 As DratefenTabPage
+    Friend WithEvents cmbTCPmode1 As ComboBox
     Friend WithEvents TabPage2 As DratefenTabPage
     Friend WithEvents TabPage31 As DratefenTabPage
     Friend WithEvents Label107 As Label

@@ -80,7 +80,7 @@ Partial Public Class Procedura_guidata
         Dim der As Integer
         p = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments)
         p = Path.Combine(p, "Dratefen")
-        p = Path.Combine(p, "Easy_ZEHW3")
+        p = Path.Combine(p, "Easy_ZE_HW3")
         openFileDialog.InitialDirectory = p
         openFileDialog.Filter = "ZE_HW3 bin (ZE_HW3_*.BIN)|ZE_HW3_*.BIN"
         If openFileDialog.ShowDialog() = DialogResult.OK Then
@@ -306,8 +306,8 @@ Partial Public Class Procedura_guidata
 
     ''' <summary>
     ''' Polls the module once per tick. Each poll reopens the port with the same settings as the
-    ''' firmware transfer. On success the timer restarts. On any exception it does not restart, and
-    ''' the wizard goes back home.
+    ''' firmware transfer. On success the timer restarts. On an empty reply or any exception it does
+    ''' not restart, and the wizard goes back home.
     ''' </summary>
     Private Sub TimerTest_Tick(sender As Object, e As EventArgs) Handles TimerTest.Tick
         Dim reading() As Integer
@@ -333,6 +333,8 @@ Partial Public Class Procedura_guidata
             reading = mRtu.Read_Holding_Registers(31, 12)
             If reading.Length = 0 Then
                 rcvModbusError(Nothing)
+                ButtonHome_Click(Nothing, Nothing)
+                Return
             End If
             pBarTest.Value = 20
 
@@ -340,6 +342,8 @@ Partial Public Class Procedura_guidata
             reading = mRtu.Read_Holding_Registers(43, 3)
             If reading.Length = 0 Then
                 rcvModbusError(Nothing)
+                ButtonHome_Click(Nothing, Nothing)
+                Return
             End If
             pBarTest.Value = 30
 
@@ -347,6 +351,8 @@ Partial Public Class Procedura_guidata
             reading = mRtu.Read_Holding_Registers(2, 13)
             If reading.Length = 0 Then
                 rcvModbusError(Nothing)
+                ButtonHome_Click(Nothing, Nothing)
+                Return
             End If
 
             ' Bit 0 is the output fail-safe. Bits 1 and 2 are under-scale and over-scale for
@@ -414,6 +420,8 @@ Partial Public Class Procedura_guidata
             reading = mRtu.Read_Holding_Registers(15, 16)
             If reading.Length = 0 Then
                 rcvModbusError(Nothing)
+                ButtonHome_Click(Nothing, Nothing)
+                Return
             End If
             ' Each counter is 32 bits, high word first. The Long literal keeps the product from
             ' overflowing Integer. For example, registers 1 and 2 give 65538.
@@ -559,7 +567,7 @@ Partial Public Class Procedura_guidata
         Return True
     End Function
 
-    Private Sub cmbTCPmode1_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub cmbTCPmode1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbTCPmode1.SelectedIndexChanged
         setTCP2onoff()
     End Sub
 
@@ -828,7 +836,7 @@ Partial Public Class Procedura_guidata
     ''' <summary>
     ''' State 7 selects the tab that nuovaTab shows next for the chosen module type.
     ''' </summary>
-    Private Sub btnSelZE4DI2AI2DO_Click(sender As Object, e As EventArgs)
+    Private Sub btnSelZE4DI2AI2DO_Click(sender As Object, e As EventArgs) Handles btnSelZE4DI2AI2DO.Click
         moduloTipo = moduloZE4DI2AI2DO
         stato = 7
         btnAvanti.Enabled = False
@@ -836,7 +844,7 @@ Partial Public Class Procedura_guidata
         nuovaTab()
     End Sub
 
-    Private Sub btnSelZE2AI_Click(sender As Object, e As EventArgs)
+    Private Sub btnSelZE2AI_Click(sender As Object, e As EventArgs) Handles btnSelZE2AI.Click
         moduloTipo = moduloZE2AI
         stato = 7
         btnAvanti.Enabled = False

@@ -20,6 +20,7 @@ Partial Class Procedura_guidata
         Me.InformazioniToolStripMenuItem = New ToolStripMenuItem()
         Me.HelpToolStripMenuItem = New ToolStripMenuItem()
         Me.ControllaAggiornamentoToolStripMenuItem = New ToolStripMenuItem()
+        Me.ToolStripMenuItem1 = New ToolStripMenuItem()
         Me.Label38 = New Label()
         Me.Label39 = New Label()
         Me.txtStato = New TextBox()
@@ -133,6 +134,7 @@ Partial Class Procedura_guidata
         Me.pBarRicercaAut = New ProgressBar()
         Me.TabPage2 = New DratefenTabPage()
         Me.TabPage3 = New DratefenTabPage()
+        Me.cmbTCPmode1 = New ComboBox()
         Me.TabPage4 = New DratefenTabPage()
         Me.DratefenGroupBox3 = New DratefenGroupBox()
         Me.num485addr2 = New NumericUpDown()
@@ -172,6 +174,7 @@ Partial Class Procedura_guidata
         Me.Label6 = New Label()
         Me.btnModCfg = New Button()
         Me.btnNuovaCfg = New Button()
+        Me.btnTestCfg = New Button()
         Me.TabPage28 = New DratefenTabPage()
         Me.Label100 = New Label()
         Me.Label35 = New Label()
@@ -321,6 +324,8 @@ Partial Class Procedura_guidata
         Me.DratefenTabPage4 = New DratefenTabPage()
         Me.Label85 = New Label()
         Me.btnSelZ4DI2AI2DO = New Button()
+        Me.btnSelZE4DI2AI2DO = New Button()
+        Me.btnSelZE2AI = New Button()
         Me.Label66 = New Label()
         Me.TabPage13 = New DratefenTabPage()
         Me.TextBox5 = New TextBox()
@@ -594,19 +599,24 @@ Partial Class Procedura_guidata
         resources.ApplyResources(Me.MenuStrip1, "MenuStrip1")
         Me.MenuStrip1.BackColor = Color.SkyBlue
         Me.MenuStrip1.ImageScalingSize = New Size(20, 20)
-        Me.MenuStrip1.Items.AddRange(New ToolStripItem() {Me.FileToolStripMenuItem1})
+        Me.MenuStrip1.Items.AddRange(New ToolStripItem() {Me.FileToolStripMenuItem1, Me.LinguaToolStripMenuItem, Me.InformazioniToolStripMenuItem})
         Me.MenuStrip1.Name = "MenuStrip1"
         '
         'FileToolStripMenuItem1
         '
         resources.ApplyResources(Me.FileToolStripMenuItem1, "FileToolStripMenuItem1")
-        Me.FileToolStripMenuItem1.DropDownItems.AddRange(New ToolStripItem() {Me.ExitToolStripMenuItem})
+        Me.FileToolStripMenuItem1.DropDownItems.AddRange(New ToolStripItem() {Me.ToolStripMenuItem1, Me.ExitToolStripMenuItem})
         Me.FileToolStripMenuItem1.Name = "FileToolStripMenuItem1"
         '
         'ExitToolStripMenuItem
         '
         resources.ApplyResources(Me.ExitToolStripMenuItem, "ExitToolStripMenuItem")
         Me.ExitToolStripMenuItem.Name = "ExitToolStripMenuItem"
+        '
+        'ToolStripMenuItem1
+        '
+        resources.ApplyResources(Me.ToolStripMenuItem1, "ToolStripMenuItem1")
+        Me.ToolStripMenuItem1.Name = "ToolStripMenuItem1"
         '
         'FileToolStripMenuItem
         '
@@ -1499,9 +1509,15 @@ Partial Class Procedura_guidata
         resources.ApplyResources(Me.TabPage3, "TabPage3")
         Me.TabPage3.BackColor = Color.Transparent
         Me.TabPage3.BackgroundImage = My.Resources.Resources.Sfondo_Easy_New2
+        Me.TabPage3.Controls.Add(Me.cmbTCPmode1)
         Me.TabPage3.ForeColor = Color.White
         Me.TabPage3.Name = "TabPage3"
         Me.TabPage3.UseVisualStyleBackColor = True
+        '
+        'cmbTCPmode1
+        '
+        resources.ApplyResources(Me.cmbTCPmode1, "cmbTCPmode1")
+        Me.cmbTCPmode1.Name = "cmbTCPmode1"
         '
         'TabPage4
         '
@@ -1798,6 +1814,7 @@ Partial Class Procedura_guidata
         Me.TabPage27.Controls.Add(Me.Label6)
         Me.TabPage27.Controls.Add(Me.btnModCfg)
         Me.TabPage27.Controls.Add(Me.btnNuovaCfg)
+        Me.TabPage27.Controls.Add(Me.btnTestCfg)
         Me.TabPage27.ForeColor = Color.Black
         Me.TabPage27.Name = "TabPage27"
         Me.TabPage27.UseVisualStyleBackColor = True
@@ -1837,6 +1854,11 @@ Partial Class Procedura_guidata
         Me.btnNuovaCfg.Image = My.Resources.Resources.new_conf_trasp
         Me.btnNuovaCfg.Name = "btnNuovaCfg"
         Me.btnNuovaCfg.UseVisualStyleBackColor = False
+        '
+        'btnTestCfg
+        '
+        resources.ApplyResources(Me.btnTestCfg, "btnTestCfg")
+        Me.btnTestCfg.Name = "btnTestCfg"
         '
         'TabPage28
         '
@@ -3018,6 +3040,8 @@ Partial Class Procedura_guidata
         Me.DratefenTabPage4.Controls.Add(Me.Label85)
         Me.DratefenTabPage4.Controls.Add(Me.btnSelZ4DI2AI2DO)
         Me.DratefenTabPage4.Controls.Add(Me.Label66)
+        Me.DratefenTabPage4.Controls.Add(Me.btnSelZE4DI2AI2DO)
+        Me.DratefenTabPage4.Controls.Add(Me.btnSelZE2AI)
         Me.DratefenTabPage4.Name = "DratefenTabPage4"
         Me.DratefenTabPage4.UseVisualStyleBackColor = True
         '
@@ -3035,6 +3059,16 @@ Partial Class Procedura_guidata
         Me.btnSelZ4DI2AI2DO.Image = My.Resources.Resources.torna_menu
         Me.btnSelZ4DI2AI2DO.Name = "btnSelZ4DI2AI2DO"
         Me.btnSelZ4DI2AI2DO.UseVisualStyleBackColor = False
+        '
+        'btnSelZE4DI2AI2DO
+        '
+        resources.ApplyResources(Me.btnSelZE4DI2AI2DO, "btnSelZE4DI2AI2DO")
+        Me.btnSelZE4DI2AI2DO.Name = "btnSelZE4DI2AI2DO"
+        '
+        'btnSelZE2AI
+        '
+        resources.ApplyResources(Me.btnSelZE2AI, "btnSelZE2AI")
+        Me.btnSelZE2AI.Name = "btnSelZE2AI"
         '
         'Label66
         '

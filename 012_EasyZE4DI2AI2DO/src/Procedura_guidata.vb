@@ -50,8 +50,8 @@ Partial Public Class Procedura_guidata
     ''' </summary>
     Private components As System.ComponentModel.IContainer
 
-    Friend WithEvents TimerDwn As Timer
-    Friend WithEvents TimerTest As Timer
+    Friend WithEvents TimerDwn As System.Windows.Forms.Timer
+    Friend WithEvents TimerTest As System.Windows.Forms.Timer
     Friend WithEvents DratefenGroupBox3 As DratefenGroupBox
     Friend WithEvents num485addr2 As NumericUpDown
     Friend WithEvents Label16 As Label
@@ -89,6 +89,8 @@ Partial Public Class Procedura_guidata
     Friend WithEvents DratefenTabPage4 As DratefenTabPage
     Friend WithEvents Label85 As Label
     Friend WithEvents btnSelZ4DI2AI2DO As Button
+    Friend WithEvents btnSelZE4DI2AI2DO As Button
+    Friend WithEvents btnSelZE2AI As Button
     Friend WithEvents Label66 As Label
     Friend WithEvents gbAna2 As DratefenGroupBox
     Friend WithEvents cmbAna2Tipo As ComboBox
