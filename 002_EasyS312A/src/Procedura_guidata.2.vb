@@ -7,7 +7,7 @@ Partial Public Class Procedura_guidata
     ''' Writes every wizard setting as a key in one section of the chosen file. Key order does not
     ''' matter, because loading looks each key up by name.
     ''' </summary>
-    Private Sub btnSaveCfgFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSaveCfgFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveCfgFile.Click
         Try
             Dim sfd As New SaveFileDialog
             sfd.Title = My.Resources.SelSaveFile
@@ -107,11 +107,23 @@ Partial Public Class Procedura_guidata
     End Sub
 
     ''' <summary>
+    ''' Numbers are stored with a dot whatever the culture, so a file opens the same in every
+    ''' language. An empty or malformed text makes fromValueStr throw.
+    ''' </summary>
+    Private Function toValueStr(ByVal v As Double) As String
+        Return v.ToString(Globalization.CultureInfo.InvariantCulture)
+    End Function
+
+    Private Function fromValueStr(ByVal s As String) As Double
+        Return Double.Parse(s, Globalization.CultureInfo.InvariantCulture)
+    End Function
+
+    ''' <summary>
     ''' Reads each key back into its control and then jumps straight to the final step. If a key is
     ''' missing or out of range, an exception stops the load. Controls already assigned keep their
     ''' new values.
     ''' </summary>
-    Private Sub btnLoadFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnLoadFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLoadFile.Click
         Try
             Dim ofd As New OpenFileDialog
             ofd.CheckFileExists = True

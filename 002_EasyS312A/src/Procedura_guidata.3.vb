@@ -194,7 +194,7 @@ Partial Public Class Procedura_guidata
         End Try
     End Sub
 
-    Private Sub btnModCfg_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnModCfg_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnModCfg.Click
         ' stato is set before nuovaTab so the new tab matches the step.
         stato = 16
         btnAvanti.Enabled = False
@@ -202,7 +202,7 @@ Partial Public Class Procedura_guidata
         nuovaTab()
     End Sub
 
-    Private Sub btnTestCfg_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnTestCfg_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnTestCfg.Click
         stato = 21
         nuovaTab()
         btnAvanti.Enabled = False
@@ -210,6 +210,33 @@ Partial Public Class Procedura_guidata
         ' The timer starts only after the tab for step 21 is shown.
         Timer4.Start()
     End Sub
+
+    Private Sub btnNuovaCfg_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnNuovaCfg.Click
+        btnIndietro.Enabled = True
+        btnAvanti.Enabled = True
+        ' The defaults are loaded before page 0 is shown.
+        loadCfgDefFromFile()
+        stato = 0
+        nuovaTab()
+    End Sub
+
+    Private Sub btnTornaMenuCfg_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnTornaMenuCfg.Click
+        stato = 15
+        btnAvanti.Enabled = False
+        btnIndietro.Enabled = True
+        nuovaTab()
+    End Sub
+
+    ''' <summary>
+    ''' Turns a raw device count into the shown value: addDP(9999, 2) = 99.99. remDP is the inverse:
+    ''' remDP(99.99, 2) = 9999.
+    ''' </summary>
+    Private Function addDP(ByVal v As Double, ByVal dp As Integer) As Double
+        Return v / Math.Pow(10, dp)
+    End Function
+    Private Function remDP(ByVal v As Double, ByVal dp As Integer) As Double
+        Return v * Math.Pow(10, dp)
+    End Function
 
     ''' <summary>
     ''' Maps a negative value to 16-bit two's complement: -5 becomes 65531. The result fits one
@@ -370,7 +397,7 @@ Partial Public Class Procedura_guidata
         If sh Then visualizzaMsgErrore(My.Resources.SendErr, ex)
     End Sub
 
-    Private Sub btnLoadS311A_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnLoadS311A_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnLoadS311A.Click
         btnLoadFile.Enabled = False
         btnLoadS311A.Enabled = False
         pBar2.Value = 0
@@ -389,6 +416,141 @@ Partial Public Class Procedura_guidata
         btnLoadS311A.Enabled = True
         pBar2.Value = 0
         pBar2.Visible = False
+    End Sub
+
+    ''' <summary>
+    ''' Reads registers 2 to 26 in one request and undoes each field that sendModbus writes, in the
+    ''' order of loadCfgDefFromFile: the input type, the alarm pages and the output page are set up
+    ''' before the values that depend on their ranges. Unlike sendModbus it always shows its
+    ''' messages. The menu password reads back only as on (5477) or off.
+    ''' </summary>
+    Private Function receiveModbus() As Boolean
+        'procedura di lettura della configurazione via MODBUS
+        Dim imp As Parity
+        Dim reply() As Integer
+        Dim sBaud As String
+        Dim nDP As Integer
+
+        Try
+            If mCom.Serial_isOpen Then mCom.Serial_Close()
+            sBaud = CStr(cmbModbusBaud.Items(cmbModbusBaud.SelectedIndex))
+            sBaud = sBaud.Substring(0, sBaud.IndexOf(" "))
+            If cmbModbusParity.SelectedIndex = 0 Then
+                imp = Parity.None
+            ElseIf cmbModbusParity.SelectedIndex = 1 Then
+                imp = Parity.Even
+            Else
+                imp = Parity.Odd
+            End If
+            mCom.Serial_Open(CStr(cmbModbusCom.Items(cmbModbusCom.SelectedIndex)), CInt(sBaud), imp, 8, StopBits.One, 300, Handshake.None)
+            mRtu.Modbus_setSerial(mCom)
+            mRtu.nRetry = 3
+            mRtu.Address = Convert.ToInt32(numModbusAddr.Value)
+            mRtu.Timeout = 1000
+
+            ' reply(i) holds register 2 + i.
+            reply = mRtu.Read_Holding_Registers(2, 25)
+            pBar2.Value = 50
+            If reply.Length = 0 Then rcvModbusError(Nothing) : Return False
+
+            ' Registro 2: tipo di ingresso + 1 (alto) e unita' di temperatura (basso)
+            Inpt_type.SelectedIndex = (reply(0) \ 256) - 1
+            setLimits()
+            ' Registro 5: punto decimale (alto) e filtro (basso, 0 = filtro spento)
+            nDP = reply(3) \ 256
+            DP.Value = nDP
+            oldDP = nDP
+            If DP.Value = 0 Then
+                cmbTempRis.SelectedIndex = 0
+            Else
+                cmbTempRis.SelectedIndex = 1
+            End If
+            cmbTempUnit.SelectedIndex = reply(0) Mod 256
+            ' Registri 6-9: allarmi, alto = on * (azione + 1), basso = rele'; 13-20 soglia e isteresi
+            decodeOnIndice(reply(4) \ 256, cmbAllarmeOn1, cmbAllarme1Action)
+            cmbAllarme1Rele.SelectedIndex = reply(4) Mod 256
+            refreshPaginaAllarme1()
+            numAllarme1Soglia.Value = addDP(ConvertiUnsignedToInteger(reply(11)), nDP)
+            numAllarme1isteresi.Value = addDP(ConvertiUnsignedToInteger(reply(12)), nDP)
+            decodeOnIndice(reply(5) \ 256, cmbAllarme2on, cmbAllarme2action)
+            cmbAllarme2rele.SelectedIndex = reply(5) Mod 256
+            refreshPaginaAllarme2()
+            numAllarme2Soglia.Value = addDP(ConvertiUnsignedToInteger(reply(13)), nDP)
+            numAllarme2isteresi.Value = addDP(ConvertiUnsignedToInteger(reply(14)), nDP)
+            decodeOnIndice(reply(6) \ 256, cmbAllarme3on, cmbAllarme3Action)
+            cmbAllarme3Rele.SelectedIndex = reply(6) Mod 256
+            refreshPaginaAllarme3()
+            numAllarme3Soglia.Value = addDP(ConvertiUnsignedToInteger(reply(15)), nDP)
+            numAllarme3isteresi.Value = addDP(ConvertiUnsignedToInteger(reply(16)), nDP)
+            decodeOnIndice(reply(7) \ 256, cmbAllarme4on, cmbAllarme4Action)
+            cmbAllarme4Rele.SelectedIndex = reply(7) Mod 256
+            refreshPaginaAllarme4()
+            numAllarme4Soglia.Value = addDP(ConvertiUnsignedToInteger(reply(17)), nDP)
+            numAllarme4isteresi.Value = addDP(ConvertiUnsignedToInteger(reply(18)), nDP)
+            ' Registri 25-26: indirizzo (alto) e parita' (basso); baud (alto) e ritardo (basso)
+            cmbMBbaud.SelectedIndex = reply(24) \ 256
+            cmbMBparity.SelectedIndex = reply(23) Mod 256
+            numMBaddr.Value = reply(23) \ 256
+            numMBdelay.Value = reply(24) Mod 256
+            ' Registro 11: uscita on * (tipo + 1) (alto) e guasto sonda (basso)
+            decodeOnIndice(reply(9) \ 256, cmbUscitaOn, cmbUscitaTipo)
+            refreshPaginaUscita()
+            ' Registri 21-22: fine e inizio scala della ritrasmissione
+            LO_T_S311A = addDP(ConvertiUnsignedToInteger(reply(20)), nDP)
+            HI_T_S311A = addDP(ConvertiUnsignedToInteger(reply(19)), nDP)
+            numInizioScalaRitrasmissione.Value = CDec(LO_T_S311A)
+            numFineScalaRitrasmissione.Value = CDec(HI_T_S311A)
+            newLO_T_S311A = LO_T_S311A
+            newHI_T_S311A = HI_T_S311A
+            ' Registro 12: contrasto (alto); registro 10: password del menu
+            Filter_level.Value = reply(10) \ 256
+            If reply(8) = 5477 Then
+                cmbPasswordOn.SelectedIndex = 0
+            Else
+                cmbPasswordOn.SelectedIndex = 1
+            End If
+            cmbTempGuasto.SelectedIndex = reply(9) Mod 256
+            If reply(3) Mod 256 = 0 Then
+                cmbFiltro.SelectedIndex = 0
+            Else
+                cmbFiltro.SelectedIndex = 1
+                filter.Value = reply(3) Mod 256
+            End If
+            ' Registri 3-4 in centesimi; 23-24 limiti del display
+            Lo_E.Value = CDec(reply(2) / 100)
+            Hi_E.Value = CDec(reply(1) / 100)
+            Lo_D.Value = ConvertiUnsignedToInteger(reply(22))
+            Hi_D.Value = ConvertiUnsignedToInteger(reply(21))
+            pBar2.Value = 100
+
+            mCom.Serial_Close()
+            Return True
+        Catch ex As Exception
+            rcvModbusError(ex)
+            Return False
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' A high byte written as "on * (index + 1)" back to its two combos: 0 gives off and the first
+    ''' index.
+    ''' </summary>
+    Private Sub decodeOnIndice(ByVal alto As Integer, ByVal cOn As ComboBox, ByVal cIndice As ComboBox)
+        If alto = 0 Then
+            cOn.SelectedIndex = 0
+            cIndice.SelectedIndex = 0
+        Else
+            cOn.SelectedIndex = 1
+            cIndice.SelectedIndex = alto - 1
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' ex is Nothing when the device gave no reply, rather than an exception.
+    ''' </summary>
+    Private Sub rcvModbusError(ByVal ex As Exception)
+        If mCom.Serial_isOpen Then mCom.Serial_Close()
+        visualizzaMsgErrore(My.Resources.ReadErr, ex)
     End Sub
 
     Private Function getFloat(ByRef reply() As Integer, ByVal ind As Integer) As Single

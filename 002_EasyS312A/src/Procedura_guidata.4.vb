@@ -144,6 +144,53 @@ Partial Public Class Procedura_guidata
         End If
 
     End Sub
+
+    Private Sub refreshPaginaAllarme1()
+        refreshPaginaAllarme(cmbAllarmeOn1, gboxAl1_1, gboxAl1_2, gboxAl1_3, gboxAl1_4, numAllarme1Soglia, numAllarme1isteresi)
+    End Sub
+
+    Private Sub refreshPaginaAllarme2()
+        refreshPaginaAllarme(cmbAllarme2on, gboxAl2_1, gboxAl2_2, gboxAl2_3, gboxAl2_4, numAllarme2Soglia, numAllarme2isteresi)
+    End Sub
+
+    Private Sub refreshPaginaAllarme3()
+        refreshPaginaAllarme(cmbAllarme3on, gBoxAl3_1, gBoxAl3_2, gBoxAl3_3, gBoxAl3_4, numAllarme3Soglia, numAllarme3isteresi)
+    End Sub
+
+    Private Sub refreshPaginaAllarme4()
+        refreshPaginaAllarme(cmbAllarme4on, gBoxAl4_1, gBoxAl4_2, gBoxAl4_3, gBoxAl4_4, numAllarme4Soglia, numAllarme4isteresi)
+    End Sub
+
+    ''' <summary>
+    ''' Index 0 of the on-combo turns the alarm off and disables its four groups; their ranges are
+    ''' still updated. Threshold and hysteresis take the display range and decimals from DP: with
+    ''' DP = 1 the range is -199.9..999.9 and the step 0.1.
+    ''' </summary>
+    Private Sub refreshPaginaAllarme(ByVal cmbOn As ComboBox, ByVal g1 As DratefenGroupBox, ByVal g2 As DratefenGroupBox, ByVal g3 As DratefenGroupBox, ByVal g4 As DratefenGroupBox, ByVal soglia As NumericUpDown, ByVal isteresi As NumericUpDown)
+        If cmbOn.SelectedIndex = 0 Then
+            g1.Enabled = False
+            g2.Enabled = False
+            g3.Enabled = False
+            g4.Enabled = False
+        Else
+            g1.Enabled = True
+            g2.Enabled = True
+            g3.Enabled = True
+            g4.Enabled = True
+        End If
+
+        ' Minimum is set before Maximum, and Value is pulled into the new range.
+        soglia.Minimum = addDP(-1999, DP.Value)
+        soglia.Maximum = addDP(9999, DP.Value)
+        soglia.DecimalPlaces = DP.Value
+        soglia.Increment = 1 / Math.Pow(10, DP.Value)
+
+        isteresi.Minimum = addDP(-1999, DP.Value)
+        isteresi.Maximum = addDP(9999, DP.Value)
+        isteresi.DecimalPlaces = DP.Value
+        isteresi.Increment = 1 / Math.Pow(10, DP.Value)
+    End Sub
+
     Private Sub cmbAllarme3on_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbAllarme3on.SelectedIndexChanged
 
         refreshPaginaAllarme3()

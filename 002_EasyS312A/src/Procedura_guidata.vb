@@ -79,6 +79,96 @@ Partial Public Class Procedura_guidata
 
     Public Shared defaultINI As String = Path.Combine(Path.GetDirectoryName(Application.ExecutablePath), "default.s312a")
 
+    'lingua scelta e file delle impostazioni del programma (Documenti\Dratefen\EasyS312A)
+    Dim cult As String
+    Dim inifile As String
+    'cartella proposta dalle finestre apri/salva
+    Dim wkdir As String
+
+    'pagine della procedura: tabs(stato) e' la pagina mostrata
+    Dim tabs As TabPage()
+
+    'True quando la configurazione si prepara senza strumento collegato (nessun codice lo imposta)
+    Dim offline As Boolean
+
+    Public Sub New()
+        ' complessivamente nel programma lo stato e' memorizzato nella variabile stato
+        ReDim tabs(-1)
+        stato = 0
+
+        sezMain = "CONFIGURATION"
+
+        keyMBon = "MBON"
+        keyMBaddr = "MBADDR"
+        keyMBbaud = "MBBAUD"
+        keyMBparity = "MBPARITY"
+        keyMBdelay = "MBDELAY"
+        keyOutputOn = "OUTPUTON"
+        keyOutputType = "OUTPUTTYPE"
+        keyOutputLow = "OUTPUTLOW"
+        keyOutputHigh = "OUTPUTHIGH"
+        keyOutputLo_T = "OUTPUTLO_T"
+        keyOutputHi_T = "OUTPUTHI_T"
+        keyAlarm1On = "ALARM1ON"
+        keyAlarm1Mode = "ALARM1MODE"
+        keyAlarm1Th = "ALARM1TH"
+        keyAlarm1Hy = "ALARM1HY"
+        keyAlarm1Rele = "ALARM1RELE"
+        keyAlarm2On = "ALARM2ON"
+        keyAlarm2Mode = "ALARM2MODE"
+        keyAlarm2Th = "ALARM2TH"
+        keyAlarm2Hy = "ALARM2HY"
+        keyAlarm2Rele = "ALARM2RELE"
+        keyAlarm3On = "ALARM3ON"
+        keyAlarm3Mode = "ALARM3MODE"
+        keyAlarm3Th = "ALARM3TH"
+        keyAlarm3Hy = "ALARM3HY"
+        keyAlarm3Rele = "ALARM3RELE"
+        keyAlarm4On = "ALARM4ON"
+        keyAlarm4Mode = "ALARM4MODE"
+        keyAlarm4Th = "ALARM4TH"
+        keyAlarm4Hy = "ALARM4HY"
+        keyAlarm4Rele = "ALARM4RELE"
+        keyContrast = "CONTRAST"
+        keyMenuPassword = "MENUPASSWORD"
+        keyTempBurn = "TEMPBURN"
+        keyTempUnit = "TEMPUNIT"
+        keyTempTenth = "TEMPTENTH"
+        keyFilterOn = "FILTERON"
+        keyFilterValue = "FILTERVALUE"
+        keyMisDP = "MISDP"
+        keyMisLoE = "MISLOE"
+        keyMisLoD = "MISLOD"
+        keyMisHiE = "MISHIE"
+        keyMisHiD = "MISHID"
+        keyMisInput = "MISINPUT"
+
+        wkdir = ""
+        offline = False
+
+        mCom = New Controlli.clsSeriale
+        mRtu = New Controlli.clsModbus
+
+        inifile = System.Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments)
+        inifile = Path.Combine(inifile, "Dratefen")
+        inifile = Path.Combine(inifile, "EasyS312A")
+        inifile = Path.Combine(inifile, "EasyS312A.ini")
+        ' The culture is set before InitializeComponent. A missing INI file or an invalid culture
+        ' name falls back to "en".
+        Try
+            cult = clsINI.INI_LEGGI(inifile, sezGenerale, keyLang, "en")
+            System.Threading.Thread.CurrentThread.CurrentCulture = Globalization.CultureInfo.CreateSpecificCulture(cult)
+            System.Threading.Thread.CurrentThread.CurrentUICulture = Globalization.CultureInfo.CreateSpecificCulture(cult)
+        Catch ex As Exception
+            cult = "en"
+            System.Threading.Thread.CurrentThread.CurrentCulture = Globalization.CultureInfo.CreateSpecificCulture(cult)
+            System.Threading.Thread.CurrentThread.CurrentUICulture = Globalization.CultureInfo.CreateSpecificCulture(cult)
+        End Try
+
+        ' questa chiamata e' richiesta da progettazione Windows Form.
+        InitializeComponent()
+    End Sub
+
 #Region "Utility Box Messaggio"
 
     ''' <summary>
@@ -114,7 +204,7 @@ Partial Public Class Procedura_guidata
 
 #End Region
 
-    Private Sub Procedura_guidata_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Procedura_guidata_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim t As Integer
 
@@ -153,6 +243,105 @@ Partial Public Class Procedura_guidata
 
     End Sub
 
+    ''' <summary>
+    ''' Moves the wizard to the next step and prepares that page before nuovaTab shows it: 23 opens
+    ''' the port page, 20 the configuration menu (15), and the setup pages go from 0 to 10 one
+    ''' step at a time.
+    ''' </summary>
+    Private Sub btnAvanti_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAvanti.Click
+        If (stato = 23) Then
+            stato = 20
+            btnIndietro.Enabled = True
+            btnAvanti.Enabled = True
+            cmbModbusParity.SelectedIndex = 0
+            cmbModbusBaud.SelectedIndex = 6
+            ' Avvio il timer che aggiorna la lista delle porte
+            Timer2_action()
+            Timer2.Start()
+        ElseIf (stato = 20) Then
+            Timer2.Stop()
+            stato = 15
+            btnAvanti.Enabled = False
+            btnIndietro.Enabled = True
+        ElseIf (stato >= 0 And stato < 10) Then
+            ' Leaving the output page: the retransmission scale chosen there is the one that
+            ' sendModbus sends and the save writes.
+            If (stato = 7) Then
+                newLO_T_S311A = numInizioScalaRitrasmissione.Value
+                newHI_T_S311A = numFineScalaRitrasmissione.Value
+            End If
+            stato = stato + 1
+            btnIndietro.Enabled = True
+            ' Page 10 (save and send) is the last one.
+            btnAvanti.Enabled = (stato < 10)
+            preparaPagina()
+        End If
+        nuovaTab()
+    End Sub
+
+    ''' <summary>
+    ''' Backward moves mirror btnAvanti_Click. Page 0 and the menus 16 and 21 go back to the
+    ''' configuration menu, 17 to the load page, the menu to the port page and that to the start.
+    ''' </summary>
+    Private Sub btnIndietro_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIndietro.Click
+        'ritorna allo stato precedente
+        btnIndietro.Enabled = True
+        btnAvanti.Enabled = True
+        If (stato >= 1 And stato <= 10) Then
+            stato = stato - 1
+            preparaPagina()
+        ElseIf (stato = 0 Or stato = 16 Or stato = 21) Then
+            Timer4.Stop()
+            stato = 15
+            btnAvanti.Enabled = False
+        ElseIf (stato = 17) Then
+            stato = 16
+            btnAvanti.Enabled = False
+        ElseIf (stato = 15) Then
+            stato = 20
+            Timer2_action()
+            Timer2.Start()
+        ElseIf (stato = 20) Then
+            Timer2.Stop()
+            stato = 23
+            btnIndietro.Enabled = False
+        End If
+        nuovaTab()
+    End Sub
+
+    ''' <summary>
+    ''' Sets up the page of the current setup step from the values chosen so far: the alarm pages
+    ''' (3 to 6) and the output page (7) take their ranges from DP, the contrast page (8) shows its
+    ''' preview.
+    ''' </summary>
+    Private Sub preparaPagina()
+        If (stato = 3) Then
+            refreshPaginaAllarme1()
+        ElseIf (stato = 4) Then
+            refreshPaginaAllarme2()
+        ElseIf (stato = 5) Then
+            refreshPaginaAllarme3()
+        ElseIf (stato = 6) Then
+            refreshPaginaAllarme4()
+        ElseIf (stato = 7) Then
+            refreshPaginaUscita()
+        ElseIf (stato = 8) Then
+            setContrasto()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Shows tabs(stato) in place of the page on screen (the control holds one page at a time).
+    ''' The focus leaves the page first: Mono moves the focus off a removed page that holds it and
+    ''' then reads the selected page, which fails on the empty control.
+    ''' </summary>
+    Private Sub nuovaTab()
+        TabControl1.Focus()
+        TabControl1.TabPages.RemoveAt(0)
+        TabControl1.TabPages.Add(tabs(stato))
+        TabControl1.TabPages(0).Text = ""
+    End Sub
+
     Private Sub cambiaLingua(ByVal b As Boolean)
         Dim sl As New frmSelezioneLinguaggio(cult)
 
@@ -165,7 +354,11 @@ Partial Public Class Procedura_guidata
         End If
     End Sub
 
-    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LinguaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LinguaToolStripMenuItem.Click
+        cambiaLingua(True)
+    End Sub
+
+    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Inpt_type.SelectedIndexChanged
         ' Limits are set first because a NumericUpDown throws when Value is outside
         ' Minimum..Maximum, so Hi_E = 20 needs the mA maximum already in place.
         setLimits()
@@ -185,7 +378,7 @@ Partial Public Class Procedura_guidata
     End Sub
 
     'Click sul pulsante di ricerca modbus
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_InviaCfg.Click
         Dim err As Boolean
 
         ' When the offline search reports an error, the code falls through to sendModbus.
@@ -221,6 +414,41 @@ Partial Public Class Procedura_guidata
 
     End Sub
 
+    ''' <summary>
+    ''' The tool names no register that identifies the module, so there is nothing to search for:
+    ''' it always reports "not found", and the caller shows the port page.
+    ''' </summary>
+    Private Function ricercaOffline() As Boolean
+        Return False
+    End Function
+
+    Private Sub Timer2_action()
+        Try
+            Dim i, j As Integer
+            j = cmbModbusCom.SelectedIndex
+            Dim T As String()
+            T = mCom.Get_Serial
+            ' Names are sorted as text and then reversed, so the order is descending by text.
+            System.Array.Sort(T)
+            System.Array.Reverse(T)
+            cmbModbusCom.Items.Clear()
+            For i = 0 To T.Length - 1
+                cmbModbusCom.Items.Add(T.GetValue(i))
+            Next
+
+            ' The previous index is restored, not the previous port name. An index past the end
+            ' throws and the exception is ignored, leaving nothing selected.
+            If T.Length > 0 Then cmbModbusCom.SelectedIndex = j
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
+        ' aggiorna la lista com disponibili
+        Timer2_action()
+    End Sub
+
     Private Sub buildWord(ByRef reply() As Integer, ByVal pos As Integer, ByVal s As String)
         ' Pads odd lengths with a null char so the last character gets a full word.
         If (s.Length Mod 2 <> 0) Then
@@ -254,7 +482,7 @@ Partial Public Class Procedura_guidata
 
     End Function
 
-    Private Sub Filter_level_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Filter_level_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Filter_level.Scroll
         setContrasto()
     End Sub
 
@@ -265,7 +493,18 @@ Partial Public Class Procedura_guidata
         Anteprima_contrasto.ForeColor = Color.FromArgb(35 + (Filter_level.Value * 10), 0, 0)
     End Sub
 
-    Private Sub Procedura_guidata_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    ''' <summary>
+    ''' A sample 4-digit reading with dp decimals: "8888" for 0, "88.88" for 2.
+    ''' </summary>
+    Private Function exampleDP(ByVal dp As Integer) As String
+        Dim s As String = "8888"
+        If (dp > 0 And dp < s.Length) Then
+            s = s.Insert(s.Length - dp, ".")
+        End If
+        Return s
+    End Function
+
+    Private Sub Procedura_guidata_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
         ' The port is closed only when it is open.
         If (mCom.Serial_isOpen) Then
             mCom.Serial_Close()
