@@ -90,6 +90,98 @@ Partial Public Class Procedura_guidata
     Public Shared defaultINI8 As String = System.IO.Path.Combine(System.IO.Path.GetDirectoryName(Application.ExecutablePath), "default.s311d8")
     Public Shared defaultINI11 As String = System.IO.Path.Combine(System.IO.Path.GetDirectoryName(Application.ExecutablePath), "default.s311d11")
 
+    Dim cult As String
+    Public inifile As String
+
+    'pagine della procedura: tabs(stato) e' la pagina mostrata
+    Dim tabs As TabPage()
+
+    'True quando la configurazione si prepara senza strumento collegato
+    Dim offline As Boolean
+
+    Public Sub New()
+        ' complessivamente nel programma lo stato e' memorizzato nella variabile stato
+        ReDim tabs(-1)
+        stato = 0
+
+        sezMain = "CONFIGURATION"
+
+        keyModel = "MODEL"
+        keyNcifre = "NCIFRE"
+        keyDisplayTot = "DISPLAYTOT"
+        keyMBon = "MBON"
+        keyMBaddr = "MBADDR"
+        keyMBbaud = "MBBAUD"
+        keyMBparity = "MBPARITY"
+        keyMBdelay = "MBDELAY"
+        keyOutputOn = "OUTPUTON"
+        keyOutputType = "OUTPUTTYPE"
+        keyOutputLow = "OUTPUTLOW"
+        keyOutputHigh = "OUTPUTHIGH"
+        keyOutputLo_T = "OUTPUTLO_T"
+        keyOutputHi_T = "OUTPUTHI_T"
+        keyAlarm2On = "ALARM2ON"
+        keyAlarm2Mode = "ALARM2MODE"
+        keyAlarm2Th = "ALARM2TH"
+        keyAlarm2Hy = "ALARM2HY"
+        keyAlarm2Rele = "ALARM2RELE"
+        keyAlarm1On = "ALARM1ON"
+        keyAlarm1Mode = "ALARM1MODE"
+        keyAlarm1Th = "ALARM1TH"
+        keyAlarm1Hy = "ALARM1HY"
+        keyAlarm1Rele = "ALARM1RELE"
+        keyTotDP = "TOTDP"
+        keyOperatingMode = "OPERATINGMODE"
+        keyTotReset = "TOTRESET"
+        keyContrast = "CONTRAST"
+        keyMenuPassword = "MENUPASSWORD"
+        keyFilterOn = "FILTERON"
+        keyFilterValue = "FILTERVALUE"
+        keyMisDP = "MISDP"
+        keyMisLoE = "MISLOE"
+        keyMisLoD = "MISLOD"
+        keyMisHiE = "MISHIE"
+        keyMisHiD = "MISHID"
+        keyMisInput = "MISINPUT"
+        keyMisInputMedia = "MISINPUTMEDIA"
+        keyTotDiv = "TOTDIV"
+        keyTotMode = "TOTMODE"
+        keyMisHiE_DP = "MISHIE_DP"
+
+        wkdir = ""
+        ' ricerca automatica: "indice baud,parita',primo-ultimo indirizzo"
+        ra_values = {"0,0,1-15", "4,0,1-15", "2,0,1-15", "6,0,1-15"}
+        ra_index = 0
+        ra_addr = 0
+        ra_addr_max = 0
+        ra_total = 0
+        ra_tent = 0
+        ra_newAddr = True
+        offline = False
+
+        mCom = New Controlli.clsSeriale
+        mRtu = New Controlli.clsModbus
+
+        inifile = System.Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments)
+        inifile = Path.Combine(inifile, "Dratefen")
+        inifile = Path.Combine(inifile, "EasyS311D")
+        inifile = Path.Combine(inifile, "EasyS311D.ini")
+        ' The culture is set before InitializeComponent. A missing INI file or an invalid culture
+        ' name falls back to "en".
+        Try
+            cult = clsINI.INI_LEGGI(inifile, sezGenerale, keyLang, "en")
+            System.Threading.Thread.CurrentThread.CurrentCulture = Globalization.CultureInfo.CreateSpecificCulture(cult)
+            System.Threading.Thread.CurrentThread.CurrentUICulture = Globalization.CultureInfo.CreateSpecificCulture(cult)
+        Catch ex As Exception
+            cult = "en"
+            System.Threading.Thread.CurrentThread.CurrentCulture = Globalization.CultureInfo.CreateSpecificCulture(cult)
+            System.Threading.Thread.CurrentThread.CurrentUICulture = Globalization.CultureInfo.CreateSpecificCulture(cult)
+        End Try
+
+        ' questa chiamata e' richiesta da progettazione Windows Form.
+        InitializeComponent()
+    End Sub
+
     Function visualizzaConfermaMsg(ByVal s As String) As Boolean
         Dim FrmMsg As New frmVisualizzaMessaggio(2, s, Me.Location, Me.Size)
         ' Only an OK result counts as confirmation; Cancel or closing the dialog returns False.
@@ -128,7 +220,7 @@ Partial Public Class Procedura_guidata
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
     End Sub
 
@@ -145,7 +237,7 @@ Partial Public Class Procedura_guidata
 
     End Sub
 
-    Private Sub Procedura_guidata_Load(sender As Object, e As EventArgs)
+    Private Sub Procedura_guidata_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         btnHelp.Enabled = True
         HelpToolStripMenuItem.Enabled = True
@@ -204,7 +296,98 @@ Partial Public Class Procedura_guidata
         End If
     End Sub
 
+    Private Sub LinguaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LinguaToolStripMenuItem.Click
+        cambiaLingua(True)
+    End Sub
+
+    Private Sub ControllaAggiornamentoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ControllaAggiornamentoToolStripMenuItem.Click
+        checkVersione()
+    End Sub
+
+    Private Sub EsciToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EsciToolStripMenuItem.Click
+        Me.Close()
+    End Sub
+
+    Private Sub btnHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHelp.Click, HelpToolStripMenuItem.Click
+        showHelp()
+    End Sub
+
+    Private Sub showHelp()
+        Dim hfile As String
+        Dim kfilter As String
+        hfile = IO.Path.Combine(Path.GetDirectoryName(Application.ExecutablePath), My.Resources.HelpFile)
+
+        Try
+            ' il filtro della pagina di help viene dal file di configurazione: sezione HELP-<lingua>, chiave = stato
+            kfilter = clsINI.INI_LEGGI(inifile, sezHelp + cult, String.Format("{0}", stato), "")
+            Help.ShowHelp(Me, hfile, HelpNavigator.KeywordIndex, kfilter)
+        Catch ex As Exception
+            Help.ShowHelp(Me, hfile)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The character at index 0 is skipped and the next three each become one version part, so
+    ''' "v123" gives 1.2.3.0.
+    ''' </summary>
+    Private Function convertVersionDratefen(ByVal s As String) As Version
+        Return New Version(CInt(s.Substring(1, 1)), CInt(s.Substring(2, 1)), CInt(s.Substring(3, 1)), 0)
+    End Function
+
+    ''' <summary>
+    ''' Reads the XML named by [GENERAL] UPDATE, whose root element must be [GENERAL] UPDATE-NAME,
+    ''' and offers its url when its version is newer than this program's.
+    ''' </summary>
+    Private Sub checkVersione()
+        Dim version As Version = Nothing
+        Dim url As String = ""
+        Dim iVersion As Version
+        Dim Link As String
+        Try
+            Link = clsINI.INI_LEGGI(inifile, sezGenerale, keyUpdate, "")
+            Dim XmlReader As New Xml.XmlTextReader(Link)
+            XmlReader.XmlResolver = Nothing
+            Dim currentNode As String = ""
+            XmlReader.MoveToContent()
+
+            If XmlReader.NodeType = Xml.XmlNodeType.Element And XmlReader.Name = clsINI.INI_LEGGI(inifile, sezGenerale, keyUpdateName, "") Then
+                While XmlReader.Read()
+                    If XmlReader.NodeType = Xml.XmlNodeType.Element Then
+                        currentNode = XmlReader.Name
+                    ElseIf XmlReader.NodeType = Xml.XmlNodeType.Text And XmlReader.HasValue Then
+                        If currentNode = "version" Then
+                            version = convertVersionDratefen(XmlReader.Value)
+                        ElseIf currentNode = "url" Then
+                            url = XmlReader.Value
+                        End If
+                    End If
+                End While
+            End If
+            XmlReader.Close()
+            iVersion = System.Reflection.Assembly.GetExecutingAssembly().GetName().Version
+
+            ' With no version read, CompareTo(Nothing) is 1 and the program counts as up to date.
+            If iVersion.CompareTo(version) < 0 Then
+                If visualizzaConfermaMsg(My.Resources.nuovaVersione) Then
+                    System.Diagnostics.Process.Start(url)
+                End If
+            Else
+                visualizzaMsg(My.Resources.versioneAggiornata)
+            End If
+        Catch ex As Exception
+            visualizzaMsgErrore(My.Resources.Aggiornamento, ex)
+        End Try
+    End Sub
+
     Private Sub TabPage3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabPage3.Click
+
+    End Sub
+
+    Private Sub TabPage36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabPage36.Click
+
+    End Sub
+
+    Private Sub Label46_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label46.Click
 
     End Sub
 
@@ -224,7 +407,7 @@ Partial Public Class Procedura_guidata
     ''' In offline mode with no offline match, this only moves to page 20 with default settings and
     ''' returns without sending anything.
     ''' </summary>
-    Private Sub Button3_Click(sender As Object, e As EventArgs)
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Btn_InviaCfg.Click
         'Se ho spostato la variabile offline a True
         If offline AndAlso Not ricercaOffline() Then
             stato = 20
@@ -257,6 +440,28 @@ Partial Public Class Procedura_guidata
         pBar1.Value = 0
         pBar1.Visible = False
 
+    End Sub
+
+    ''' <summary>
+    ''' Sends the configuration with numAddrSendMult as the module's new address (numMBaddr). In
+    ''' offline mode with no module found, or when the send fails, the manual connection page opens.
+    ''' </summary>
+    Private Sub btnSendMultipleS311A_Click(sender As Object, e As EventArgs) Handles btnSendMultipleS311A.Click
+        Dim ok As Boolean
+        If offline AndAlso Not ricercaOffline() Then
+            btnRicercaMan_Click(sender, e)
+            Return
+        End If
+        numMBaddr.Value = numAddrSendMult.Value
+        pBarMult.Value = 0
+        pBarMult.Visible = True
+        ok = sendModbus(pBarMult, True)
+        pBarMult.Value = 0
+        pBarMult.Visible = False
+        If Not ok Then
+            txtStato.Text = My.Resources.StNonConnesso
+            btnRicercaMan_Click(sender, e)
+        End If
     End Sub
 
     ''' <summary>
@@ -303,7 +508,7 @@ Partial Public Class Procedura_guidata
         Anteprima_contrasto.ForeColor = Color.FromArgb(35 + Filter_level.Value * 10, 0, 0)
     End Sub
 
-    Private Sub Procedura_guidata_FormClosed(sender As Object, e As FormClosedEventArgs)
+    Private Sub Procedura_guidata_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
         ' Close is called only on an open port.
         If mCom.Serial_isOpen() Then
             mCom.Serial_Close()

@@ -202,6 +202,8 @@ Partial Public Class Procedura_guidata
             setStato12()
         ElseIf (stato = 12) Then
             stato = 13
+            newLO_T_S311A = numLO_T.Value
+            newHI_T_S311A = numHI_T.Value
         ElseIf (stato = 13) Then
             ' The last page returns to step 7, where setContrasto runs.
             stato = 7
@@ -270,6 +272,91 @@ Partial Public Class Procedura_guidata
         nuovaTab()
     End Sub
 
+    ''' <summary>
+    ''' Backward moves mirror btnAvanti_Click. The menus (15, 16, 17, 21) go back towards the
+    ''' configuration menu, and the connection pages back to step 18.
+    ''' </summary>
+    Private Sub btnIndietro_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIndietro.Click
+        'ritorna allo stato precedente
+        btnIndietro.Enabled = True
+        btnAvanti.Enabled = True
+        If (stato = 1) Then
+            stato = 0
+        ElseIf (stato = 2) Then
+            stato = 1
+        ElseIf (stato = 3) Then
+            stato = 2
+        ElseIf (stato = 4) Then
+            stato = 3
+        ElseIf (stato = 8) Then
+            stato = 4
+        ElseIf (stato = 9) Then
+            stato = 8
+        ElseIf (stato = 10) Then
+            If (cmbFunz.SelectedIndex = 0 Or cmbFunz.SelectedIndex = 2) Then
+                stato = 9
+            Else
+                stato = 8
+            End If
+        ElseIf (stato = 11) Then
+            stato = 10
+            setStato10()
+        ElseIf (stato = 12) Then
+            stato = 11
+            setStato11()
+        ElseIf (stato = 13) Then
+            stato = 12
+            setStato12()
+        ElseIf (stato = 7) Then
+            stato = 13
+        ElseIf (stato = 14) Then
+            stato = 7
+            setContrasto()
+        ElseIf (stato = 0 Or stato = 16 Or stato = 21) Then
+            Timer4.Stop()
+            stato = 15
+            btnAvanti.Enabled = False
+        ElseIf (stato = 17) Then
+            stato = 16
+            btnAvanti.Enabled = False
+        ElseIf (stato = 15 Or stato = 20 Or stato = 22) Then
+            Timer2.Stop()
+            stato = 18
+            txtStato.Text = My.Resources.StNonConnesso
+            btnIndietro.Enabled = False
+            btnAvanti.Enabled = False
+        End If
+        nuovaTab()
+    End Sub
+
+    ''' <summary>
+    ''' Home: stops the timers and goes back to the connection choice (step 18).
+    ''' </summary>
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Timer4.Stop()
+        Timer3.Stop()
+        Timer2.Stop()
+        stato = 18
+        txtStato.Text = My.Resources.StNonConnesso
+        btnAvanti.Enabled = False
+        btnIndietro.Enabled = False
+        nuovaTab()
+    End Sub
+
+    Private Sub cmbVisAcc_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbVisAcc.SelectedIndexChanged
+        Me.txtTotMisPreview.Text = exampleDP(Me.DP.Value)
+        Me.txtTotPreview.Text = exampleTotDP(Me.DP_T.Value)
+    End Sub
+
+    ''' <summary>
+    ''' Shows tabs(stato) in place of the page on screen (the control holds one page at a time).
+    ''' </summary>
+    Private Sub nuovaTab()
+        TabControl1.TabPages.RemoveAt(0)
+        TabControl1.TabPages.Add(tabs(stato))
+        TabControl1.TabPages(0).Text = ""
+    End Sub
+
     Private Sub showStato()
         If (Me.model = 1) Then
             Me.txtStato.Text = My.Resources.StConnesso11
@@ -291,6 +378,32 @@ Partial Public Class Procedura_guidata
     End Function
     Private Function remDP(ByVal v As Double, ByVal dp As Integer) As Double
         Return v * Math.Pow(10, dp)
+    End Function
+    ''' <summary>
+    ''' A sample reading with all display digits at 8 and dp of them after the point: 4 digits and
+    ''' dp 2 give "88.88". Model 1 has 4 display digits; exampleTotDP gives it 7 totalizer digits.
+    ''' </summary>
+    Private Function exampleDP(ByVal dp As Integer) As String
+        If (Me.model = 1) Then
+            Return cifreEsempio(4, dp)
+        End If
+        Return cifreEsempio(ncifre, dp)
+    End Function
+    Private Function exampleDP_HI_E(ByVal dp As Integer) As String
+        Return exampleDP(dp)
+    End Function
+    Private Function exampleTotDP(ByVal dp As Integer) As String
+        If (Me.model = 1) Then
+            Return cifreEsempio(7, dp)
+        End If
+        Return cifreEsempio(ncifre, dp)
+    End Function
+    Private Function cifreEsempio(ByVal n As Integer, ByVal dp As Integer) As String
+        Dim s As String = New String("8"c, n)
+        If (dp > 0 And dp < n) Then
+            s = s.Insert(n - dp, ".")
+        End If
+        Return s
     End Function
     ''' <summary>
     ''' Sets up the alarm 1 page from its on/off choice and its action. Call it only after DP and
@@ -533,6 +646,97 @@ Partial Public Class Procedura_guidata
                 Me.numAllarme2isteresi.DecimalPlaces = Me.DP.Value
                 Me.numAllarme2isteresi.Increment = 1 / Math.Pow(10, Me.DP.Value)
             End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Pages 4 and 8 need no preparation.
+    ''' </summary>
+    Private Sub setStato4()
+    End Sub
+    Private Sub setStato8()
+    End Sub
+
+    ''' <summary>
+    ''' Sets up the output page: index 0 of cmbUscitaOn turns the output off and disables the three
+    ''' groups, the timer output (index 3) uses only the first one. The retransmission scale follows
+    ''' the display range and DP; the output limits are fixed by the output type.
+    ''' </summary>
+    Private Sub setStato12()
+        If cmbUscitaOn.SelectedIndex = 0 Then
+            gboxUscita1.Enabled = False
+            gboxUscita2.Enabled = False
+            gboxUscita3.Enabled = False
+        Else
+            gboxUscita1.Enabled = True
+            gboxUscita2.Enabled = True
+            gboxUscita3.Enabled = True
+            If cmbUscitaTipo.SelectedIndex = 3 Then
+                gboxUscita2.Enabled = False
+                gboxUscita3.Enabled = False
+            Else
+                gboxUscita2.Enabled = True
+                gboxUscita3.Enabled = True
+            End If
+        End If
+
+        numLO_T.Minimum = addDP(Hi_D.Minimum, DP.Value)
+        numLO_T.Maximum = addDP(Hi_D.Maximum, DP.Value)
+        numLO_T.DecimalPlaces = DP.Value
+        numLO_T.Increment = 1 / 10 ^ DP.Value
+
+        numHI_T.Minimum = addDP(Hi_D.Minimum, DP.Value)
+        numHI_T.Maximum = addDP(Hi_D.Maximum, DP.Value)
+        numHI_T.DecimalPlaces = DP.Value
+        numHI_T.Increment = 1 / 10 ^ DP.Value
+
+        ' With Increment 0 and ReadOnly set, the output limits cannot be changed: the output type
+        ' fixes them.
+        numUscitaMax.Increment = 0
+        numUscitaMax.DecimalPlaces = 1
+        numUscitaMin.Increment = 0
+        numUscitaMin.DecimalPlaces = 1
+
+        numUscitaMax.ReadOnly = True
+        numUscitaMin.ReadOnly = True
+
+        If cmbUscitaTipo.SelectedIndex = 0 Then
+            numUscitaMax.Maximum = 10
+            numUscitaMax.Minimum = 0
+
+            numUscitaMin.Maximum = 10
+            numUscitaMin.Minimum = 0
+
+            numUscitaMax.Value = 10
+            numUscitaMin.Value = 0
+        ElseIf cmbUscitaTipo.SelectedIndex = 1 Then
+            numUscitaMax.Maximum = 20
+            numUscitaMax.Minimum = 4
+
+            numUscitaMin.Maximum = 20
+            numUscitaMin.Minimum = 4
+
+            numUscitaMax.Value = 20
+            numUscitaMin.Value = 4
+        ElseIf cmbUscitaTipo.SelectedIndex = 2 Then
+            numUscitaMax.Maximum = 20
+            numUscitaMax.Minimum = 0
+
+            numUscitaMin.Maximum = 20
+            numUscitaMin.Minimum = 0
+
+            numUscitaMax.Value = 20
+            numUscitaMin.Value = 0
+        Else
+            ' The timer output has no range, so both limits are pinned to 0.
+            numUscitaMax.Maximum = 0
+            numUscitaMax.Minimum = 0
+
+            numUscitaMin.Maximum = 0
+            numUscitaMin.Minimum = 0
+
+            numUscitaMax.Value = 0
+            numUscitaMin.Value = 0
         End If
     End Sub
 

@@ -90,7 +90,7 @@ Partial Public Class Procedura_guidata
     ''' one from a combo box with no selection, aborts the save and shows ErrSaveFile; keys already
     ''' written stay in the file.
     ''' </summary>
-    Private Sub btnSaveCfgFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSaveCfgFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveCfgFile.Click
         Try
             Dim saveDlg As New SaveFileDialog
 
@@ -228,11 +228,24 @@ Partial Public Class Procedura_guidata
     End Sub
 
     ''' <summary>
+    ''' Numbers in the configuration files are written with the invariant culture ("12.5"), so a
+    ''' file reads the same whatever the language. fromValueStr throws on "" or on text that is not
+    ''' a number, and the caller's Try reports it.
+    ''' </summary>
+    Private Function toValueStr(ByVal v As Double) As String
+        Return v.ToString(Globalization.CultureInfo.InvariantCulture)
+    End Function
+
+    Private Function fromValueStr(ByVal s As String) As Double
+        Return Double.Parse(s, Globalization.CultureInfo.InvariantCulture)
+    End Function
+
+    ''' <summary>
     ''' Loads a file written by the save handler into the controls. The read order differs from the
     ''' write order because some controls must be configured before the values that depend on them
     ''' are set.
     ''' </summary>
-    Private Sub btnLoadFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnLoadFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLoadFile.Click
         Try
             Dim loadDlg As New OpenFileDialog
 

@@ -14,6 +14,16 @@ Partial Public Class Procedura_guidata
     Friend WithEvents btnLoadS311A As System.Windows.Forms.Button
     Friend WithEvents btnLoadFile As System.Windows.Forms.Button
 
+    'ricerca automatica: porte, porta corrente e posizione nella lista ra_values
+    Dim ricautComs() As String
+    Dim ricautIndCom As Integer
+    Dim ra_values() As String
+    Dim ra_index As Integer
+    Dim ra_addr As Integer
+    Dim ra_addr_max As Integer
+    Dim ra_total As Integer
+    Dim ra_tent As Integer
+    Dim ra_newAddr As Boolean
 
     ''' <summary>
     ''' Model 1 always uses the 11 file. Other models pick by digit count, and any count other than
@@ -119,7 +129,23 @@ Partial Public Class Procedura_guidata
 
     End Sub
 
-    Private Sub btnModCfg_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub btnNuovaCfg_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnNuovaCfg.Click
+        btnIndietro.Enabled = True
+        btnAvanti.Enabled = True
+        ' The defaults are loaded before page 0 is shown.
+        loadCfgDefFromFile()
+        stato = 0
+        nuovaTab()
+    End Sub
+
+    Private Sub btnTornaMenuCfg_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnTornaMenuCfg.Click
+        stato = 15
+        btnAvanti.Enabled = False
+        btnIndietro.Enabled = True
+        nuovaTab()
+    End Sub
+
+    Private Sub btnModCfg_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnModCfg.Click
         stato = 16
         btnAvanti.Enabled = False
         btnIndietro.Enabled = True
@@ -127,7 +153,7 @@ Partial Public Class Procedura_guidata
     End Sub
 
 
-    Private Sub btnTestCfg_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub btnTestCfg_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnTestCfg.Click
         stato = 21
         nuovaTab()
         btnAvanti.Enabled = False
@@ -341,7 +367,414 @@ Partial Public Class Procedura_guidata
         End If
     End Sub
 
-    Private Sub btnLoadS311A_Click(ByVal sender As Object, ByVal e As EventArgs)
+    ''' <summary>
+    ''' Opens the port with the connection page's settings, as sendModbus does.
+    ''' </summary>
+    Private Sub apriSeriale()
+        If (mCom.Serial_isOpen()) Then
+            mCom.Serial_Close()
+        End If
+        Dim strTmp As String = CStr(cmbModbusBaud.Items(cmbModbusBaud.SelectedIndex))
+        strTmp = strTmp.Substring(0, strTmp.IndexOf(" "))
+        Dim par As Parity
+        If (cmbModbusParity.SelectedIndex = 0) Then
+            par = Parity.None
+        ElseIf (cmbModbusParity.SelectedIndex = 1) Then
+            par = Parity.Even
+        Else
+            par = Parity.Odd
+        End If
+        mCom.Serial_Open(CStr(cmbModbusCom.Items(cmbModbusCom.SelectedIndex)), CInt(strTmp), par, 8, StopBits.One, 300, Handshake.None)
+        mRtu.Modbus_setSerial(mCom)
+        mRtu.nRetry = 3
+        mRtu.Address = CInt(numModbusAddr.Value)
+        mRtu.Timeout = 300
+    End Sub
+
+    ''' <summary>
+    ''' Reads registers 2-30 and 39 and undoes, field by field, what sendModbus packs into them. The
+    ''' ranges (setLimits, setStato10/11/12) are set before the values that depend on them, in the
+    ''' order of loadCfgDefFromFile. A zero "on x (choice + 1)" byte gives off and choice 0.
+    ''' </summary>
+    Private Function receiveModbus() As Boolean
+        Try
+            apriSeriale()
+            ' reply(i) holds register 2 + i
+            Dim reply() As Integer = mRtu.Read_Holding_Registers(2, 29)
+            pBar2.Value = 40
+            If (reply.Length = 0) Then
+                receiveModbusError(Nothing)
+                Return False
+            End If
+            Dim reg39() As Integer = mRtu.Read_Holding_Registers(39, 1)
+            pBar2.Value = 80
+            If (reg39.Length = 0) Then
+                receiveModbusError(Nothing)
+                Return False
+            End If
+            mCom.Serial_Close()
+
+            Inpt_type.SelectedIndex = reply(0) \ 256 - 1
+            setLimits()
+            numInputMedia.Value = reply(0) Mod 256
+            DP.Value = reply(5) \ 256
+            oldDP = CInt(DP.Value)
+            DP_HI_E.Value = (reply(5) Mod 256) \ 16
+            DP_T.Value = reply(5) Mod 16
+            numTotDivisore.Value = reply(26)
+
+            ' register 27: filter in the low byte; output on x (type + 1) in the high byte, plus 15
+            ' when the totalizer counts down
+            Dim uscita As Integer = reply(25) \ 256
+            If (uscita >= 15) Then
+                cmbTotIncDec.SelectedIndex = 1
+                uscita = uscita - 15
+            Else
+                cmbTotIncDec.SelectedIndex = 0
+            End If
+
+            ' register 18: alarm 1 in the high byte, alarm 2 in the low byte; register 26: relays
+            Dim allarme As Integer = reply(16) \ 256
+            cmbAllarmeOn1.SelectedIndex = If(allarme = 0, 0, 1)
+            cmbAllarme1Action.SelectedIndex = If(allarme = 0, 0, allarme - 1)
+            cmbAllarme1Rele.SelectedIndex = reply(24) \ 256
+            setStato10()
+            If (cmbAllarme1Action.SelectedIndex = 4) Then
+                numAllarme1Soglia.Value = addDP(getLong(reply, 8), CInt(DP_T.Value))
+            Else
+                numAllarme1Soglia.Value = addDP(getLong(reply, 8), CInt(DP.Value))
+            End If
+            numAllarme1isteresi.Value = addDP(getLong(reply, 10), CInt(DP.Value))
+
+            allarme = reply(16) Mod 256
+            cmbAllarme2on.SelectedIndex = If(allarme = 0, 0, 1)
+            cmbAllarme2action.SelectedIndex = If(allarme = 0, 0, allarme - 1)
+            cmbAllarme2rele.SelectedIndex = reply(24) Mod 256
+            setStato11()
+            If (cmbAllarme2action.SelectedIndex = 4) Then
+                numAllarme2Soglia.Value = addDP(getLong(reply, 12), CInt(DP_T.Value))
+            Else
+                numAllarme2Soglia.Value = addDP(getLong(reply, 12), CInt(DP.Value))
+            End If
+            numAllarme2isteresi.Value = addDP(getLong(reply, 14), CInt(DP.Value))
+
+            ' register 39: bit 15 show totalizer, bit 14 reset from keypad, bits 12-13 function
+            cmbVisAcc.SelectedIndex = (reg39(0) \ 32768) Mod 2
+            ' registers 29-30: address and parity, baud and delay
+            cmbMBbaud.SelectedIndex = reply(28) \ 256
+            cmbMBparity.SelectedIndex = reply(27) Mod 256
+            numMBaddr.Value = reply(27) \ 256
+            numMBdelay.Value = reply(28) Mod 256
+
+            cmbUscitaOn.SelectedIndex = If(uscita = 0, 0, 1)
+            cmbUscitaTipo.SelectedIndex = If(uscita = 0, 0, uscita - 1)
+            setStato12()
+            HI_T_S311A = addDP(getLong(reply, 17), CInt(DP.Value))
+            LO_T_S311A = addDP(getLong(reply, 19), CInt(DP.Value))
+            numLO_T.Value = CDec(LO_T_S311A)
+            numHI_T.Value = CDec(HI_T_S311A)
+            newLO_T_S311A = LO_T_S311A
+            newHI_T_S311A = HI_T_S311A
+
+            cmbResetTot.SelectedIndex = (reg39(0) \ 16384) Mod 2
+            cmbFunz.SelectedIndex = (reg39(0) \ 4096) Mod 4
+            Filter_level.Value = reply(21)
+            cmbPasswordOn.SelectedIndex = If(reply(22) = 5477, 0, 1)
+            cmbFiltro.SelectedIndex = If(reply(25) Mod 256 = 0, 0, 1)
+            filter.Value = reply(25) Mod 256
+            Lo_E.Value = 0
+            Hi_E.Value = getLong(reply, 6)
+            Lo_D.Value = getLong(reply, 3)
+            Hi_D.Value = getLong(reply, 1)
+
+            pBar2.Value = 100
+            Return True
+        Catch ex As Exception
+            receiveModbusError(ex)
+            Return False
+        End Try
+    End Function
+
+    Private Sub receiveModbusError(ByVal ex As Exception)
+        If (mCom.Serial_isOpen()) Then
+            mCom.Serial_Close()
+        End If
+        visualizzaMsgErrore(My.Resources.ReadErr, ex)
+    End Sub
+
+    ''' <summary>
+    ''' Meter commands of the test page: one value written to register 40.
+    ''' </summary>
+    Private Sub inviaComando(ByVal comando As Integer)
+        Try
+            apriSeriale()
+            Dim reply() As Integer = {comando}
+            If (mRtu.Write_Multiple_Register(40, 1, reply).Length = 0) Then
+                sendModbusError(Nothing, True)
+            Else
+                mCom.Serial_Close()
+            End If
+        Catch ex As Exception
+            sendModbusError(ex, True)
+        End Try
+    End Sub
+
+    Private Sub btnReset_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnReset.Click
+        inviaComando(1)
+    End Sub
+
+    Private Sub btnResetTot_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnResetTot.Click
+        inviaComando(2)
+    End Sub
+
+    Private Sub btnSetTot_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnSetTot.Click
+        inviaComando(3)
+    End Sub
+
+    Private Sub ButtonRearmTotALARMS_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonRearmTotALARMS.Click
+        inviaComando(4)
+    End Sub
+
+    'ritorna true se il modulo risulta connesso all'interfaccia scelta
+    ''' <summary>
+    ''' One short probe (one attempt, 300 ms): registers 0-1. The module answers with its code &H31 in
+    ''' the high byte of register 0 and its digits in the low byte (11 = model 1, 4 digits); register
+    ''' 1 is the firmware. The port is closed afterwards.
+    ''' </summary>
+    Private Function checkConnected(ByVal com As String, ByVal baud As Integer, ByVal p As Integer, ByVal addr As Integer) As Boolean
+        Try
+            If mCom.Serial_isOpen Then mCom.Serial_Close()
+            Dim par As Parity
+            If (p = 0) Then
+                par = Parity.None
+            ElseIf (p = 1) Then
+                par = Parity.Even
+            Else
+                par = Parity.Odd
+            End If
+            mCom.Serial_Open(com, baud, par, 8, StopBits.One, 300, Handshake.None)
+            mRtu.Modbus_setSerial(mCom)
+            mRtu.nRetry = 1
+            mRtu.Timeout = 300
+            mRtu.Address = addr
+            Dim reply() As Integer = mRtu.Read_Holding_Registers(0, 2)
+            mCom.Serial_Close()
+            If ((reply.Length = 2) AndAlso ((reply(0) \ 256) = &H31)) Then
+                If ((reply(0) Mod 256) = 11) Then
+                    model = 1
+                    ncifre = 4
+                Else
+                    model = 0
+                    ncifre = reply(0) Mod 256
+                End If
+                fw = reply(1)
+                Return True
+            End If
+            Return False
+        Catch ex1 As Exception
+            If mCom.Serial_isOpen Then mCom.Serial_Close()
+            Return False
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' Offline send: looks for the module on every port at 2400 baud, no parity, address 1. On a hit
+    ''' the connection page takes those settings, which sendModbus then uses, and it returns True.
+    ''' </summary>
+    Private Function ricercaOffline() As Boolean
+        Dim coms() As String = mCom.Get_Serial()
+        Array.Sort(coms)
+        Array.Reverse(coms)
+        If coms.Length > 0 Then
+            cmbModbusCom.Items.Clear()
+            cmbModbusCom.Items.AddRange(coms)
+            cmbModbusCom.SelectedIndex = 0
+            For i As Integer = 0 To coms.Length - 1
+                If checkConnected(coms(i), 2400, 0, 1) Then
+                    cmbModbusCom.SelectedIndex = i
+                    cmbModbusBaud.SelectedIndex = 0
+                    cmbModbusParity.SelectedIndex = 0
+                    numModbusAddr.Value = 1
+                    Return True
+                End If
+            Next
+        End If
+        txtStato.Text = My.Resources.StNonConnesso
+        Return False
+    End Function
+
+    ''' <summary>
+    ''' In offline mode the test and read buttons are disabled: there is no module to talk to.
+    ''' </summary>
+    Private Sub setOffline(ByVal b As Boolean)
+        offline = b
+        If b Then
+            btnTestCfg.Enabled = False
+            btnLoadS311A.Enabled = False
+        Else
+            btnTestCfg.Enabled = True
+            btnLoadS311A.Enabled = True
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Refills the port list, sorted and reversed, and restores the previous index (not the name).
+    ''' </summary>
+    Private Sub Timer2_action()
+        Try
+            Dim i, j As Integer
+            j = cmbModbusCom.SelectedIndex
+            Dim T As String()
+            T = mCom.Get_Serial
+            System.Array.Sort(T)
+            System.Array.Reverse(T)
+            cmbModbusCom.Items.Clear()
+            For i = 0 To T.Length - 1
+                cmbModbusCom.Items.Add(T.GetValue(i))
+            Next
+            If T.Length > 0 Then cmbModbusCom.SelectedIndex = j
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
+        ' aggiorna la lista com disponibili
+        Timer2_action()
+    End Sub
+
+    Private Sub btnRicercaMan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRicercaMan.Click
+        stato = 20
+        nuovaTab()
+        btnIndietro.Enabled = True
+        btnAvanti.Enabled = True
+        cmbModbusParity.SelectedIndex = 0
+        cmbModbusBaud.SelectedIndex = 6
+        ' Runs once right away so the list is filled before the first Timer2 interval passes.
+        Timer2_action()
+        Timer2.Start()
+    End Sub
+
+    Private Sub btnOffline_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOffline.Click
+        stato = 22
+        nuovaTab()
+        btnIndietro.Enabled = True
+        btnAvanti.Enabled = True
+        setOffline(True)
+    End Sub
+
+    ''' <summary>
+    ''' Starts the automatic search: every port, every ra_values entry ("baud index,parity,first-last
+    ''' address"), every address, one probe per Timer3 tick. With no serial ports it goes back to
+    ''' step 18.
+    ''' </summary>
+    Private Sub btnRicercaAut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRicercaAut.Click
+        setOffline(False)
+        stato = 19
+        nuovaTab()
+        btnIndietro.Enabled = False
+        btnAvanti.Enabled = False
+
+        pBarRicercaAut.Value = 0
+
+        ricautComs = mCom.Get_Serial()
+        Array.Sort(ricautComs)
+        Array.Reverse(ricautComs)
+        If ricautComs.Length > 0 Then
+            ricautIndCom = 0
+            ra_index = 0
+            ra_newAddr = False
+
+            'determina i tentativi totali
+            Dim sub_tot As Integer = 0
+            For i As Integer = 0 To ra_values.Length - 1
+                Dim s As String = ra_values(i)
+                s = s.Substring(s.IndexOf(",") + 1)
+                s = s.Substring(s.IndexOf(",") + 1)
+                sub_tot += CInt(s.Substring(s.IndexOf("-") + 1)) - CInt(s.Substring(0, s.IndexOf("-"))) + 1
+            Next
+            ra_total = ricautComs.Length * sub_tot
+            ra_tent = 1
+            Timer3.Start()
+        Else
+            'non ci sono com
+            stato = 18
+            txtStato.Text = My.Resources.StNonConnesso
+            nuovaTab()
+        End If
+    End Sub
+
+    Private Sub Timer3_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer3.Tick
+        ' One probe per tick: the timer is stopped while the probe runs and started again only when
+        ' the search goes on.
+        Timer3.Stop()
+        pBarRicercaAut.Value = (ra_tent * 100) / ra_total
+        ra_tent = ra_tent + 1
+
+        Dim ra As String = ra_values(ra_index)
+        Dim baud_index As Integer = CInt(ra.Substring(0, ra.IndexOf(",")))
+        ra = ra.Substring(ra.IndexOf(",") + 1)
+        Dim str_baud As String = CStr(cmbModbusBaud.Items(baud_index))
+        str_baud = str_baud.Substring(0, str_baud.IndexOf(" "))
+        Dim str_parity As String = ra.Substring(0, ra.IndexOf(","))
+        ra = ra.Substring(ra.IndexOf(",") + 1)
+        ' The address bounds are read when a new ra_values entry starts.
+        If (ra_newAddr = False) Then
+            ra_addr = CInt(ra.Substring(0, ra.IndexOf("-")))
+            ra_addr_max = CInt(ra.Substring(ra.IndexOf("-") + 1))
+            ra_newAddr = True
+        End If
+
+        If checkConnected(ricautComs(ricautIndCom), CInt(str_baud), CInt(str_parity), ra_addr) Then
+            Timer2.Stop()
+            cmbModbusCom.Items.Clear()
+            cmbModbusCom.Items.AddRange(ricautComs)
+            cmbModbusCom.SelectedIndex = ricautIndCom
+            cmbModbusBaud.SelectedIndex = baud_index
+            cmbModbusParity.SelectedIndex = CInt(str_parity)
+            numModbusAddr.Value = ra_addr
+
+            stato = 15
+            btnIndietro.Enabled = True
+            btnAvanti.Enabled = False
+            nuovaTab()
+
+            visualizzaMsg(My.Resources.ConnessoAS311A + " : " + cmbModbusCom.SelectedItem + " Addr : " + String.Format("{0}", numModbusAddr.Value) + " Baud : " + str_baud + " Parity : " + cmbModbusParity.SelectedItem)
+            showStato()
+        Else
+            ra_addr = ra_addr + 1
+            If ra_addr > ra_addr_max Then
+                ra_index = ra_index + 1
+                If (ra_index = ra_values.Length) Then
+                    ricautIndCom = ricautIndCom + 1
+                    If ricautIndCom = ricautComs.Length Then
+                        visualizzaMsg(My.Resources.NonConnessoaS311A)
+                        txtStato.Text = My.Resources.StNonConnesso
+                        stato = 18
+                        nuovaTab()
+                        btnIndietro.Enabled = False
+                        btnAvanti.Enabled = False
+                        Exit Sub
+                    Else
+                        ra_index = 0
+                    End If
+                End If
+                ra_newAddr = False
+            End If
+            Timer3.Start()
+        End If
+    End Sub
+
+    Private Sub btnStopRicAut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStopRicAut.Click
+        Timer3.Stop()
+        stato = 18
+        txtStato.Text = My.Resources.StNonConnesso
+        nuovaTab()
+        btnIndietro.Enabled = False
+        btnAvanti.Enabled = False
+    End Sub
+
+    Private Sub btnLoadS311A_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnLoadS311A.Click
         ' Both load buttons stay disabled while reading so a second read cannot start. They are
         ' re-enabled whether the read succeeds or not.
         btnLoadFile.Enabled = False

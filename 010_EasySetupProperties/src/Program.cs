@@ -9,6 +9,7 @@ namespace EasySetup
         // Nome della parte (cartella senza numero) -> la sua finestra principale, pronta per l'avvio.
         static readonly Dictionary<string, Func<Form>> Parti = new Dictionary<string, Func<Form>>
         {
+            { "EasyS311D", () => new EasyS311D.Procedura_guidata() },
             { "EasyS312A", () => new EasyS312A.Procedura_guidata() },
             { "EasyZC24DO", () => { var f = new EasyZC24DO.Procedura_guidata(); f.EasySetupInit(); return f; } },
             { "EasyZ113", () => new EasyZ113.Procedura_guidata() },
