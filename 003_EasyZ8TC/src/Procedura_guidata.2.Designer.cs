@@ -49,10 +49,7 @@ namespace EasyZ8TC
 					btnAvanti.Enabled = false;
 					btnIndietro.Enabled = false;
 					nuovaTab();
-				}
-				if (mCom.Serial_isOpen())
-				{
-					mCom.Serial_Close();
+					return;
 				}
 				StReading = new int[0]; // delete array
 				pBarReading.Value = 0;
@@ -415,6 +412,78 @@ namespace EasyZ8TC
 
 		}
 
+		/// <summary>
+		/// Rebuilds a float from two registers with the high word first, at ind, and the low word
+		/// at ind + 1. An empty reply gives 0 and reads no index.
+		/// </summary>
+		private float getFloat(ref int[] reply, int ind)
+		{
+			float getFloat = 0f;
+			if (reply.Length == 0)
+			{
+				getFloat = 0f;
+			}
+			else
+			{
+				var byteArray = new byte[4];
+				byteArray[1] = Convert.ToByte(reply[ind + 1] / 256);
+				byteArray[0] = Convert.ToByte(reply[ind + 1] % 256);
+				byteArray[3] = Convert.ToByte(reply[ind + 0] / 256);
+				byteArray[2] = Convert.ToByte(reply[ind + 0] % 256);
+				getFloat = BitConverter.ToSingle(byteArray, 0);
+			}
+			return getFloat;
+		}
+
+		/// <summary>
+		/// Treats bit 15 as the sign of a 16-bit word: 65535 gives -1, 250 stays 250.
+		/// </summary>
+		private int getint(int val)
+		{
+			int getint = 0;
+			if ((val & 32768) != 0)
+			{
+				getint = val - 65536;
+			}
+			else
+			{
+				getint = val;
+			}
+			return getint;
+		}
+
+		private void Procedura_guidata_Load(object sender, EventArgs e)
+		{
+			// Every page is moved into tabs, so the control shows only the page of the current
+			// stato. Index 0 is taken each time because RemoveAt(0) shifts the others down.
+			tabs = new TabPage[Tab.TabCount];
+			for (int i = 0; i <= tabs.Length - 1; i++)
+			{
+				tabs[i] = Tab.TabPages[0];
+				Tab.TabPages.RemoveAt(0);
+			}
+
+			stato = 0;
+			Tab.TabPages.Add(tabs[stato]);
+			Tab.TabPages[0].Text = "";
+			btnIndietro.Enabled = false;
+			btnAvanti.Enabled = true;
+
+			cmbModbusParity.SelectedIndex = 0;
+			cmbModbusBaud.SelectedIndex = 0;
+			txtStato.Text = My.Resources.Resources.StNonConnesso;
+
+			wkdir = clsINI.INI_LEGGI(inifile, sezGenerale, keyWkDir, "");
+		}
+
+		private void Procedura_guidata_FormClosed(object sender, FormClosedEventArgs e)
+		{
+			// checkConnected leaves the port open after a successful probe, so it is closed here on
+			// exit.
+			if (mCom.Serial_isOpen())
+				mCom.Serial_Close();
+		}
+
 		private void Procedura_guidata_FormClosing(object sender, FormClosingEventArgs e)
 		{
 			if (!visualizzaConfermaMsg(EasyZ8TC.My.Resources.Resources.FinePrg))
@@ -594,6 +663,11 @@ namespace EasyZ8TC
 			return v;
 		}
 
+		private void ControllaAggiornamentoToolStripMenuItem_Click(object sender, EventArgs e)
+		{
+			checkVersione();
+		}
+
 		private void checkVersione()
 		{
 			Version myVersion = null;
@@ -648,6 +722,25 @@ namespace EasyZ8TC
 				ProjectData.ClearProjectError();
 			}
 
+		}
+
+		private void stato12()
+		{
+			// Index 0 of cmbMBon (DIP switch) disables the new Modbus settings.
+			if (cmbMBon.SelectedIndex == 0)
+			{
+				NumericUpDownModbusNewAddr.Enabled = false;
+				ComboBoxNewBaud.Enabled = false;
+				ComboBoxNewParity.Enabled = false;
+				NumericUpDownModbusDelayResponse.Enabled = false;
+			}
+			else
+			{
+				NumericUpDownModbusNewAddr.Enabled = true;
+				ComboBoxNewBaud.Enabled = true;
+				ComboBoxNewParity.Enabled = true;
+				NumericUpDownModbusDelayResponse.Enabled = true;
+			}
 		}
 
 		private void stato6()

@@ -11,6 +11,75 @@ namespace EasyZ8TC
 {
     public partial class Procedura_guidata : System.Windows.Forms.Form
     {
+        public static string sezGenerale = "GENERAL";
+        public static string sezHelp = "HELP-";
+        public static string keyWkDir = "WORKING DIR";
+        public static string keyLang = "LANGUAGE";
+        public static string keyUpdate = "UPDATE";
+        public static string keyUpdateName = "UPDATE-NAME";
+
+        // The default configuration file sits next to the executable.
+        public static string default_ini = Path.Combine(Path.GetDirectoryName(Application.ExecutablePath), "default.z8tc");
+
+        string cult;
+        public string inifile;
+        string wkdir;
+
+        Controlli.clsSeriale mCom;
+        Controlli.clsModbus mRtu;
+
+        TabPage[] tabs;
+        int stato;
+        int fw;
+        bool offline;
+
+        // ricerca automatica
+        string[] ricautComs;
+        int ricautIndCom, ricautBaud, ricautParity, ricautAddr;
+        string[] ra_values;
+        int ra_index, ra_addr, ra_addr_max, ra_total, ra_tent;
+        bool ra_newAddr;
+
+        int[] VALIs;
+        int dimVALIS;
+        int Enable1, Enable2, Enable3, Enable4, Enable5, Enable6, Enable7, Enable8;
+
+        // file di configurazione
+        string sezMain;
+        string KeyInputType1, KeyInputType2, KeyInputType3, KeyInputType4, KeyInputType5, KeyInputType6, KeyInputType7, KeyInputType8;
+        string KeyUnit1_2, KeyUnit3_4, KeyUnit5_6, KeyUnit7_8, KeyCompensation1_2, KeyCompensation3_4, KeyCompensation5_6, KeyCompensation7_8;
+        string KeyFrequency, KeyFilter1_2, KeyFilter3_4, KeyFilter5_6, KeyFilter7_8, KeyEnable1, KeyEnable2, KeyEnable3;
+        string KeyEnable4, KeyEnable5, KeyEnable6, KeyEnable7, KeyEnable8, KeyFailAction1, KeyFailAction2, KeyFailAction3;
+        string KeyFailAction4, KeyFailAction5, KeyFailAction6, KeyFailAction7, KeyFailAction8, KeyFailVault1, KeyFailVault2, KeyFailVault3;
+        string KeyFailVault4, KeyFailVault5, KeyFailVault6, KeyFailVault7, KeyFailVault8, KeyFloatingPointType, keyModConfiguration, keyModAddr;
+        string keyModBaud, keyModParity, keyModResponse;
+
+        public bool visualizzaConfermaMsg(string s)
+        {
+            frmVisualizzaMessaggio msg = new frmVisualizzaMessaggio(2, s, this.Location, (System.Drawing.Point)this.Size);
+            return msg.ShowDialog() == DialogResult.OK;
+        }
+
+        public void visualizzaMsg(string s)
+        {
+            frmVisualizzaMessaggio msg = new frmVisualizzaMessaggio(1, s, this.Location, (System.Drawing.Point)this.Size);
+            msg.ShowDialog();
+        }
+
+        /// <summary>
+        /// Shows the message first, then the full exception text in a second dialog when ex is not
+        /// null.
+        /// </summary>
+        public void visualizzaMsgErrore(string s, Exception ex)
+        {
+            frmVisualizzaMessaggio msg = new frmVisualizzaMessaggio(1, s, this.Location, (System.Drawing.Point)this.Size);
+            msg.ShowDialog();
+            if (ex != null)
+            {
+                frmVisualizzaMessaggio msg1 = new frmVisualizzaMessaggio(1, ex.ToString(), this.Location, (System.Drawing.Point)this.Size);
+                msg1.ShowDialog();
+            }
+        }
 
         private void btnRicercaAut_Click(object sender, System.EventArgs e)
         {
@@ -118,9 +187,9 @@ namespace EasyZ8TC
                 regs = mRtu.Read_Holding_Registers(0, 1); // register address starts at 0
                 if (regs.Length == 1)
                 {
-                    // Dividing by 256.0 and rounding takes the high byte here. The port stays open
-                    // when the model matches, so the caller can use it.
-                    int modello_strumento = (int)Math.Round(regs[0] / 256.0d);
+                    // Integer division by 256 takes the high byte here. The port stays open when
+                    // the model matches, so the caller can use it.
+                    int modello_strumento = regs[0] / 256;
                     if (modello_strumento == 24)
                     {
                         return true;
@@ -332,6 +401,70 @@ namespace EasyZ8TC
             nuovaTab();
         }
 
+        private void btnAvanti_Click(object sender, EventArgs e)
+        {
+            // Forward order of pages, the inverse of btnIndietro_Click: 0 to 1, 3 to 4 to 5 to 13
+            // to 14 to 12 to 6.
+            if (stato == 0)
+            {
+                stato = 1;
+                btnIndietro.Enabled = true;
+                btnAvanti.Enabled = false;
+                txtStato.Text = EasyZ8TC.My.Resources.Resources.StNonConnesso;
+            }
+            else if (stato == 3)
+            {
+                stato = 4;
+                AbilitaVisualizzazioneValorePredefinito();
+                btnIndietro.Enabled = true;
+                btnAvanti.Enabled = true;
+            }
+            else if (stato == 4)
+            {
+                stato = 5;
+                AbilitaVisualizzazioneValorePredefinito();
+                btnIndietro.Enabled = true;
+                btnAvanti.Enabled = true;
+            }
+            else if (stato == 5)
+            {
+                stato = 13;
+                AbilitaVisualizzazioneValorePredefinito();
+                btnIndietro.Enabled = true;
+                btnAvanti.Enabled = true;
+            }
+            else if (stato == 13)
+            {
+                stato = 14;
+                btnIndietro.Enabled = true;
+                btnAvanti.Enabled = true;
+            }
+            else if (stato == 14)
+            {
+                stato = 12;
+                stato12();
+                btnIndietro.Enabled = true;
+                btnAvanti.Enabled = true;
+            }
+            else if (stato == 12)
+            {
+                stato = 6;
+                stato6();
+                btnIndietro.Enabled = true;
+                btnAvanti.Enabled = false;
+            }
+            nuovaTab();
+        }
+
+        //nuova Tab
+        private void nuovaTab()
+        {
+            // The control holds one page, the one added at load or by the previous call.
+            Tab.TabPages.RemoveAt(0);
+            Tab.TabPages.Add(tabs[stato]);
+            Tab.TabPages[0].Text = "";
+        }
+
         private void btnOffline_Click(object sender, EventArgs e)
         {
             stato = 7;
@@ -469,6 +602,12 @@ namespace EasyZ8TC
             }
         }
 
+        private void showStatoConnesso()
+        {
+            // fw is appended as a decimal number, e.g. firmware byte 0x05 shows as 5.
+            txtStato.Text = EasyZ8TC.My.Resources.Resources.StConnesso + string.Format("{0}", fw);
+        }
+
         private void btnNuovaCfg_Click(object sender, EventArgs e)
         {
             stato = 3;
@@ -477,6 +616,22 @@ namespace EasyZ8TC
             btnAvanti.Enabled = true;
             loadCfgDefFromFile();
             nuovaTab();
+        }
+
+        /// <summary>
+        /// The preset value of a channel can be edited only when its fault action is index 1,
+        /// the one that uses the value.
+        /// </summary>
+        private void AbilitaVisualizzazioneValorePredefinito()
+        {
+            NumericUpDownForzaturaVal1.Enabled = ComboBoxComportamentoGuasto1.SelectedIndex == 1;
+            NumericUpDownForzaturaVal2.Enabled = ComboBoxComportamentoGuasto2.SelectedIndex == 1;
+            NumericUpDownForzaturaVal3.Enabled = ComboBoxComportamentoGuasto3.SelectedIndex == 1;
+            NumericUpDownForzaturaVal4.Enabled = ComboBoxComportamentoGuasto4.SelectedIndex == 1;
+            NumericUpDownForzaturaVal5.Enabled = ComboBoxComportamentoGuasto5.SelectedIndex == 1;
+            NumericUpDownForzaturaVal6.Enabled = ComboBoxComportamentoGuasto6.SelectedIndex == 1;
+            NumericUpDownForzaturaVal7.Enabled = ComboBoxComportamentoGuasto7.SelectedIndex == 1;
+            NumericUpDownForzaturaVal8.Enabled = ComboBoxComportamentoGuasto8.SelectedIndex == 1;
         }
 
         private void btnSaveCfgFile_Click(object sender, EventArgs e)

@@ -11,8 +11,10 @@ namespace EasySetup
         {
             { "EasyS311D", () => new EasyS311D.Procedura_guidata() },
             { "EasyS312A", () => new EasyS312A.Procedura_guidata() },
+            { "EasyZ8TC", () => new EasyZ8TC.Procedura_guidata() },
             { "EasyZC24DO", () => { var f = new EasyZC24DO.Procedura_guidata(); f.EasySetupInit(); return f; } },
             { "EasyZ113", () => new EasyZ113.Procedura_guidata() },
+            { "EasyZ4RTD2", () => new EasyZ4RTD2.Procedura_guidata() },
             { "EasyZE4DI2AI2DO", () => { var f = new Easy_ZE_4DI2AI2DO.Procedura_guidata(); f.EasySetupInit(); return f; } },
             { "EasyZCSG", () => new EasyZCSG.Procedura_guidata() },
             { "EasyZC8AI", () => { var f = new EasyZC8AI.Procedura_guidata(); f.EasySetupInit(); return f; } },

@@ -8,6 +8,50 @@ namespace EasyZ4RTD2
 {
     public partial class Procedura_guidata : System.Windows.Forms.Form
     {
+        Controlli.clsSeriale mCom;
+        Controlli.clsModbus mRtu;
+
+        TabPage[] tabs;
+        int stato;
+        bool offline = false;
+        // "2400 baud", the first item of cmbModbusBaud
+        int defaultBaudRateIndex = 0;
+
+        public Procedura_guidata()
+        {
+            mCom = new Controlli.clsSeriale();
+            mRtu = new Controlli.clsModbus();
+            InitializeComponent();
+            Load += Procedura_guidata_Load;
+        }
+
+        private void Procedura_guidata_Load(object sender, EventArgs e)
+        {
+            // Every page is moved into tabs, so the control shows only the page of the current
+            // stato. Index 0 is taken each time because RemoveAt(0) shifts the others down.
+            tabs = new TabPage[Tab.TabCount];
+            for (int i = 0; i <= tabs.Length - 1; i++)
+            {
+                tabs[i] = Tab.TabPages[0];
+                Tab.TabPages.RemoveAt(0);
+            }
+
+            stato = 1;
+            Tab.TabPages.Add(tabs[stato]);
+            Tab.TabPages[0].Text = "";
+            btnIndietro.Enabled = false;
+            btnAvanti.Enabled = false;
+            txtStato.Text = My.Resources.Resources.StNonConnesso;
+
+            cmbModbusParity.SelectedIndex = 0;
+            cmbModbusBaud.SelectedIndex = defaultBaudRateIndex;
+            Timer2_action();
+            Timer2.Start();
+            // Timer2_action keeps the old index, none at start.
+            if (cmbModbusCom.Items.Count > 0)
+                cmbModbusCom.SelectedIndex = 0;
+        }
+
         /// <summary>
         /// Writes the whole configuration in registers 34-44 one at a time and moves pBar1 forward
         /// by 8 after each one. It stops at the first write that returns an empty reply. With sh
@@ -433,7 +477,7 @@ namespace EasyZ4RTD2
                 {
                     parityBit = System.IO.Ports.Parity.None;
                 }
-                else if (cmbModbusParity.SelectedIndex == 1)
+                else if (cmbModbusParity.SelectedIndex == 2)
                 {
                     parityBit = System.IO.Ports.Parity.Even;
                 }
@@ -726,6 +770,27 @@ namespace EasyZ4RTD2
             visualizzaMsgErrore(My.Resources.Resources.ReadErr, ex);
         }
 
+        public void visualizzaMsg(string s)
+        {
+            frmVisualizzaMessaggio msg = new frmVisualizzaMessaggio(1, s, this.Location, (System.Drawing.Point)this.Size);
+            msg.ShowDialog();
+        }
+
+        /// <summary>
+        /// Shows the message first, then the full exception text in a second dialog when ex is not
+        /// null.
+        /// </summary>
+        public void visualizzaMsgErrore(string s, Exception ex)
+        {
+            frmVisualizzaMessaggio msg = new frmVisualizzaMessaggio(1, s, this.Location, (System.Drawing.Point)this.Size);
+            msg.ShowDialog();
+            if (ex != null)
+            {
+                frmVisualizzaMessaggio msg1 = new frmVisualizzaMessaggio(1, ex.ToString(), this.Location, (System.Drawing.Point)this.Size);
+                msg1.ShowDialog();
+            }
+        }
+
         private void btnSendStrum_Click(object sender, EventArgs e)
         {
             // In offline mode a failed device search sends the wizard back to state 1, resets
@@ -771,6 +836,45 @@ namespace EasyZ4RTD2
             nuovaTab();
         }
 
+        //ricerca offline dei dispositivi
+        private bool ricercaOffline()
+        {
+            // As in the sibling wizards, this never reports a module as found.
+            txtStato.Text = My.Resources.Resources.StNonConnesso;
+            return false;
+        }
+
+        private void Timer2_action()
+        {
+            string[] ttyPortsElencoAppo;
+            int cp;
+            try
+            {
+                cp = cmbModbusCom.SelectedIndex;
+                ttyPortsElencoAppo = mCom.Get_Serial(); // riempie.. ricerca porte
+                Array.Sort(ttyPortsElencoAppo);
+                Array.Reverse(ttyPortsElencoAppo);
+                cmbModbusCom.Items.Clear();
+                var loopTo = Information.UBound(ttyPortsElencoAppo);
+                for (int p = 0; p <= loopTo; p++)
+                    cmbModbusCom.Items.Add(ttyPortsElencoAppo[p]);
+                if (ttyPortsElencoAppo.Length > 0)
+                {
+                    cmbModbusCom.SelectedIndex = cp;
+                }
+            }
+            catch (Exception ex)
+            {
+                ProjectData.SetProjectError(ex);
+                ProjectData.ClearProjectError();
+            }
+        }
+
+        private void Timer2_Tick(object sender, EventArgs e)
+        {
+            Timer2_action();
+        }
+
         private void btnChangeCfg_Click(object sender, EventArgs e)
         {
             stato = 3;
@@ -779,6 +883,57 @@ namespace EasyZ4RTD2
 
             btnIndietro.Enabled = true;
             btnAvanti.Enabled = true;
+        }
+
+        private void btnAvanti_Click(object sender, EventArgs e)
+        {
+            // From the configuration page to the send page.
+            if (stato == 3)
+            {
+                stato = 9;
+                btnIndietro.Enabled = true;
+                btnAvanti.Enabled = false;
+            }
+            nuovaTab();
+        }
+
+        private void btnIndietro_Click(object sender, EventArgs e)
+        {
+            // The send and configuration pages both go back to the connection page.
+            if (stato == 9 || stato == 3)
+            {
+                stato = 1;
+                btnIndietro.Enabled = false;
+                btnAvanti.Enabled = false;
+                txtStato.Text = My.Resources.Resources.StNonConnesso;
+            }
+            nuovaTab();
+        }
+
+        //nuova Tab
+        private void nuovaTab()
+        {
+            // The control holds one page, the one added at load or by the previous call.
+            Tab.TabPages.RemoveAt(0);
+            Tab.TabPages.Add(tabs[stato]);
+            Tab.TabPages[0].Text = "";
+        }
+
+        /// <summary>
+        /// The forced value of a channel can be edited only when its fault behaviour is index 1,
+        /// the one that uses the value (bit set in register 40).
+        /// </summary>
+        private void AbilitaVisualizzazioneValorePredefinito()
+        {
+            NumericUpDownForzaturaVal1.Enabled = ComboBoxComportamentoGuasto1.SelectedIndex == 1;
+            NumericUpDownForzaturaVal2.Enabled = ComboBoxComportamentoGuasto2.SelectedIndex == 1;
+            NumericUpDownForzaturaVal3.Enabled = ComboBoxComportamentoGuasto3.SelectedIndex == 1;
+            NumericUpDownForzaturaVal4.Enabled = ComboBoxComportamentoGuasto4.SelectedIndex == 1;
+        }
+
+        private void ComboBoxComportamentoGuasto_SelectedIndexChanged(object sender, EventArgs e)
+        {
+            AbilitaVisualizzazioneValorePredefinito();
         }
 
         /// <summary>
@@ -797,6 +952,22 @@ namespace EasyZ4RTD2
                 getint = val;
             }
             return getint;
+        }
+
+        /// <summary>
+        /// Restituisce il valore unsigned a 16 bit da scrivere in un registro: -1 gives 65535, -2
+        /// gives 65534, positive values stay as they are.
+        /// </summary>
+        private int Int32_To_UnsignedShort(int val)
+        {
+            if (val < 0)
+            {
+                return 0x10000 + val;
+            }
+            else
+            {
+                return val;
+            }
         }
     }
 }
