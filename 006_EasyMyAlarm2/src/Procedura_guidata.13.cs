@@ -407,8 +407,8 @@ namespace Easy_MyAlarm2
                 DataTypes.Contact c;
                 // The phone book is a run of records with no count stored. Each record is a
                 // 2-register group mask followed by 10 registers of text. A record whose group
-                // reads as zero ends the list and is not added.
-                while (!end)
+                // reads as zero ends the list and is not added; the unit holds at most 20 records.
+                while (!end && conf.phoneNum.Count < 20)
                 {
                     c = new DataTypes.Contact();
                     // Each pass reads the group first and reads the text only for a live record,
@@ -453,7 +453,7 @@ namespace Easy_MyAlarm2
                 // The mail book uses the same layout as the phone book but with 24 registers of
                 // text, so records are 26 registers apart. For example, from 2000 they sit at
                 // 2000, 2026, 2052.
-                while (!end)
+                while (!end && conf.mailAdd.Count < 20)
                 {
                     mail = new DataTypes.Contact();
                     registro_letto = mRtu.Read_Holding_Registers(indirizzo, 2);

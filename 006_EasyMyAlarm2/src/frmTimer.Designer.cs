@@ -1,7 +1,14 @@
+// Layout di frmTimer, condiviso con 007 (Easy AlriVan, che lo compila con EASY_ALRIVAN: i suoi campi,
+// components e Dispose stanno in 007_EasyAlriVan/src/frmTimer.cs e frmTimer.2.cs).
+#if EASY_ALRIVAN
+namespace Easy_AlriVan
+#else
 namespace Easy_MyAlarm2
+#endif
 {
     partial class frmTimer
     {
+#if !EASY_ALRIVAN
         private System.ComponentModel.IContainer components = null;
 
         protected override void Dispose(bool disposing)
@@ -12,6 +19,7 @@ namespace Easy_MyAlarm2
             }
             base.Dispose(disposing);
         }
+#endif
 
         #region Windows Form Designer generated code
 
@@ -266,7 +274,7 @@ namespace Easy_MyAlarm2
             // btnCancel
             // 
             this.btnCancel.BackColor = System.Drawing.Color.LightSkyBlue;
-            this.btnCancel.BackgroundImage = global::Easy_MyAlarm2.Properties.Resources.annulla;
+            this.btnCancel.BackgroundImage = Properties.Resources.annulla;
             resources.ApplyResources(this.btnCancel, "btnCancel");
             this.btnCancel.Cursor = System.Windows.Forms.Cursors.Hand;
             this.btnCancel.Name = "btnCancel";
@@ -341,7 +349,7 @@ namespace Easy_MyAlarm2
             // btnOK
             // 
             this.btnOK.BackColor = System.Drawing.Color.LightSkyBlue;
-            this.btnOK.BackgroundImage = global::Easy_MyAlarm2.Properties.Resources.ok;
+            this.btnOK.BackgroundImage = Properties.Resources.ok;
             resources.ApplyResources(this.btnOK, "btnOK");
             this.btnOK.Cursor = System.Windows.Forms.Cursors.Hand;
             this.btnOK.Name = "btnOK";
@@ -906,7 +914,7 @@ namespace Easy_MyAlarm2
             // button7
             // 
             this.button7.BackColor = System.Drawing.Color.LightSkyBlue;
-            this.button7.BackgroundImage = global::Easy_MyAlarm2.Properties.Resources.annulla;
+            this.button7.BackgroundImage = Properties.Resources.annulla;
             resources.ApplyResources(this.button7, "button7");
             this.button7.Cursor = System.Windows.Forms.Cursors.Hand;
             this.button7.Name = "button7";
@@ -916,7 +924,7 @@ namespace Easy_MyAlarm2
             // button8
             // 
             this.button8.BackColor = System.Drawing.Color.LightSkyBlue;
-            this.button8.BackgroundImage = global::Easy_MyAlarm2.Properties.Resources.ok;
+            this.button8.BackgroundImage = Properties.Resources.ok;
             resources.ApplyResources(this.button8, "button8");
             this.button8.Cursor = System.Windows.Forms.Cursors.Hand;
             this.button8.Name = "button8";
@@ -938,7 +946,7 @@ namespace Easy_MyAlarm2
             // buttonAddTimerVar
             // 
             this.buttonAddTimerVar.BackColor = System.Drawing.Color.LightSkyBlue;
-            this.buttonAddTimerVar.BackgroundImage = global::Easy_MyAlarm2.Properties.Resources.ico_add;
+            this.buttonAddTimerVar.BackgroundImage = Properties.Resources.ico_add;
             resources.ApplyResources(this.buttonAddTimerVar, "buttonAddTimerVar");
             this.buttonAddTimerVar.Cursor = System.Windows.Forms.Cursors.Hand;
             this.buttonAddTimerVar.Name = "buttonAddTimerVar";
@@ -1011,7 +1019,7 @@ namespace Easy_MyAlarm2
             // buttonRemoveTimerVar
             // 
             this.buttonRemoveTimerVar.BackColor = System.Drawing.Color.LightSkyBlue;
-            this.buttonRemoveTimerVar.BackgroundImage = global::Easy_MyAlarm2.Properties.Resources.ico_minus;
+            this.buttonRemoveTimerVar.BackgroundImage = Properties.Resources.ico_minus;
             resources.ApplyResources(this.buttonRemoveTimerVar, "buttonRemoveTimerVar");
             this.buttonRemoveTimerVar.Cursor = System.Windows.Forms.Cursors.Hand;
             this.buttonRemoveTimerVar.Name = "buttonRemoveTimerVar";
@@ -1636,6 +1644,7 @@ namespace Easy_MyAlarm2
 
         #endregion
 
+#if !EASY_ALRIVAN
         private System.Windows.Forms.TabControl Tab;
         private System.Windows.Forms.TabPage tabPage1;
         internal System.Windows.Forms.Label Label366;
@@ -1791,5 +1800,6 @@ namespace Easy_MyAlarm2
         private System.Windows.Forms.DataGridViewTextBoxColumn giorno;
         private System.Windows.Forms.DataGridViewTextBoxColumn orario;
         private System.Windows.Forms.DataGridViewTextBoxColumn gruppo;
+#endif
     }
 }

@@ -1,7 +1,7 @@
 using Controlli;
 using System;
 using System.Windows.Forms;
-using DataTypes;
+using Easy_MyAlarm2.DataTypes;
 using System.Collections.Generic;
 
 namespace Easy_MyAlarm2

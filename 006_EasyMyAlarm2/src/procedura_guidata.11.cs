@@ -346,14 +346,14 @@ namespace Easy_MyAlarm2
                     if (risposta.Length == 0) { sendModbusError(null, sh); return false; }
                     l += 24;
                 }
-                // Unused mail slots up to 20 are filled with zeros, 24 registers per write.
+                // Unused mail slots up to 20 are filled with zeros, 26 registers (group and address) per write.
                 for (int i = 0; i < 20 - conf.mailAdd.Count; i++)
                 {
-                    EasyUtil.redim(ref buffer, 24, false);
-                    for (int j1 = 0; j1 < 24; j1++) buffer[j1] = 0;
-                    risposta = mRtu.Write_Multiple_Register(l, 24, ref buffer);
+                    EasyUtil.redim(ref buffer, 26, false);
+                    for (int j1 = 0; j1 < 26; j1++) buffer[j1] = 0;
+                    risposta = mRtu.Write_Multiple_Register(l, 26, ref buffer);
                     if (risposta.Length == 0) { sendModbusError(null, sh); return false; }
-                    l += 24;
+                    l += 26;
                 }
 
                 bar.Value = 15;

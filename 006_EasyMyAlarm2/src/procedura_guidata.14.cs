@@ -7,8 +7,6 @@ using System.Net.NetworkInformation;
 using System.Threading;
 using Easy_MyAlarm2.Properties;
 using System.Drawing.Design;
-using Serial;
-using ModbusRTU;
 
 namespace Easy_MyAlarm2
 {
@@ -281,7 +279,7 @@ namespace Easy_MyAlarm2
         private bool fw_TroppoVecchio(string error, int this_min_fw_bl)
         {
             EasyUtil.visualizzaMsgErrore(error + this_min_fw_bl.ToString(), this, null);
-            stato = 1; btnAvanti.Enabled = false;
+            stato = 1; nuovaTab(); btnAvanti.Enabled = false;
             btnIndietro.Enabled = true;
             ButtonHome.Enabled = true;
             TimerCom.Stop();
@@ -630,8 +628,7 @@ namespace Easy_MyAlarm2
         {
             // Only the last path segment is compared, exactly and case-sensitively. A name typed
             // into the dialog that bypasses the filter is still rejected.
-            string[] names = filename.Split('\\');
-            if (names[names.Length-1].Equals("MYALM2.BIN"))
+            if (Path.GetFileName(filename).Equals("MYALM2.BIN"))
             {
                 return true;
             }
@@ -773,7 +770,7 @@ namespace Easy_MyAlarm2
             {
                 comboPinAbilSIM.SelectedIndex = 0;
             }
-            if ((valore & 8) != 0)
+            if ((valore & 16) != 0)
             {
                 comboCreditModeSIM.SelectedIndex = 1;
             }

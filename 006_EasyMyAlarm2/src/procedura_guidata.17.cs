@@ -1,7 +1,6 @@
 using System;
 using System.IO.Ports;
 using System.Windows.Forms;
-using Easy_MyAlarm2.cfgView;
 
 using Controlli;
 
@@ -32,6 +31,7 @@ namespace Easy_MyAlarm2
 				if (regs.Length == 0) 
 				{
 					sendTestError(null);
+					return;
 				}
 				// Packed date: regs[0] is the year, the low byte of regs[1] the month, regs[2]
 				// holds day (low byte) and hour (high byte), regs[3] holds minute (low) and second
@@ -46,12 +46,13 @@ namespace Easy_MyAlarm2
                 if (regs.Length == 0)
 				{
 					sendTestError(null);
+					return;
 				}
 				valore = regs[0];
 				textBoxGSMValue.Text = valore.ToString();
                 // Maps the level onto 0-100 with integer division. Level 7 gives 100 and level 3
                 // gives 42.
-                pBarGSM.Value = (valore * 100) / 7;
+                pBarGSM.Value = Math.Min((valore * 100) / 7, pBarGSM.Maximum);
                 pBarTest.Value = 10;
 
                 //--- lettura input digitali ---
@@ -61,6 +62,7 @@ namespace Easy_MyAlarm2
                 if (regs.Length == 0)
 				{
                     sendTestError(null);
+                    return;
 				}
 				// Inputs IN1-IN4 are bits 0-3 of the first word. Outputs are bits 14 and 15 of the
 				// second word.
@@ -118,6 +120,7 @@ namespace Easy_MyAlarm2
                 if (regs.Length == 0)
 				{
                     sendTestError(null);
+                    return;
 				}
                 //---01
                 Array.Copy(regs, 0, appoggio, 0, 2);
@@ -167,6 +170,7 @@ namespace Easy_MyAlarm2
                 if (regs.Length == 0)
 				{
                     sendTestError(null);
+                    return;
 				}
                 //---hours1
                 Array.Copy(regs, 0, appoggio, 0, 2);
@@ -193,6 +197,7 @@ namespace Easy_MyAlarm2
                 if (regs.Length == 0)
 				{
                     sendTestError(null);
+                    return;
 				}
 
                 if ((regs[0] & 0x1) == 1)
@@ -211,6 +216,7 @@ namespace Easy_MyAlarm2
                 if (regs.Length == 0)
 				{
                     sendTestError(null);
+                    return;
 				}
 
                 // The cast makes the 16-bit word signed before scaling by tenths. A raw 65516
@@ -225,6 +231,7 @@ namespace Easy_MyAlarm2
                 if (regs.Length == 0)
 				{
                     sendTestError(null);
+                    return;
 				}
 
                 if ((regs[0] & 0x1)==0)
@@ -243,6 +250,7 @@ namespace Easy_MyAlarm2
                 if (regs.Length == 0)
 				{
                     sendTestError(null);
+                    return;
 				}
 
                 if ((regs[0] & 0x1) == 0)
@@ -261,6 +269,7 @@ namespace Easy_MyAlarm2
                 if (regs.Length == 0)
 				{
                     sendTestError(null);
+                    return;
 				}
 
                 // The first word is the raw input in thousandths, so 4000 shows as 4.000.
@@ -276,6 +285,7 @@ namespace Easy_MyAlarm2
                 if (regs.Length == 0)
 				{
                     sendTestError(null);
+                    return;
 				}
                 
                 NumBoxAnIn2.Value = ((Int16)regs[0]) / ((decimal)1000);
@@ -288,6 +298,7 @@ namespace Easy_MyAlarm2
                 if (regs.Length == 0)
 				{
 					sendTestError(null);
+					return;
 				}
 				textBoxIMEI.Text = EasyUtil.registroToStringa(8, ref regs);
 
@@ -297,6 +308,7 @@ namespace Easy_MyAlarm2
                 if (regs.Length == 0)
 				{
 					sendTestError(null);
+					return;
 				}
 				textBoxPWTest.Text = EasyUtil.registroToStringa(4, ref regs);
 
@@ -311,6 +323,7 @@ namespace Easy_MyAlarm2
                     if (regs.Length == 0)
                     {
                         sendTestError(null);
+                        return;
                     }
 
                     DateTime epoch = new DateTime(1970, 1, 1, 0, 0, 0, 0);
@@ -332,6 +345,7 @@ namespace Easy_MyAlarm2
                     if (regs.Length == 0)
                     {
                         sendTestError(null);
+                        return;
                     }
 
                     textBoxLat.Text = EasyUtil.regToFloat(ref regs, 0).ToString();
@@ -416,6 +430,7 @@ namespace Easy_MyAlarm2
                 else
                 {
                     sendTestError(null);
+                    return;
                 }
 
                 //--- reset scheda di default
@@ -423,6 +438,7 @@ namespace Easy_MyAlarm2
                 if (risp.Length == 0)
 				{
                     sendTestError(null);
+                    return;
 				}
                 // Waits while advancing pBarTest from 0 to 100 before the next command is sent.
                 attesaInutile(ref pBarTest, 0, 100, 15);
@@ -432,6 +448,7 @@ namespace Easy_MyAlarm2
                 if (risp.Length == 0)
 				{
                     sendTestError(null);
+                    return;
 				}
 
                 EasyUtil.visualizzaMsg(Properties.Resources.delFlashOk, this);
@@ -470,6 +487,7 @@ namespace Easy_MyAlarm2
                 else
                 {
                     sendTestError(null);
+                    return;
                 }
 
                 // The 32-bit value goes into two registers, in the layout that registroToInt32
@@ -481,6 +499,7 @@ namespace Easy_MyAlarm2
                 if (risp.Length == 0)
 				{
                     sendTestError(null);
+                    return;
 				}
             }
             catch (Exception er)
@@ -515,6 +534,7 @@ namespace Easy_MyAlarm2
                 else
                 {
                     sendTestError(null);
+                    return;
                 }
 
                 int[] val = new int[5];
@@ -531,6 +551,7 @@ namespace Easy_MyAlarm2
                 if (risp.Length == 0)
 				{
                     sendTestError(null);
+                    return;
 				}
             }
             catch (Exception er)
@@ -744,6 +765,7 @@ namespace Easy_MyAlarm2
                 else
                 {
                     sendTestError(null);
+                    return;
                 }
 
                 // The command is three words on register 9000: 0x0020, an output mask and 0x0200.
@@ -764,12 +786,14 @@ namespace Easy_MyAlarm2
                 else
                 {
                     sendTestError(null);
+                    return;
                 }
 
                 risp = mRtu.Write_Multiple_Register(9000, 3, ref val);
                 if (risp.Length == 0)
 				{
                     sendTestError(null);
+                    return;
 				}
             }
             catch (Exception er)
@@ -803,6 +827,7 @@ namespace Easy_MyAlarm2
 				else
 				{
 					sendTestError(null); 
+					return;
 				}
 
 				int[] val = new int[8];
@@ -814,6 +839,7 @@ namespace Easy_MyAlarm2
 				if (val.Length == 0)
 				{
 					sendTestError(null);
+					return;
 				}	
 				// After this call, only the first 4 entries of val hold the password. The write
 				// below sends just those 4.
@@ -822,6 +848,7 @@ namespace Easy_MyAlarm2
 				if (val.Length == 0)
 				{
 					sendTestError(null);
+					return;
 				}
 
 				start = registri.getRegFromLabel("password_myalm");
@@ -829,6 +856,7 @@ namespace Easy_MyAlarm2
 				if (risp.Length == 0)
 				{
 					sendTestError(null);
+					return;
 				}
 			}
 			catch (Exception er)

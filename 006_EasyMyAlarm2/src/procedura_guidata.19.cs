@@ -2,11 +2,9 @@ using System.ComponentModel;
 using System.Windows.Forms;
 using Controlli;
 using System.IO.Ports;
-using PasswordDimostrativa;
 using System.Net.Sockets;
 using System.Threading;
 using Microsoft.Win32;
-using iptb;
 
 
 namespace Easy_MyAlarm2

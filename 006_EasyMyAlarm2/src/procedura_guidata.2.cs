@@ -9,8 +9,6 @@ using System.Globalization;
 using System.IO.Ports;
 using System.Net.NetworkInformation;
 using Controlli;
-using IPV6TextBox;
-using iptb;
 
 using tabNavigator;
 
@@ -66,9 +64,9 @@ namespace Easy_MyAlarm2
 
         //comandi di simulazione
 
-        int SIM_CLEAR = 0x40;
-        int SIM_GET = 0x41;
-        int SIM_SET = 0x42;
+        const int SIM_CLEAR = 0x40;
+        const int SIM_GET = 0x41;
+        const int SIM_SET = 0x42;
 
         private Dictionary<int, string> codiciInternazionali = new Dictionary<int, string>();
         private Dictionary<int, string> statoInternazionali = new Dictionary<int, string>();
@@ -287,7 +285,7 @@ namespace Easy_MyAlarm2
 									10,9,10,
 									12,10,12,
 									13,12,13,
-									14,12,14,
+									14,13,14,
 									23,14,23,
 									24,23,24,
 									16,24,16,

@@ -4,7 +4,6 @@ using System.Drawing;
 using System.Windows.Forms;
 using System.Runtime.Serialization.Formatters.Binary;
 using System.Xml.Serialization;
-using Tutorial_Form_Gestisci_Destinatari;
 using System.Resources;
 using System.ComponentModel;
 

@@ -95,12 +95,6 @@ namespace Easy_MyAlarm2
             NO = -1
         }
 
-        private struct applicazione
-        {
-            public int codice;
-            public string name;
-            public int[] path;
-        }
 
         enum codici_app
         {

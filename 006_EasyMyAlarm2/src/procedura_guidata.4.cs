@@ -12,12 +12,8 @@ namespace Easy_MyAlarm2
     using System.Resources;
     using System.Threading;
     using System.Net.NetworkInformation;
-    using iPAddressControlLibrary;
 
-	using Libreria_modbus;
-    using Libreria_S_I_M_;
     using tabNavigator;
-	using lingue;
     #endregion
     public partial class procedura_guidata : Form
     {

@@ -1,6 +1,5 @@
 using System;
 using System.Windows.Forms;
-using UtilitaEasy;
 namespace Easy_MyAlarm2
 {
     public partial class procedura_guidata : Form

@@ -1056,7 +1056,7 @@ namespace Easy_MyAlarm2
                 {
                     return true;
                 }
-                bar.Value += 8;
+                bar.Value = Math.Min(bar.Value + 8, 100);
             }
             return false;
         }

@@ -6,7 +6,7 @@ using System.IO;
 using System.Net.Sockets;
 
 
-using DataTypes;
+using Easy_MyAlarm2.DataTypes;
 using Controlli;
 
 namespace Easy_MyAlarm2

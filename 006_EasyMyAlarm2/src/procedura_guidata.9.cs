@@ -3,7 +3,6 @@ using System.Runtime.CompilerServices;
 using System.Threading;
 using System.Timers;
 using System.Windows.Forms;
-using Easy_MyAlarm2.My;
 using System.Drawing.Printing;
 
 namespace Easy_MyAlarm2

@@ -8,7 +8,6 @@ namespace Easy_MyAlarm2 {
     using System.Text;
     using System.Timers;
     using System.Windows.Forms;
-    using Utilities;
 
     public partial class procedura_guidata : Form {
         /// <summary>
