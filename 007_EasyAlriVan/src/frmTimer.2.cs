@@ -1,6 +1,6 @@
 using System;
 using System.Windows.Forms;
-using DataTypes;
+using Easy_AlriVan.DataTypes;
 
 namespace Easy_AlriVan
 {

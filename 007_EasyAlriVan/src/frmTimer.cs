@@ -2,7 +2,7 @@ using System;
 using System.Collections.Generic;
 using System.Windows.Forms;
 
-using DataTypes;
+using Easy_AlriVan.DataTypes;
 using Easy_AlriVan.Properties;
 
 namespace Easy_AlriVan

@@ -2,8 +2,6 @@ using System;
 using System.Windows.Forms;
 using System.Xml.XPath;
 using Controlli;
-using iptb;
-using IPV6TextBox;
 using System.Drawing.Printing;
 
 namespace Easy_AlriVan

@@ -521,21 +521,22 @@ namespace Easy_AlriVan
 				}
 				//20-conf.mailAdd.count
 				int x;
-				// The remaining mail slots up to 20 are cleared with zeroed 24-register blocks.
+				// The remaining mail slots up to 20 are cleared with zeroed 26-register blocks
+				// (group and address, as written above).
 				for (x = 0; x < (20 - conf.mailAdd.Count); x++)
 				{
-					EasyUtil.redim(ref reg, 24);
-					for (i = 0; i < 24; i++)
+					EasyUtil.redim(ref reg, 26);
+					for (i = 0; i < 26; i++)
 					{
 						reg[i] = 0;
 					}
-					risp = mRtu.Write_Multiple_Register(regAdresse, 24, ref reg);
+					risp = mRtu.Write_Multiple_Register(regAdresse, 26, ref reg);
 					if (risp.Length == 0)
 					{
 						sendModbusError(null, sh);
 						return false;
 					}
-					regAdresse += 24;
+					regAdresse += 26;
 				}
 			#endregion
 				bar.Value = 15;
@@ -5368,12 +5369,12 @@ namespace Easy_AlriVan
 							registri.getReg_LenFromLabel("ModbusMaster_" + modbusNum.ToString() + "_flags", ref regAdresse, ref regLen);
 							reg[0] = setModbusFlags(conf.readModbus[modbusNum]);
 							reg[1] = conf.readModbus[modbusNum].tipoRichiesta;
-							// When swap is 1, reg[1] becomes 0x8000 in place of the request type.
-							// The data type then goes into the high byte; for example, swap with
-							// type 3 gives 0x8300.
+							// When swap is 1, bit 15 is added to the request type. The data type
+							// then goes into the high byte; for example, request 3 with swap and
+							// type 3 gives 0x8303.
 							if (conf.readModbus[modbusNum].swap == 1)
 							{
-								reg[1] = 0x8000;
+								reg[1] += 0x8000;
 							}
 							reg[1] += conf.readModbus[modbusNum].tipoDato << 8;
 							reg[2] = conf.readModbus[modbusNum].uart;

@@ -1,7 +1,6 @@
 using System;
 using System.Windows.Forms;
 using System.IO.Ports;
-using resBundleNamespace;
 using System.Resources;
 
 namespace Easy_AlriVan

@@ -259,7 +259,14 @@ namespace Easy_AlriVan
 
                         nuovaTab();
 
-                        txtStato.Text = Easy_AlriVan.Properties.Resources.StConnessoZgprs + " FW:" + firmwareVers;
+                        if (isZgprs)
+                        {
+                            txtStato.Text = Easy_AlriVan.Properties.Resources.StConnessoZgprs + " FW:" + firmwareVers;
+                        }
+                        else
+                        {
+                            txtStato.Text = Easy_AlriVan.Properties.Resources.StConnessoMyAl + " FW:" + firmwareVers;
+                        }
                     }
                 }
                 else
@@ -503,15 +510,15 @@ namespace Easy_AlriVan
                     else
                     {
                         barUpdate.Value = 100;
-                        mCom.Serial_Close();
                         stopUpdate.Visible = false;
                         ButtonHome.Enabled = true;
                         btnAvanti.Enabled = false;
                         btnIndietro.Enabled = true;
                         btnSelectFWUpdate.Enabled = true;
                         btnSendUpdateFw.Enabled = true;
-                        // This write runs after Serial_Close above, and its result is not checked.
+                        // The reboot command goes out before the port is closed; its result is not checked.
                         array2 = mRtu.Write_Single_Register(9000, 1);
+                        mCom.Serial_Close();
                         if (isZgprs)
                         {
                             EasyUtil.visualizzaConfermaMsg(Easy_AlriVan.Properties.Resources.UpdateOkZgprs2, this);
@@ -576,7 +583,7 @@ namespace Easy_AlriVan
         private bool checkFwName(string filename)
         {
             // The last path part is compared exactly and with case, so "myboot.bin" fails.
-            string[] arrayRes = filename.Split(@"\"[0]);
+            string[] arrayRes = filename.Split('\\', '/');
             if (isZgprs)
             {
                 if (arrayRes[arrayRes.Length - 1].Equals("MYBOOT.BIN"))
@@ -699,8 +706,8 @@ namespace Easy_AlriVan
             {
                 comboPinAbilSIM.SelectedIndex = 0;
             }
-            // Credit mode is read from bit 3 (8), but sendModGSMFlags writes it to bit 4 (16).
-            if ((num & 8) != 0)
+            // Credit mode is bit 4 (16), as sendModGSMFlags writes it.
+            if ((num & 16) != 0)
             {
                 comboCreditModeSIM.SelectedIndex = 1;
             }

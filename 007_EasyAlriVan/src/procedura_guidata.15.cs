@@ -4,9 +4,6 @@ using System.Windows.Forms;
 
 using Controlli;
 
-using Easy_AlriVan.cfgView;
-using Easy_AlriVan.loadView;
-using Easy_AlriVan.testView;
 
 namespace Easy_AlriVan {
     /// <summary>

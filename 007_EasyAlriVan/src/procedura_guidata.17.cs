@@ -1,7 +1,6 @@
 using System;
 using System.Collections.Generic;
 using System.Windows.Forms;
-using IPV6TextBox;
 using System.Net.Sockets;
 
 namespace Easy_AlriVan

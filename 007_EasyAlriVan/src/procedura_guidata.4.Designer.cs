@@ -855,6 +855,7 @@ namespace Easy_AlriVan
             0,
             0,
             0});
+            this.NumericUpDownTimerMinuti.ValueChanged += new System.EventHandler(this.NumericUpDownTimerMinuti_ValueChanged);
             resources.ApplyResources(this.Label390, "Label390");
             this.Label390.ForeColor = System.Drawing.Color.White;
             this.Label390.Name = "Label390";

@@ -1,7 +1,6 @@
 using System;
 using System.Windows.Forms;
 using System.Drawing;
-using iptb;
 using System.Reflection;
 using System.IO.Ports;
 

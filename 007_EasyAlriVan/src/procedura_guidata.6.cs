@@ -1,6 +1,5 @@
 #region Using directives
 
-using iptb;
 using System;
 using System.IO.Ports;
 using System.Globalization;

@@ -879,7 +879,7 @@ namespace Easy_AlriVan {
 			try {
 			
 				SaveFileDialog exportFileDialog = new SaveFileDialog();
-				exportFileDialog.Tag = Resources.SelExportFile;
+				exportFileDialog.Title = Resources.SelExportFile;
 				string FilePath = Environment.GetFolderPath (Environment.SpecialFolder.Desktop);
 				exportFileDialog.InitialDirectory = FilePath;
 				exportFileDialog.Filter = "(*.mySIM) | *.mySIM";

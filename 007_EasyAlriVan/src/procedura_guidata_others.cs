@@ -4,7 +4,6 @@ using System.Net.NetworkInformation;
 using System.Threading;
 using System.Timers;
 using System.Windows.Forms;
-using Easy_AlriVan.MobileControl;
 using Easy_AlriVan.Properties;
 using Timer = System.Windows.Forms.Timer;
 

@@ -14,6 +14,7 @@ namespace EasySetup
             { "EasyZ8TC", () => new EasyZ8TC.Procedura_guidata() },
             { "EasyZC24DO", () => { var f = new EasyZC24DO.Procedura_guidata(); f.EasySetupInit(); return f; } },
             { "EasyMyAlarm2", () => { var f = new Easy_MyAlarm2.procedura_guidata(); f.EasySetupInit(); return f; } },
+            { "EasyAlriVan", () => { var f = new Easy_AlriVan.procedura_guidata(); f.EasySetupInit(); return f; } },
             { "EasyZ113", () => new EasyZ113.Procedura_guidata() },
             { "EasyZ4RTD2", () => new EasyZ4RTD2.Procedura_guidata() },
             { "EasyZE4DI2AI2DO", () => { var f = new Easy_ZE_4DI2AI2DO.Procedura_guidata(); f.EasySetupInit(); return f; } },
