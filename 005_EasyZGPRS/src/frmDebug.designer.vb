@@ -133,7 +133,7 @@ Partial Class frmDebug
         Me.tvCmds.ForeColor = System.Drawing.Color.Black
         resources.ApplyResources(Me.tvCmds, "tvCmds")
         Me.tvCmds.Name = "tvCmds"
-        Me.tvCmds.Nodes.AddRange(New System.Windows.Forms.TreeNode() {CType(resources.GetObject("tvCmds.Nodes"), System.Windows.Forms.TreeNode)})
+        Me.tvCmds.Nodes.AddRange(New System.Windows.Forms.TreeNode() {New System.Windows.Forms.TreeNode("Z-GPRS", New System.Windows.Forms.TreeNode() {New System.Windows.Forms.TreeNode("Read file", New System.Windows.Forms.TreeNode() {New System.Windows.Forms.TreeNode("error.txt"), New System.Windows.Forms.TreeNode("modem.ini"), New System.Windows.Forms.TreeNode("users.ini"), New System.Windows.Forms.TreeNode("zcmd.ini"), New System.Windows.Forms.TreeNode("gpio.ini"), New System.Windows.Forms.TreeNode("dam.ini"), New System.Windows.Forms.TreeNode("cnt.txt"), New System.Windows.Forms.TreeNode("log.txt"), New System.Windows.Forms.TreeNode("logs.txt")}), New System.Windows.Forms.TreeNode("Telit commands"), New System.Windows.Forms.TreeNode("Keys", New System.Windows.Forms.TreeNode() {New System.Windows.Forms.TreeNode("Ctrl-Z"), New System.Windows.Forms.TreeNode("ESC"), New System.Windows.Forms.TreeNode("+++")}), New System.Windows.Forms.TreeNode("Typed commands")})})
         '
         'btnSendCmd
         '

@@ -295,8 +295,8 @@ Public Class frmDebug
                 If (i >= 0) Then
                     Dim zStr As String = ""
 
-                    ' Script reads are not saved to history. Their terminator is the selected
-                    ' item's text rather than the CR/CRLF used by btnSendCmd_Click.
+                    ' Script reads are not saved to history. They end with the terminator chosen in
+                    ' cmbCmdEnd, as in btnSendCmd_Click.
                     If (i = 0) Then '#RSCRIPT
                         zStr = String.Format("AT#RSCRIPT=""{0}""", "error.txt")
                     ElseIf (i = 1) Then '#RSCRIPT
@@ -316,7 +316,11 @@ Public Class frmDebug
                     ElseIf (i = 8) Then '#RSCRIPT
                         zStr = String.Format("AT#RSCRIPT=""{0}""", "logs.txt")
                     End If
-                    zStr += cmbCmdEnd.SelectedItem
+                    If (cmbCmdEnd.SelectedIndex = 1) Then
+                        zStr += vbCr
+                    ElseIf (cmbCmdEnd.SelectedIndex = 2) Then
+                        zStr += vbCrLf
+                    End If
                     mComZGPRS.Serial_Send(StrToByteArray(zStr))
                     Exit Sub
                 End If

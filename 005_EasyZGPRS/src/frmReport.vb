@@ -43,7 +43,7 @@ Public Class frmReport
         Try
             For j = 0 To (ds.dsStpUtenti.Length - 1)
 
-                If Not Equals(ds.dsStpUtenti, "") Then
+                If Not Equals(ds.dsStpUtenti(j), "") Then
 
                     Me.dsTablePython.DataTable2.Rows.Add(ds.dsStpUtenti(j))
 
@@ -105,12 +105,12 @@ Public Class frmReport
 
                     End If
                     ' This column shows plain ON/OFF text, not the resource labels.
-                    If row1(2) = 1 Then
+                    If row1(2) = "1" Then
                         row1(2) = "ON"
                     Else
                         row1(2) = "OFF"
                     End If
-                    If row1(4) = 1 Then
+                    If row1(4) = "1" Then
                         row1(4) = My.Resources.Resources.rpAbilitatoON
                     Else
                         row1(4) = My.Resources.Resources.rpAbilitatoOFF

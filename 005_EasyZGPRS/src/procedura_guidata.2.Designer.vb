@@ -595,7 +595,7 @@ Partial Class procedura_guidata
         Me.tvPythonFiles.ForeColor = System.Drawing.Color.White
         Me.tvPythonFiles.LineColor = System.Drawing.Color.White
         Me.tvPythonFiles.Name = "tvPythonFiles"
-        Me.tvPythonFiles.Nodes.AddRange(New System.Windows.Forms.TreeNode() {CType(resources.GetObject("tvPythonFiles.Nodes"), System.Windows.Forms.TreeNode)})
+        Me.tvPythonFiles.Nodes.AddRange(New System.Windows.Forms.TreeNode() {New System.Windows.Forms.TreeNode("/")})
         '
         'Label20
         '

@@ -72,7 +72,7 @@ Partial Public Class procedura_guidata
    ''' The order matters, because a stored baud setting is an index into this array, as
    ''' bauds(stpAsc0_baud) is used. Index 0 is 115200.
    ''' </summary>
-   Private bauds() As Integer = {115200, 57600, 38400, 19200, 9600, 4800, 2400, 1200, 300}
+   Friend bauds() As Integer = {115200, 57600, 38400, 19200, 9600, 4800, 2400, 1200, 300}
 
    Private pyo_files_path As New ArrayList
    Private lsScript As New ArrayList
@@ -280,6 +280,23 @@ Partial Public Class procedura_guidata
 
    End Sub
 
+   ''' <summary>
+   ''' Path of the TelitSerialPortMux program (GENERAL/PRGCMUX), "" when not set.
+   ''' </summary>
+   Private Sub readTelitCMUX()
+      mPathTelitCMUX = INI_LEGGI(inifile, sezGenerale, keyCMUX, "")
+   End Sub
+
+   Private Function isRunningTelitCMUX() As Boolean
+      Return Process.GetProcessesByName(Path.GetFileNameWithoutExtension(nomeTelitCMUX)).Length > 0
+   End Function
+
+   Private Sub stopTelitCMUX()
+      For Each pr As Process In Process.GetProcessesByName(Path.GetFileNameWithoutExtension(nomeTelitCMUX))
+         pr.Kill()
+      Next
+   End Sub
+
    Private Sub btnHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
       Dim prg = Path.GetDirectoryName(Application.ExecutablePath)
       Dim helpFile = Path.Combine(prg, "Easy_Z_GPRS.chm")
@@ -321,4 +338,279 @@ Partial Public Class procedura_guidata
       readModemParam(False)
 
    End Sub
+#Region "Module configuration files"
+
+   ' External alarms (16) and outputs (8) of gpioext.ini, one line each, comma-separated fields:
+   ' alarm enabled,normal,delay,return,inhibit,name,onText,offText; output close,closeDelay,open,openDelay,sms,invert,name
+   Private allarmiEst() As String = Enumerable.Repeat("0,0,0,0,0,,,", 16).ToArray()
+   Private usciteEst() As String = Enumerable.Repeat("0,0,0,0,0,0,", 8).ToArray()
+
+   ''' <summary>
+   ''' Folder the module files are read from: p (True) or its factory default p\default (False).
+   ''' </summary>
+   Private Function cartellaParam(ByVal b As Boolean) As String
+      If b Then Return p
+      Return Path.Combine(p, "default")
+   End Function
+
+   ''' <summary>
+   ''' One key per control, named after the control: the text, 0/1 for check boxes, the index for combos, the integer
+   ''' for numbers.
+   ''' </summary>
+   Private Sub scriviParam(ByVal file As String, ByVal sezione As String, ByVal controlli() As Control)
+      For Each c As Control In controlli
+         Dim v As String = c.Text
+         If TypeOf c Is CheckBox Then
+            v = If(DirectCast(c, CheckBox).Checked, "1", "0")
+         ElseIf TypeOf c Is ComboBox Then
+            v = CStr(DirectCast(c, ComboBox).SelectedIndex)
+         ElseIf TypeOf c Is NumericUpDown Then
+            v = CStr(CInt(DirectCast(c, NumericUpDown).Value))
+         End If
+         INI_SCRIVI(file, sezione, c.Name, v)
+      Next
+   End Sub
+
+   ''' <summary>
+   ''' Reads back what scriviParam wrote; a missing file or key or a bad value leaves the control as it is.
+   ''' </summary>
+   Private Sub leggiParam(ByVal file As String, ByVal sezione As String, ByVal controlli() As Control)
+      For Each c As Control In controlli
+         Try
+            Dim v As String = INI_LEGGI(file, sezione, c.Name, Nothing)
+            If v Is Nothing Then Continue For
+            If TypeOf c Is CheckBox Then
+               DirectCast(c, CheckBox).Checked = (v = "1")
+            ElseIf TypeOf c Is ComboBox Then
+               If CInt(v) < DirectCast(c, ComboBox).Items.Count Then DirectCast(c, ComboBox).SelectedIndex = CInt(v)
+            ElseIf TypeOf c Is NumericUpDown Then
+               impostaNum(DirectCast(c, NumericUpDown), v)
+            Else
+               c.Text = v
+            End If
+         Catch ex As Exception
+         End Try
+      Next
+   End Sub
+
+   ''' <summary>
+   ''' The number in s, brought within the control's Minimum and Maximum.
+   ''' </summary>
+   Private Sub impostaNum(ByVal n As NumericUpDown, ByVal s As String)
+      n.Value = Math.Min(n.Maximum, Math.Max(n.Minimum, CDec(Val(s))))
+   End Sub
+
+   ' page 11: SIM, GPRS, SMTP (modem.ini); the operator first, as choosing it rewrites service centre and APN
+   Private Function parametriModem() As Control()
+      Return New Control() {cmbFwbOperatore, chkFwbPIN, txtFwbPIN, txtFwbCS, txtFwbGPRSAPN, txtFwbGPRSIP, txtFwbSMTPserver, txtFwbSMTPsender, txtFwbSMTPuser, txtFwbSMTPpsw}
+   End Function
+
+   ' pages 15 and 16: texts, clock and NTP (zcmd.ini)
+   Private Function parametriZcmd() As Control()
+      Return New Control() {txtlabel1, txtlabel2, txtlabel3, txtlabel4, txtlabel5, txtlabel6, txtlabel7, txtlabel8, txtlabel9, txtlabel10,
+                            checkSms, checkSync, ntpServer, comboGiorniSync, comboGMT, comboLegale, checkSyncBoot, checkAbilitaZC, comboUscitaN, comboAzione}
+   End Function
+
+   ' pages 17 and 18: alarms and outputs 1-2 (gpio.ini)
+   Private Function parametriGpio() As Control()
+      Return New Control() {checkAbilitato1, comboNormale1, numRitardo1, checkRitorno1, numInib1, txtLabelConf1, txtLabelOn1, txtLabelOff1,
+                            checkAbilitato2, comboNormale2, numRitardo2, checkRitorno2, numInib2, txtLabelConf2, txtLabelOn2, txtLabelOff2,
+                            checkChiuso1, numRitardoChiusura1, checkAperto1, numRitardoApertura1, checkComandabileSms1, checkInversa1, txtConfOut1,
+                            checkChiuso2, numRitardoChiusura2, checkAperto2, numRitardoApertura2, checkComandabileSms2, checkInversa2, txtConfOut2}
+   End Function
+
+   ' page 21: logging and FTP (dam.ini, types c, f, dratefen)
+   Private Function parametriLogging() As Control()
+      Return New Control() {comboCampionamento, txtLabelCampionamento, checkAbilitaFtp, comboOrarioInvio, numOraF, numMinutiF, txtLabelOrario,
+                            txtFtpServer, numFtpPorta, txtFtpUtente, txtFtpPassword, txtPercorsoFile, txtMailOggetto}
+   End Function
+
+   ' page 23: FTP of types b1 and b2 (dam.ini)
+   Private Function parametriFtpB() As Control()
+      Return New Control() {txtFTPserverB, numFTPport, txtFTPuserB, txtFTPpswB, cmbModeB, numTsB, txtFTPfileB}
+   End Function
+
+   ' page 22: counters of type f (dam.ini, section COUNTERS)
+   Private Function parametriContatori() As Control()
+      Return New Control() {checkSmsGiornaliero, checkCounter1, numContatore1, checkCounter2, numContatore2, checkCounter3, numContatore3,
+                            checkCounter4, numContatore4, checkCounter5, numContatore5}
+   End Function
+
+   Private Sub impostaModemParam(ByVal cartella As String)
+      scriviParam(Path.Combine(cartella, "modem.ini"), "MODEM", parametriModem())
+   End Sub
+
+   Private Sub readModemParam(ByVal b As Boolean)
+      leggiParam(Path.Combine(cartellaParam(b), "modem.ini"), "MODEM", parametriModem())
+   End Sub
+
+   ''' <summary>
+   ''' users.ini: ADMPW, ADMNUM and USER1..n, one per line of userList; the file is written anew.
+   ''' </summary>
+   Private Sub impostaUsersParam()
+      Dim f As String = Path.Combine(p, "users.ini")
+      If File.Exists(f) Then File.Delete(f)
+      INI_SCRIVI(f, "USERS", "ADMPW", txtAdmPw.Text)
+      INI_SCRIVI(f, "USERS", "ADMNUM", txtAdmNum.Text)
+      Dim u As List(Of String) = utenti()
+      For i As Integer = 0 To u.Count - 1
+         INI_SCRIVI(f, "USERS", "USER" & (i + 1), u(i))
+      Next
+   End Sub
+
+   ''' <summary>
+   ''' Empties the user list and fills it from users.ini.
+   ''' </summary>
+   Private Sub resetUsers(ByVal b As Boolean)
+      Dim u As New List(Of String)
+      Dim f As String = Path.Combine(cartellaParam(b), "users.ini")
+      For Each k As String In INI_LEGGI(f, "USERS")
+         If k.StartsWith("USER", StringComparison.OrdinalIgnoreCase) Then u.Add(INI_LEGGI(f, "USERS", k, ""))
+      Next
+      txtAdmPw.Text = INI_LEGGI(f, "USERS", "ADMPW", txtAdmPw.Text)
+      txtAdmNum.Text = INI_LEGGI(f, "USERS", "ADMNUM", txtAdmNum.Text)
+      impostaUtenti(u)
+   End Sub
+
+   ''' <summary>
+   ''' The non-empty lines of userList.
+   ''' </summary>
+   Private Function utenti() As List(Of String)
+      Return userList.Lines.Where(Function(r) r.Trim() <> "").ToList()
+   End Function
+
+   ''' <summary>
+   ''' userList (one line per user) and comboUserList, where the user to delete is chosen.
+   ''' </summary>
+   Private Sub impostaUtenti(ByVal u As List(Of String))
+      userList.Text = String.Join(vbNewLine, u)
+      comboUserList.Items.Clear()
+      comboUserList.Items.AddRange(u.ToArray())
+   End Sub
+
+   Private Sub btnAddUser_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddUser.Click
+      If txtUserNum.Text.Trim() = "" Then Exit Sub
+      Dim u As List(Of String) = utenti()
+      u.Add(txtUserNum.Text.Trim())
+      impostaUtenti(u)
+      txtUserNum.Text = ""
+      visualizzaMsg(My.Resources.UtenteAggiunto)
+   End Sub
+
+   Private Sub btnDelUser_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelUser.Click
+      If comboUserList.SelectedIndex < 0 Then Exit Sub
+      Dim u As List(Of String) = utenti()
+      u.RemoveAt(comboUserList.SelectedIndex)
+      impostaUtenti(u)
+      visualizzaMsg(My.Resources.UtenteEliminato)
+   End Sub
+
+   Private Sub btnRmvAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRmvAll.Click
+      impostaUtenti(New List(Of String))
+      visualizzaMsg(My.Resources.UtentiEliminati)
+   End Sub
+
+   Private Sub impostaZcmdParam()
+      scriviParam(Path.Combine(p, "zcmd.ini"), "ZCMD", parametriZcmd())
+   End Sub
+
+   Private Sub readZcmdParam(ByVal b As Boolean)
+      leggiParam(Path.Combine(cartellaParam(b), "zcmd.ini"), "ZCMD", parametriZcmd())
+   End Sub
+
+   Private Sub impostaGpioParam()
+      scriviParam(Path.Combine(p, "gpio.ini"), "GPIO", parametriGpio())
+   End Sub
+
+   Private Sub readGpioParam(ByVal b As Boolean)
+      leggiParam(Path.Combine(cartellaParam(b), "gpio.ini"), "GPIO", parametriGpio())
+   End Sub
+
+   ''' <summary>
+   ''' dam.ini: the FTP page for b1 and b2, the logging/FTP page for the other types.
+   ''' </summary>
+   Private Sub impostaDamParam()
+      If TYPE = "b1" Or TYPE = "b2" Then
+         scriviParam(Path.Combine(p, "dam.ini"), "DAM", parametriFtpB())
+      Else
+         scriviParam(Path.Combine(p, "dam.ini"), "DAM", parametriLogging())
+      End If
+   End Sub
+
+   Private Sub impostaCounterparam()
+      scriviParam(Path.Combine(p, "dam.ini"), "COUNTERS", parametriContatori())
+   End Sub
+
+   Private Sub readDamParam(ByVal b As Boolean)
+      Dim f As String = Path.Combine(cartellaParam(b), "dam.ini")
+      leggiParam(f, "DAM", parametriFtpB())
+      leggiParam(f, "DAM", parametriLogging())
+      leggiParam(f, "COUNTERS", parametriContatori())
+   End Sub
+
+   ''' <summary>
+   ''' gpioext.ini: three header lines, then the 16 external alarms and the 8 external outputs.
+   ''' </summary>
+   Private Sub impostaGpioExtRingParam()
+      Dim righe As New List(Of String) From {"[GPIOEXT]", "; alarms: enabled,normal,delay,return,inhibit,name,onText,offText", "; outputs: close,closeDelay,open,openDelay,sms,invert,name"}
+      righe.AddRange(allarmiEst)
+      righe.AddRange(usciteEst)
+      File.WriteAllLines(Path.Combine(p, "gpioext.ini"), righe.ToArray())
+   End Sub
+
+   Private Sub readGpioextRingParam(ByVal b As Boolean)
+      Try
+         Dim righe() As String = File.ReadAllLines(Path.Combine(cartellaParam(b), "gpioext.ini"))
+         If righe.Length >= 27 Then
+            Array.Copy(righe, 3, allarmiEst, 0, 16)
+            Array.Copy(righe, 19, usciteEst, 0, 8)
+         End If
+      Catch ex As Exception
+      End Try
+   End Sub
+
+   ''' <summary>
+   ''' External alarm alarmNo (1-16) on page 19; saving it rewrites gpioext.ini (first written at page 18).
+   ''' </summary>
+   Private Sub readAlarmA2()
+      Dim c() As String = (allarmiEst(alarmNo - 1) & ",,,,,,,").Split(","c)
+      checkAbilitatoEst.Checked = (c(0) = "1")
+      comboNormaleEst.SelectedIndex = If(c(1) = "1", 1, 0)
+      impostaNum(numRitardoEst, c(2))
+      checkRitornoEst.Checked = (c(3) = "1")
+      impostaNum(numInibizioneEst, c(4))
+      txtLabelConfAlarmEst.Text = c(5)
+      txtLabelOnEst.Text = c(6)
+      txtLabelOffEst.Text = c(7)
+   End Sub
+
+   Private Sub saveAlarmA2()
+      allarmiEst(alarmNo - 1) = String.Join(",", New String() {If(checkAbilitatoEst.Checked, "1", "0"), CStr(Math.Max(0, comboNormaleEst.SelectedIndex)),
+         CStr(CInt(numRitardoEst.Value)), If(checkRitornoEst.Checked, "1", "0"), CStr(CInt(numInibizioneEst.Value)),
+         txtLabelConfAlarmEst.Text, txtLabelOnEst.Text, txtLabelOffEst.Text})
+      impostaGpioExtRingParam()
+   End Sub
+
+   ''' <summary>
+   ''' External output outNo (1-8) on page 20.
+   ''' </summary>
+   Private Sub readoutA2()
+      Dim c() As String = (usciteEst(outNo - 1) & ",,,,,,").Split(","c)
+      checkChiusoOut.Checked = (c(0) = "1")
+      impostaNum(numRitardoChiusuraOut, c(1))
+      checkApertoOut.Checked = (c(2) = "1")
+      impostaNum(numRitardoAperturaOut, c(3))
+      checkSmsOut.Checked = (c(4) = "1")
+      checkInversaOut.Checked = (c(5) = "1")
+      txtLabelOut.Text = c(6)
+   End Sub
+
+   Private Sub saveoutA2()
+      usciteEst(outNo - 1) = String.Join(",", New String() {If(checkChiusoOut.Checked, "1", "0"), CStr(CInt(numRitardoChiusuraOut.Value)),
+         If(checkApertoOut.Checked, "1", "0"), CStr(CInt(numRitardoAperturaOut.Value)), If(checkSmsOut.Checked, "1", "0"),
+         If(checkInversaOut.Checked, "1", "0"), txtLabelOut.Text})
+      impostaGpioExtRingParam()
+   End Sub
+
+#End Region
 End Class

@@ -365,6 +365,9 @@ Partial Public Class procedura_guidata
                 Me.stFSM_ric = 8
                 Return
             Else
+                ' The next port starts again from the first baud rate with an empty bar.
+                Me.baudRicAut = 0
+                Me.pbRicAut.Value = 0
                 Me.stFSM_ric = 1
             End If
         ElseIf Me.stFSM_ric = 9 Then
@@ -382,6 +385,45 @@ Partial Public Class procedura_guidata
         End If
 
         Timer1.Start()
+    End Sub
+
+    Private Sub btnRicercaMan_Click(sender As Object, e As EventArgs) Handles btnRicercaMan.Click
+        offline = False
+        setOffline(offline)
+        setStato1()
+    End Sub
+
+    ''' <summary>
+    ''' Manual search: the port and speed chosen on page 1, with the same checks as the automatic
+    ''' search (open, CMUX query, start file cleared and reboot, start mode query).
+    ''' </summary>
+    Private Sub ricercaMan()
+        Dim com As String = CStr(Me.cmbCom485.SelectedItem)
+        Dim baud As Integer = Me.cmbCom485baud.SelectedIndex
+        Me.pbRicMan.Value = 0
+        If com IsNot Nothing AndAlso baud >= 0 AndAlso Me.checkConnectedZGPRS_open(com, Me.bauds(baud)) Then
+            Me.pbRicMan.Value = 25
+            Me.visualizzaMsg(My.Resources.resetZGPRS)
+            Threading.Thread.Sleep(1000)
+            If Me.checkConnectedZGPRS_checkAT_CMUX() Then
+                Me.pbRicMan.Value = 50
+                If Me.setStartFileZGPRS("") And Me.setRebootZGPRS() Then
+                    Me.pbRicMan.Value = 75
+                    If Me.checkConnectedZGPRS_checkAT_STARTMODESCR() Then
+                        Me.pbRicMan.Value = 100
+                        Me.checkConnectedZGPRS_closeAT()
+                        Me.stpAsc0_com = com
+                        Me.stpAsc0_baud = baud
+                        setStatoConnesso()
+                        Me.setStato5()
+                        Return
+                    End If
+                End If
+            End If
+        End If
+        Me.checkConnectedZGPRS_closeAT()
+        setStatoNonTrovato()
+        Me.visualizzaMsgErrore(My.Resources.NonTrovatoZGPRS)
     End Sub
     ' ------------------------
 
@@ -423,6 +465,38 @@ Partial Public Class procedura_guidata
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Like btnModCfg, in update mode: the configuration read from the module is sent back as
+    ''' settings only (sendToZGPRS runs Timer4) until the menu (setStato5) clears aggiornaConf.
+    ''' </summary>
+    Private Sub btnUpdateConf_Click(sender As Object, e As EventArgs) Handles btnUpdateConf.Click
+        btnModCfg_Click(sender, e)
+        aggiornaConf = True
+    End Sub
+
+    ''' <summary>
+    ''' New configuration from the template of the chosen type: App\TYPE\default is copied into
+    ''' App\TYPE, its project file and parameters are loaded, then the pages of that type follow.
+    ''' </summary>
+    Private Sub btnFwb_Click(sender As Object, e As EventArgs) Handles btnFwbA1.Click, btnFwbA2.Click, btnFwbB1.Click, btnFwbB2.Click, btnFwbC.Click, btnFwbF.Click, btnFwbCustom.Click, btnFwbDratefen.Click
+        Try
+            Me.TYPE = CType(sender, Control).Name.Substring("btnFwb".Length).ToLower()
+            Me.p = Path.Combine(Path.Combine(Path.GetDirectoryName(inifile), "App"), Me.TYPE)
+            For Each f As String In Directory.GetFiles(Path.Combine(Me.p, "default"))
+                File.Copy(f, Path.Combine(Me.p, Path.GetFileName(f)), True)
+            Next
+            loadCfgDaFile(Directory.GetFiles(Me.p, "*.zgprs")(0))
+            readAllParam()
+            If Me.TYPE = "custom" Then
+                setStato10()
+            Else
+                setStato11()
+            End If
+        Catch ex As Exception
+            visualizzaMsgErrore(My.Resources.ErrLoadFileDef)
+        End Try
+    End Sub
+
     Private Sub btnAdvConf_Click(sender As Object, e As EventArgs) Handles btnAdvConf.Click
         Me.confCaricata = False
 
@@ -445,9 +519,12 @@ Partial Public Class procedura_guidata
         End Try
     End Sub
 
-    Private Sub btnTestCfg_Click(sender As Object, e As EventArgs) Handles btnTestCfg.Click
+    Private Sub btnTestCfg_Click(sender As Object, e As EventArgs) Handles btnTestCfg.Click, TerminaleToolStripMenuItem2.Click
 
         debugView.ShowDialog()
+        ' The terminal ends hidden, not closed: Mono re-enables the forms a modal dialog disabled
+        ' only when that dialog closes.
+        Me.Enabled = True
 
     End Sub
 
@@ -543,6 +620,15 @@ Partial Public Class procedura_guidata
             setStato11(False)
         End If
     End Sub
+
+    ''' <summary>
+    ''' The loaded project through the advanced page first (CMUX, baud, start mode); Next and Back
+    ''' there already lead on by type or back to page 7 (confCaricata).
+    ''' </summary>
+    Private Sub btnChangeAdvCfg_Click(sender As Object, e As EventArgs) Handles btnChangeAdvCfg.Click
+        setStato9()
+    End Sub
+
     Private Sub btnSendS311A_Click(sender As Object, e As EventArgs) Handles btnSendS311A.Click
         setstato13()
 
@@ -601,9 +687,9 @@ Partial Public Class procedura_guidata
                 pPath = clsINI.INI_LEGGI(f, Me.sezPython, pythonFileNames(mp), "")
                 'gestione modifica path
                 If (pPath.StartsWith(".\")) Then
-                    pPath = Path.Combine(Path.GetDirectoryName(f), Path.GetFileName(pPath))
+                    pPath = Path.Combine(Path.GetDirectoryName(f), Path.GetFileName(pPath.Replace("\"c, Path.DirectorySeparatorChar)))
                 ElseIf Not File.Exists(pPath) Then
-                    pPath = Path.Combine(Path.GetDirectoryName(f), Path.GetFileName(pPath))
+                    pPath = Path.Combine(Path.GetDirectoryName(f), Path.GetFileName(pPath.Replace("\"c, Path.DirectorySeparatorChar)))
                 End If
                 ' pyo_files_path keeps the order of the INI keys; saveCfgFile pairs tree node i
                 ' with entry i.
@@ -628,9 +714,9 @@ Partial Public Class procedura_guidata
                 pPath = clsINI.INI_LEGGI(f, Me.sezPython, pythonFileNames(mp), "")
                 'gestione modifica path
                 If (pPath.StartsWith(".\")) Then
-                    pPath = Path.Combine(Path.GetDirectoryName(f), Path.GetFileName(pPath))
+                    pPath = Path.Combine(Path.GetDirectoryName(f), Path.GetFileName(pPath.Replace("\"c, Path.DirectorySeparatorChar)))
                 ElseIf Not File.Exists(pPath) Then
-                    pPath = Path.Combine(Path.GetDirectoryName(f), Path.GetFileName(pPath))
+                    pPath = Path.Combine(Path.GetDirectoryName(f), Path.GetFileName(pPath.Replace("\"c, Path.DirectorySeparatorChar)))
                 End If
                 Me.pyo_files_path.Add(pPath)
             Next
@@ -684,6 +770,8 @@ Partial Public Class procedura_guidata
     End Sub
 
     Private Sub Btn_InviaCfg_Click(sender As Object, e As EventArgs) Handles Btn_InviaCfg.Click
+        ' A full send, also after a settings-only send left aggiornaConf set.
+        aggiornaConf = False
         setstato13()
 
         Me.pBar1.Visible = True
@@ -702,6 +790,16 @@ Partial Public Class procedura_guidata
         Me.pBar1.Visible = True
         sendToZGPRS(Me.pBar1)
         Me.pBar1.Visible = False
+    End Sub
+
+    ''' <summary>
+    ''' Reads every file listed on the module into the INI folder (Timer5; daLeggere "" matches all).
+    ''' </summary>
+    Private Sub btnReadFiles_Click(sender As Object, e As EventArgs) Handles btnReadFiles.Click
+        daLeggere = ""
+        pBarDwn = Me.pBar1
+        stFSM_get = 1
+        Timer5.Start()
     End Sub
 
 
@@ -725,21 +823,20 @@ Partial Public Class procedura_guidata
 
                 ' Saving into one of the built-in module folders under Documents is refused, which
                 ' keeps the factory templates intact.
-                If Object.Equals(f, Path.Combine(roaming, "Dratefen\Easy-Z-GPRS\App\a1")) Or
-                    Object.Equals(f, Path.Combine(roaming, "Dratefen\Easy-Z-GPRS\App\a2")) Or
-                    Object.Equals(f, Path.Combine(roaming, "Dratefen\Easy-Z-GPRS\App\b1")) Or
-                    Object.Equals(f, Path.Combine(roaming, "Dratefen\Easy-Z-GPRS\App\b2")) Or
-                    Object.Equals(f, Path.Combine(roaming, "Dratefen\Easy-Z-GPRS\App\c")) Or
-                    Object.Equals(f, Path.Combine(roaming, "Dratefen\Easy-Z-GPRS\App\f")) Or
-                    Object.Equals(f, Path.Combine(roaming, "Dratefen\Easy-Z-GPRS\App\custom")) Then
+                If Object.Equals(f, Path.Combine(roaming, "Dratefen", "Easy-Z-GPRS", "App", "a1")) Or
+                    Object.Equals(f, Path.Combine(roaming, "Dratefen", "Easy-Z-GPRS", "App", "a2")) Or
+                    Object.Equals(f, Path.Combine(roaming, "Dratefen", "Easy-Z-GPRS", "App", "b1")) Or
+                    Object.Equals(f, Path.Combine(roaming, "Dratefen", "Easy-Z-GPRS", "App", "b2")) Or
+                    Object.Equals(f, Path.Combine(roaming, "Dratefen", "Easy-Z-GPRS", "App", "c")) Or
+                    Object.Equals(f, Path.Combine(roaming, "Dratefen", "Easy-Z-GPRS", "App", "f")) Or
+                    Object.Equals(f, Path.Combine(roaming, "Dratefen", "Easy-Z-GPRS", "App", "custom")) Then
                     visualizzaMsgErrore(My.Resources.ErrSaveFile)
                     Return
                 End If
 
-                p1 = Split(f, "\")
                 ' The file is named after the chosen folder, e.g. folder "C:\x\pump" gives
                 ' "app_zgprs_pump.zgprs".
-                nome = "app_zgprs_" & p1(p1.Length - 1) & ".zgprs"
+                nome = "app_zgprs_" & Path.GetFileName(f) & ".zgprs"
                 'salvo il file nella sezione    
                 saveCfgFile(Path.Combine(f, nome))
 
@@ -756,9 +853,8 @@ Partial Public Class procedura_guidata
                             ' The project file itself is never copied over the one just written;
                             ' the comparison is case-sensitive.
                             If Not Object.Equals("zgprs", filePath.Substring(filePath.Length - 5, 5)) Then
-                                litems = Split(filePath, "\")
                                 ' Existing files in the target folder are overwritten.
-                                File.Copy(filePath, Path.Combine(f, litems(litems.Length - 1)), True)
+                                File.Copy(filePath, Path.Combine(f, Path.GetFileName(filePath)), True)
                             End If
                         End If
 

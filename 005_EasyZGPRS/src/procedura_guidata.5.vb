@@ -61,7 +61,7 @@ Partial Public Class procedura_guidata
                 ' The node text is the name on the device, and the path is the local file.
                 Dim nd As TreeNode = tvPythonFiles.Nodes(0).Nodes(dwnInd)
                 If sendFileZGPRS(nd.Text, pyo_files_path(dwnInd)) Then
-                    If Not pyo_protezione Then
+                    If pyo_protezione = 0 Then
                         Dim nod As TreeNode = tvPythonFiles.Nodes(0).Nodes(dwnInd)
                         If verifyFileZGPRS(nod.Text, pyo_files_path(dwnInd)) Then
                             dwnInd += 1
@@ -250,6 +250,10 @@ Partial Public Class procedura_guidata
 
     End Sub
 
+    Private Sub VerificaAggiornamentoToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VerificaAggiornamentoToolStripMenuItem2.Click
+        checkVersione()
+    End Sub
+
     Private Sub btnHelp_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHelp.Click
         showHelp()
     End Sub
@@ -262,6 +266,9 @@ Partial Public Class procedura_guidata
         buildReportZGPRS(r)
         Dim frmr As New frmReport(r, wkdir)
         frmr.ShowDialog()
+        ' The report ends hidden (btnOk), not closed: Mono re-enables the forms a modal dialog
+        ' disabled only when that dialog closes.
+        Me.Enabled = True
 
     End Sub
 End Class

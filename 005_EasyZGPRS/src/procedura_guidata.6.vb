@@ -485,6 +485,8 @@ Partial Public Class procedura_guidata
                 Else
                     fineLettura()
                 End If
+                ' The end state: the timer stays stopped, as after state 30.
+                Exit Sub
             Else
                 stFSM_get = 30
             End If

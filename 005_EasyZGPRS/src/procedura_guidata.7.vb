@@ -35,8 +35,11 @@ Partial Public Class procedura_guidata
 						IO.File.WriteAllLines(nomeFile, nuovo)
 					End If
 				Next
-				IO.File.Copy(nomeFile, IO.Path.Combine(cartellaApp, IO.Path.GetFileName(nomeFile)), True)
-				IO.File.Delete(nomeFile)
+				' For custom the files are already in App\custom: nothing to move.
+				If cartellaApp <> IO.Path.GetDirectoryName(nomeFile) Then
+					IO.File.Copy(nomeFile, IO.Path.Combine(cartellaApp, IO.Path.GetFileName(nomeFile)), True)
+					IO.File.Delete(nomeFile)
+				End If
 				p = cartellaApp
 			Next
 			' Any failure returns False, but files moved before it stay moved and p may already
@@ -58,7 +61,7 @@ Partial Public Class procedura_guidata
 			files = IO.Directory.GetFiles(IO.Path.Combine(p, "default"), "*.*")
 		End If
 		For Each nomeFile As String In My.Computer.FileSystem.GetFiles(p, FileIO.SearchOption.SearchTopLevelOnly, "*.*")
-			INI_SCRIVI(files(0), sezPython, IO.Path.GetFileName(nomeFile), "=.\" & IO.Path.GetFileName(nomeFile))
+			INI_SCRIVI(files(0), sezPython, IO.Path.GetFileName(nomeFile), ".\" & IO.Path.GetFileName(nomeFile))
 		Next
 	End Sub
 
@@ -118,6 +121,8 @@ Partial Public Class procedura_guidata
 #Region "Eventi"
 
 	Private Sub btnTornaMenuCfg_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnTornaMenuCfg.Click
+		' Back at the menu, as in setStato5: a settings-only send does not carry over to the next job.
+		aggiornaConf = False
 		stato = 5
 		nuovaTab()
 		btnAvanti.Enabled = False
@@ -438,6 +443,153 @@ Partial Public Class procedura_guidata
 	End Sub
 
 	''' <summary>
+	''' Waits up to 5 s (Set_Modem_Config) for the line attesa: True; ERROR or no reply: False. The
+	''' other lines received meanwhile go to righe when it is given.
+	''' </summary>
+	Private Function attendiRiga(ByVal attesa As String, ByVal righe As List(Of String)) As Boolean
+		Dim fine As DateTime = DateTime.Now.AddMilliseconds(5000)
+		Do While DateTime.Now < fine
+			Dim r As String = mModem.Get_Next_Reply()
+			If (r = attesa) Then
+				Return True
+			ElseIf (r = "ERROR" Or r.StartsWith("+CME ERROR")) Then
+				Return False
+			ElseIf (r = "") Then
+				System.Threading.Thread.Sleep(100)
+			ElseIf (righe IsNot Nothing) Then
+				righe.Add(r)
+			End If
+		Loop
+		Return False
+	End Function
+
+	''' <summary>
+	''' Sends one command (without "AT") and waits for its OK. Never throws: the timers call it
+	''' outside any Try.
+	''' </summary>
+	Private Function comandoAT(ByVal cmd As String, Optional ByVal righe As List(Of String) = Nothing) As Boolean
+		Try
+			cleanReplies()
+			mModem.Send_AT(cmd)
+			Return attendiRiga("OK", righe)
+		Catch ex As Exception
+			Return False
+		End Try
+	End Function
+
+	''' <summary>
+	''' The script the module runs at start; "" clears it.
+	''' </summary>
+	Private Function setStartFileZGPRS(ByVal nome As String) As Boolean
+		Return comandoAT(String.Format("#ESCRIPT=""{0}""", nome))
+	End Function
+
+	Private Function setRebootZGPRS() As Boolean
+		Return comandoAT("#REBOOT")
+	End Function
+
+	Private Function removeFileZGPRS(ByVal nome As String) As Boolean
+		Return comandoAT(String.Format("#DSCRIPT=""{0}""", nome))
+	End Function
+
+	Private Function setZGPRS_SELINT() As Boolean
+		Return comandoAT("#SELINT=2")
+	End Function
+
+	Private Function setZGPRS_STARTMODESCR(ByVal mode As Integer, ByVal delay As Integer) As Boolean
+		Return comandoAT(String.Format("#STARTMODESCR={0},{1}", mode, delay))
+	End Function
+
+	Private Function setZGPRS_CMUX(ByVal enable As Integer, ByVal baud As Integer) As Boolean
+		Return comandoAT(String.Format("#CMUXSCR={0},{1}", enable, baud))
+	End Function
+
+	''' <summary>
+	''' Fills lsScript with the names of the files on the module (#LSCRIPT: "name",size).
+	''' </summary>
+	Private Function readFilesZGPRS() As Boolean
+		Dim righe As New List(Of String)
+		If Not comandoAT("#LSCRIPT", righe) Then
+			Return False
+		End If
+		lsScript.Clear()
+		For Each r As String In righe
+			If (r.StartsWith("#LSCRIPT:") And r.Contains("""")) Then
+				lsScript.Add(r.Split(""""c)(1))
+			End If
+		Next
+		Return True
+	End Function
+
+	''' <summary>
+	''' Writes the local file to the module as dev: the bytes follow the "&gt;&gt;&gt;" prompt. A .pyo is
+	''' stored hidden while the scripts are protected.
+	''' </summary>
+	Private Function sendFileZGPRS(ByVal dev As String, ByVal local As String) As Boolean
+		Try
+			Dim dati As Byte() = IO.File.ReadAllBytes(local)
+			Dim nascosto As Integer = 0
+			If (pyo_protezione <> 0 And dev.EndsWith(".pyo")) Then
+				nascosto = 1
+			End If
+			cleanReplies()
+			mModem.Send_AT(String.Format("#WSCRIPT=""{0}"",{1},{2}", dev, dati.Length, nascosto))
+			If Not attendiRiga(">>>", Nothing) Then
+				Return False
+			End If
+			mCom.Serial_Send(dati)
+			Return attendiRiga("OK", Nothing)
+		Catch ex As Exception
+			Return False
+		End Try
+	End Function
+
+	''' <summary>
+	''' The lines of the module's file dev (between "&lt;&lt;&lt;" and OK); Nothing when it cannot be read.
+	''' </summary>
+	Private Function leggiFileZGPRS(ByVal dev As String) As List(Of String)
+		Dim righe As New List(Of String)
+		If Not comandoAT(String.Format("#RSCRIPT=""{0}""", dev), righe) Then
+			Return Nothing
+		End If
+		Dim inizio As Integer = righe.IndexOf("<<<")
+		If (inizio < 0) Then
+			Return Nothing
+		End If
+		Return righe.GetRange(inizio + 1, righe.Count - inizio - 1)
+	End Function
+
+	''' <summary>
+	''' The module's copy of dev has the lines of the local file (blank lines and outer spaces
+	''' ignored).
+	''' </summary>
+	Private Function verifyFileZGPRS(ByVal dev As String, ByVal local As String) As Boolean
+		Try
+			Dim remoto As List(Of String) = leggiFileZGPRS(dev)
+			If (remoto Is Nothing) Then
+				Return False
+			End If
+			Dim locale As String() = IO.File.ReadAllLines(local).Select(Function(r) r.Trim()).Where(Function(r) r <> "").ToArray()
+			Return locale.SequenceEqual(remoto)
+		Catch ex As Exception
+			Return False
+		End Try
+	End Function
+
+	Private Function readFileZGPRS(ByVal dev As String, ByVal local As String) As Boolean
+		Try
+			Dim remoto As List(Of String) = leggiFileZGPRS(dev)
+			If (remoto Is Nothing) Then
+				Return False
+			End If
+			IO.File.WriteAllLines(local, remoto.ToArray())
+			Return True
+		Catch ex As Exception
+			Return False
+		End Try
+	End Function
+
+	''' <summary>
 	''' Returns False only if closing the port or reading the log throws.
 	''' </summary>
 	Private Function checkConnectedZGPRS_closeAT() As Boolean
@@ -472,6 +624,31 @@ Partial Public Class procedura_guidata
 #End Region
 
 #Region "Tab per GUI"
+
+	Private Sub setStato0()
+		stato = 0
+		nuovaTab()
+		btnAvanti.Enabled = True
+		btnIndietro.Enabled = False
+		btnHome.Enabled = False
+	End Sub
+
+	Private Sub setStato2()
+		stato = 2
+		nuovaTab()
+		btnAvanti.Enabled = False
+		btnIndietro.Enabled = True
+		btnHome.Enabled = True
+	End Sub
+
+	''' <summary>
+	''' Menu and help locked while the module is being written; the page buttons are set by the
+	''' pages (setstato13 disables them, setStato8 enables them).
+	''' </summary>
+	Private Sub bloccaUI(ByVal b As Boolean)
+		MenuStrip1.Enabled = Not b
+		btnHelp.Enabled = Not b
+	End Sub
 
 	Private Sub setStato1()
 		stato = 1
@@ -628,6 +805,126 @@ Partial Public Class procedura_guidata
 		End If
 	End Sub
 
+	''' <summary>
+	''' Service centre and APN of the chosen operator, from the INI sections of the same name (key =
+	''' the item's text); a missing key leaves the box as it is.
+	''' </summary>
+	Private Sub cmbFwbOperatore_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles cmbFwbOperatore.SelectedIndexChanged
+		If (cmbFwbOperatore.SelectedIndex < 0) Then
+			Exit Sub
+		End If
+		Dim operatore As String = CStr(cmbFwbOperatore.SelectedItem)
+		txtFwbCS.Text = INI_LEGGI(inifile, sezCentroServizi, operatore, txtFwbCS.Text)
+		txtFwbGPRSAPN.Text = INI_LEGGI(inifile, sezGPRS, operatore, txtFwbGPRSAPN.Text)
+	End Sub
+
+	Private Sub CheckBox1_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles chkFwbPIN.CheckedChanged
+		txtFwbPIN.Enabled = chkFwbPIN.Checked
+	End Sub
+
+	''' <summary>
+	''' Synchronised with the first SMS, the clock takes the network's local time: no daylight
+	''' saving setting (setstato16 shows it again).
+	''' </summary>
+	Private Sub checkSync_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles checkSync.CheckedChanged
+		comboLegale.Visible = Not checkSync.Checked
+		Label127.Visible = Not checkSync.Checked
+	End Sub
+
+	''' <summary>
+	''' A disabled alarm has no normal state, delay, return message or inhibit (the report prints
+	''' them OFF).
+	''' </summary>
+	Private Sub checkAbilitato1_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles checkAbilitato1.CheckedChanged
+		abilitaControlli(checkAbilitato1.Checked, comboNormale1, numRitardo1, checkRitorno1, numInib1)
+	End Sub
+
+	Private Sub checkAbilitato2_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles checkAbilitato2.CheckedChanged
+		abilitaControlli(checkAbilitato2.Checked, comboNormale2, numRitardo2, checkRitorno2, numInib2)
+	End Sub
+
+	Private Sub checkAbilitatoEst_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles checkAbilitatoEst.CheckedChanged
+		abilitaControlli(checkAbilitatoEst.Checked, comboNormaleEst, numRitardoEst, checkRitornoEst, numInibizioneEst)
+	End Sub
+
+	''' <summary>
+	''' A delay is set only for the switching that is enabled (close or open).
+	''' </summary>
+	Private Sub checkChiuso1_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles checkChiuso1.CheckedChanged
+		numRitardoChiusura1.Enabled = checkChiuso1.Checked
+	End Sub
+
+	Private Sub checkChiuso2_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles checkChiuso2.CheckedChanged
+		numRitardoChiusura2.Enabled = checkChiuso2.Checked
+	End Sub
+
+	Private Sub checkChiusoOut_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles checkChiusoOut.CheckedChanged
+		numRitardoChiusuraOut.Enabled = checkChiusoOut.Checked
+	End Sub
+
+	Private Sub checkAperto1_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles checkAperto1.CheckedChanged
+		numRitardoApertura1.Enabled = checkAperto1.Checked
+	End Sub
+
+	Private Sub checkAperto2_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles checkAperto2.CheckedChanged
+		numRitardoApertura2.Enabled = checkAperto2.Checked
+	End Sub
+
+	Private Sub checkApertoOut_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles checkApertoOut.CheckedChanged
+		numRitardoAperturaOut.Enabled = checkApertoOut.Checked
+	End Sub
+
+	''' <summary>
+	''' An output commanded by SMS is called by its name.
+	''' </summary>
+	Private Sub checkComandabileSms1_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles checkComandabileSms1.CheckedChanged
+		txtConfOut1.Enabled = checkComandabileSms1.Checked
+	End Sub
+
+	Private Sub checkComandabileSms2_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles checkComandabileSms2.CheckedChanged
+		txtConfOut2.Enabled = checkComandabileSms2.Checked
+	End Sub
+
+	Private Sub checkSmsOut_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles checkSmsOut.CheckedChanged
+		txtLabelOut.Enabled = checkSmsOut.Checked
+	End Sub
+
+	''' <summary>
+	''' The FTP server, port, account and file are used only with FTP upload on (the report prints
+	''' them OFF); the send time is kept.
+	''' </summary>
+	Private Sub checkAbilitaFtp_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles checkAbilitaFtp.CheckedChanged
+		abilitaControlli(checkAbilitaFtp.Checked, txtFtpServer, numFtpPorta, txtFtpUtente, txtFtpPassword, txtPercorsoFile)
+	End Sub
+
+	Private Sub abilitaControlli(ByVal b As Boolean, ByVal ParamArray controlli() As Control)
+		For Each c As Control In controlli
+			c.Enabled = b
+		Next
+	End Sub
+
+	''' <summary>
+	''' Another external alarm (1-16) or output (1-8): the page is kept for the previous one, then
+	''' the chosen one is shown.
+	''' </summary>
+	Private Sub comboAlarmNum_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles comboAlarmNum.SelectedIndexChanged
+		If (comboAlarmNum.SelectedIndex < 0) Then
+			Exit Sub
+		End If
+		saveAlarmA2()
+		alarmNo = comboAlarmNum.SelectedIndex + 1
+		readAlarmA2()
+	End Sub
+
+	Private Sub comboOutNum_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles comboOutNum.SelectedIndexChanged
+		If (comboOutNum.SelectedIndex < 0) Then
+			Exit Sub
+		End If
+		saveoutA2()
+		outNo = comboOutNum.SelectedIndex + 1
+		readoutA2()
+	End Sub
+
 	Private Sub setStato4()
 		stato = 4
 		nuovaTab()
@@ -777,6 +1074,7 @@ Partial Public Class procedura_guidata
 	Private Sub btnPythonDelAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPythonDelAll.Click
 		tvPythonFiles.Nodes(0).Nodes.Clear()
 		pyo_files_path.Clear()
+		pyo_startInd = 0
 	End Sub
 
 	Private Sub btnPythonAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPythonAdd.Click
@@ -809,6 +1107,36 @@ Partial Public Class procedura_guidata
 	Private Sub tvPythonFiles_AfterSelect(ByVal sender As System.Object, e As System.Windows.Forms.TreeViewEventArgs) Handles tvPythonFiles.AfterSelect
 	End Sub
 
+	''' <summary>
+	''' The selected script becomes the start script (in red).
+	''' </summary>
+	Private Sub btnPythonSetStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPythonSetStart.Click, ImpostaScriptDiAvvioToolStripMenuItem.Click
+		Dim nodo As TreeNode = tvPythonFiles.SelectedNode
+		If (nodo Is Nothing OrElse nodo.Parent Is Nothing) Then
+			Exit Sub
+		End If
+		pyo_startInd = nodo.Index
+		coloraStart()
+	End Sub
+
+	Private Sub coloraStart()
+		For Each nodo As TreeNode In tvPythonFiles.Nodes(0).Nodes
+			If (nodo.Index = pyo_startInd) Then
+				nodo.ForeColor = Color.Red
+			Else
+				nodo.ForeColor = Color.White
+			End If
+		Next
+	End Sub
+
+	Private Sub chkPythonProtezione_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkPythonProtezione.CheckedChanged
+		If (chkPythonProtezione.Checked) Then
+			pyo_protezione = 1
+		Else
+			pyo_protezione = 0
+		End If
+	End Sub
+
 	Private Sub btnPythonDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPythonDel.Click
 		'Metodo di canellazione nodo figlio selezionato
 		Try
@@ -819,10 +1147,89 @@ Partial Public Class procedura_guidata
 				' removed.
 				tvPythonFiles.Nodes(0).Nodes.RemoveAt(ind)  'Rimuovo l'elemento selezionato
 				pyo_files_path.RemoveAt(ind)
+				' The start script keeps its node: an earlier removal moves it up one; removing it
+				' makes the first script the start script.
+				If (ind < pyo_startInd) Then
+					pyo_startInd -= 1
+				ElseIf (ind = pyo_startInd) Then
+					pyo_startInd = 0
+				End If
+				coloraStart()
 			End If
 		Catch ex As Exception
 
 		End Try
+	End Sub
+
+	''' <summary>
+	''' INI editor (page 14): an .ini file into the editor.
+	''' </summary>
+	Private Sub caricaIni_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles caricaIni.Click
+		Try
+			Dim ofd As New System.Windows.Forms.OpenFileDialog
+			ofd.CheckFileExists = True
+			ofd.Title = My.Resources.selLoadIni
+			ofd.InitialDirectory = p
+			ofd.Filter = "INI (*.ini)|*.ini"
+			If (ofd.ShowDialog() = System.Windows.Forms.DialogResult.OK) Then
+				textEditor.Text = IO.File.ReadAllText(ofd.FileName)
+				txtNameIni.Text = IO.Path.GetFileName(ofd.FileName)
+			End If
+		Catch ex As Exception
+			visualizzaMsgErrore(My.Resources.ErroreIni)
+		End Try
+	End Sub
+
+	''' <summary>
+	''' A new empty .ini file in the project folder, added to the files sent to the module.
+	''' </summary>
+	Private Sub btnCreaIni_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCreaIni.Click
+		Try
+			Dim sfd As New System.Windows.Forms.SaveFileDialog
+			sfd.Title = My.Resources.selSaveIni
+			sfd.InitialDirectory = p
+			sfd.Filter = "INI (*.ini)|*.ini"
+			If (sfd.ShowDialog() = System.Windows.Forms.DialogResult.OK) Then
+				Dim nome As String = IO.Path.GetFileName(sfd.FileName)
+				If Not nome.ToLower().EndsWith(".ini") Then
+					visualizzaMsgErrore(My.Resources.soloIniFile)
+					Exit Sub
+				End If
+				IO.File.WriteAllText(IO.Path.Combine(p, nome), "")
+				txtNameIni.Text = nome
+				textEditor.Text = ""
+				aggiungiScript(IO.Path.Combine(p, nome))
+			End If
+		Catch ex As Exception
+			visualizzaMsgErrore(My.Resources.ErrSaveIni)
+		End Try
+	End Sub
+
+	''' <summary>
+	''' The editor into the file txtNameIni of the project folder, which joins the files sent to the
+	''' module if it is not among them.
+	''' </summary>
+	Private Sub salvaIni_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles salvaIni.Click
+		If (txtNameIni.Text = "") Then
+			Exit Sub
+		End If
+		Try
+			IO.File.WriteAllText(IO.Path.Combine(p, txtNameIni.Text), textEditor.Text)
+			aggiungiScript(IO.Path.Combine(p, txtNameIni.Text))
+			visualizzaMsg(My.Resources.FileSalvato)
+		Catch ex As Exception
+			visualizzaMsgErrore(My.Resources.ErrSaveIni)
+		End Try
+	End Sub
+
+	Private Sub aggiungiScript(ByVal percorso As String)
+		For Each nodo As TreeNode In tvPythonFiles.Nodes(0).Nodes
+			If (nodo.Text = IO.Path.GetFileName(percorso)) Then
+				Exit Sub
+			End If
+		Next
+		pyo_files_path.Add(percorso)
+		tvPythonFiles.Nodes(0).Nodes.Add(IO.Path.GetFileName(percorso))
 	End Sub
 
 #End Region
@@ -847,6 +1254,29 @@ Partial Public Class procedura_guidata
 			visualizzaMsgErrore(My.Resources.sendErrZGPRS)
 		End Try
 
+	End Sub
+
+	''' <summary>
+	''' Reads the module's files into App\custom (Timer3); readDeviceConf then moves them to the
+	''' folder of the module's type.
+	''' </summary>
+	Private Sub getFromZGPRS(ByRef pbBar As System.Windows.Forms.ProgressBar)
+		Try
+			p = IO.Path.Combine(IO.Path.Combine(IO.Path.GetDirectoryName(inifile), "App"), "custom")
+			IO.Directory.CreateDirectory(p)
+			pBarDwn = pbBar
+			stFSM_get = 1
+			Timer3.Start()
+		Catch ex As Exception
+			visualizzaMsgErrore(My.Resources.nonCaricaFiles)
+		End Try
+	End Sub
+
+	''' <summary>
+	''' Stops a send: the next tick of Timer2 or Timer4 closes the port and returns to page 8.
+	''' </summary>
+	Private Sub btnStopFwb_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStopFwb.Click
+		stFSM_dwn = 30
 	End Sub
 
 #End Region

@@ -13,6 +13,7 @@ namespace EasySetup
             { "EasyS312A", () => new EasyS312A.Procedura_guidata() },
             { "EasyZ8TC", () => new EasyZ8TC.Procedura_guidata() },
             { "EasyZC24DO", () => { var f = new EasyZC24DO.Procedura_guidata(); f.EasySetupInit(); return f; } },
+            { "EasyZGPRS", () => new Easy_Z_GPRS.procedura_guidata() },
             { "EasyMyAlarm2", () => { var f = new Easy_MyAlarm2.procedura_guidata(); f.EasySetupInit(); return f; } },
             { "EasyAlriVan", () => { var f = new Easy_AlriVan.procedura_guidata(); f.EasySetupInit(); return f; } },
             { "EasyZ113", () => new EasyZ113.Procedura_guidata() },
