@@ -6,7 +6,7 @@ set -e
 here=$(cd "$(dirname "$0")" && pwd)
 table=$1; n=${2:-0}; addr=${3:-1}; save=$4
 [ -f "$here/build/libptyshim.so" ] || { mkdir -p "$here/build"; gcc -shared -fPIC -O2 -o "$here/build/libptyshim.so" "$here/ptyshim.c" -ldl; }
-python3 "$here/modbus_slave.py" --table "$table" --link "/dev/ttyUSB$n" --address "$addr" ${save:+--save "$save"} &
+python3 "$here/modbus_slave.py" --table "$table" --link "/dev/ttyUSB$n" --address "$addr" ${save:+--save "$save"} >"$here/build/slave$n.log" 2>&1 &
 pid=$!
 i=0; while [ ! -e "/dev/ttyUSB$n" ] && [ $i -lt 50 ]; do sleep 0.1; i=$((i+1)); done
 echo "pid $pid"

@@ -7,7 +7,7 @@ set -e
 here=$(cd "$(dirname "$0")" && pwd)
 n=${1:-7}; files=$2; save=$3
 [ -f "$here/build/libptyshim.so" ] || { mkdir -p "$here/build"; gcc -shared -fPIC -O2 -o "$here/build/libptyshim.so" "$here/ptyshim.c" -ldl; }
-python3 "$here/modem_zgprs.py" --link "/dev/ttyUSB$n" ${files:+--files "$files"} ${save:+--save "$save"} &
+python3 "$here/modem_zgprs.py" --link "/dev/ttyUSB$n" ${files:+--files "$files"} ${save:+--save "$save"} >"$here/build/modem$n.log" 2>&1 &
 pid=$!
 i=0; while [ ! -e "/dev/ttyUSB$n" ] && [ $i -lt 50 ]; do sleep 0.1; i=$((i+1)); done
 echo "pid $pid"
