@@ -12,53 +12,18 @@ using Timer = System.Windows.Forms.Timer;
 
 namespace CSTests
 {
-    /// <summary>
-    /// Il sostituto dell'unita' MyAlarm2 (stubs/myalarm2_slave.py, con la casella dei comandi a 9000) su /dev/ttyUSB8,
-    /// con la tabella stubs/devices/006.regs o una sua variante; Registro legge la tabella salvata dopo le scritture.
-    /// </summary>
-    sealed class UnitaMyAlarm2 : IDisposable
-    {
-        public readonly string Porta = "/dev/ttyUSB8";
-        public readonly string Tabella = Path.GetTempFileName();
-        readonly string salvataggio = Path.GetTempFileName();
-        readonly Process processo;
-
-        public UnitaMyAlarm2(Dictionary<int, int> modifiche = null)
-        {
-            var righe = File.ReadAllLines(Path.Combine(Dispositivo.Radice, "stubs", "devices", "006.regs")).ToList();
-            if (modifiche != null) righe.AddRange(modifiche.Select(m => m.Key + " " + m.Value));
-            File.WriteAllLines(Tabella, righe);
-            processo = Process.Start(new ProcessStartInfo("python3", string.Format("\"{0}\" --table \"{1}\" --link {2} --save \"{3}\"",
-                Path.Combine(Dispositivo.Radice, "stubs", "myalarm2_slave.py"), Tabella, Porta, salvataggio)) { UseShellExecute = false });
-            for (int i = 0; i < 100 && (!File.Exists(Porta) || new FileInfo(salvataggio).Length == 0); i++)
-                Thread.Sleep(50);
-        }
-
-        public int Registro(int indirizzo)
-        {
-            foreach (string riga in File.ReadAllLines(salvataggio))
-            {
-                string[] campi = riga.Split(' ');
-                if (int.Parse(campi[0]) == indirizzo) return int.Parse(campi[1]);
-            }
-            return -1;
-        }
-
-        public void Dispose()
-        {
-            if (!processo.HasExited)
-            {
-                Process.Start("kill", processo.Id.ToString()).WaitForExit();
-                processo.WaitForExit(3000);
-            }
-            File.Delete(salvataggio);
-            File.Delete(Tabella);
-        }
-    }
-
     public class EasyMyAlarm2Tests : IDisposable
     {
         procedura_guidata f;
+
+        /// <summary>
+        /// Il sostituto dell'unita' MyAlarm2 (stubs/myalarm2_slave.py, con la casella dei comandi a 9000) su /dev/ttyUSB8,
+        /// con la tabella stubs/devices/006.regs e le modifiche date.
+        /// </summary>
+        static Dispositivo UnitaMyAlarm2(Dictionary<int, int> modifiche = null)
+        {
+            return new Dispositivo("006.regs", 8, 1, "myalarm2_slave.py", (modifiche ?? new Dictionary<int, int>()).Select(m => m.Key + " " + m.Value).ToArray());
+        }
         static readonly Dictionary<string, int> mappa = File.ReadAllLines(Path.Combine(Dispositivo.Radice, "006_EasyMyAlarm2", "src", "default", "reg_modbus_myalarm2.csv"))
             .Concat(File.ReadAllLines(Path.Combine(Dispositivo.Radice, "006_EasyMyAlarm2", "src", "default", "controlli_myalarm2.csv")))
             .Where(r => !r.StartsWith("#")).Select(r => r.Split(';')).ToDictionary(c => c[0], c => int.Parse(c[1]));
@@ -158,7 +123,7 @@ namespace CSTests
         [Fact]
         public void RicercaManuale_PortaScelta()
         {
-            using (var u = new UnitaMyAlarm2())
+            using (var u = UnitaMyAlarm2())
             {
                 Avvia();
                 Clic("btnAvanti");
@@ -257,7 +222,7 @@ namespace CSTests
         public void LeggeEScriveLaConfigurazioneDellUnita()
         {
             int tel = mappa["PhoneContact"];
-            using (var u = new UnitaMyAlarm2(new Dictionary<int, int> { { tel, 3 }, { tel + 2, 0x2B33 }, { tel + 3, 0x3933 } }))
+            using (var u = UnitaMyAlarm2(new Dictionary<int, int> { { tel, 3 }, { tel + 2, 0x2B33 }, { tel + 3, 0x3933 } }))
             {
                 Avvia();
                 Connetti();
@@ -329,7 +294,7 @@ namespace CSTests
         [Fact]
         public void Test_LetturaDalVivoEAzioni()
         {
-            using (var u = new UnitaMyAlarm2())
+            using (var u = UnitaMyAlarm2())
             {
                 Avvia();
                 Connetti();
@@ -359,7 +324,7 @@ namespace CSTests
         public void RubricaSim()
         {
             string file = Path.Combine(Path.GetTempPath(), "rubrica006.mySIM");
-            using (var u = new UnitaMyAlarm2())
+            using (var u = UnitaMyAlarm2())
             {
                 try
                 {
@@ -398,7 +363,7 @@ namespace CSTests
             dati[520184] = 0xAC; dati[520185] = 0x09;
             File.WriteAllBytes(bin, dati);
             File.WriteAllBytes(sbagliato, dati);
-            using (var u = new UnitaMyAlarm2())
+            using (var u = UnitaMyAlarm2())
             {
                 Avvia();
                 Clic("btnAvanti");
@@ -458,14 +423,14 @@ namespace CSTests
         [Fact]
         public void Ricerca_IDoFirmwareSbagliati_UnitaMuta()
         {
-            using (var u = new UnitaMyAlarm2(new Dictionary<int, int> { { 1, 2475 } }))
+            using (var u = UnitaMyAlarm2(new Dictionary<int, int> { { 1, 2475 } }))
             {
                 Avvia();
                 var testi = Cerca();
                 Assert.Equal(1, Stato);
                 Assert.True(testi.Any(t => t.Contains("too old")), string.Join("|", testi));
             }
-            using (var u = new UnitaMyAlarm2())
+            using (var u = UnitaMyAlarm2())
             {
                 Avvia();
                 Connetti();
@@ -480,7 +445,7 @@ namespace CSTests
         [Fact]
         public void PuliziaLog_ChiudeIlWizard()
         {
-            using (var u = new UnitaMyAlarm2())
+            using (var u = UnitaMyAlarm2())
             {
                 Avvia();
                 Connetti();
@@ -494,7 +459,7 @@ namespace CSTests
         [Fact]
         public void RicercaAutomatica_TrovaLUnita_eStop()
         {
-            using (var u = new UnitaMyAlarm2())
+            using (var u = UnitaMyAlarm2())
             {
                 Avvia();
                 var testi = Cerca();

@@ -13,58 +13,21 @@ using Timer = System.Windows.Forms.Timer;
 namespace CSTests
 {
     /// <summary>
-    /// Il sostituto dell'unita' Z-GPRS2 / MyAlarm2 (stubs/myalarm2_slave.py, con la casella dei comandi a 9000) su /dev/ttyUSB9,
-    /// con la tabella stubs/devices/007.regs (Z-GPRS2) e le righe date in piu' (l'ultima vince); Registro legge la tabella
-    /// salvata dopo le scritture.
-    /// </summary>
-    sealed class UnitaAlriVan : IDisposable
-    {
-        public const string Porta = "/dev/ttyUSB9";
-        public static readonly string[] MyAlarm2 = { "0 0x4D01", "1 2474" };
-        readonly string tabella = Path.GetTempFileName();
-        readonly string salvataggio = Path.GetTempFileName();
-        readonly Process processo;
-
-        public UnitaAlriVan(params string[] righe) : this(1, righe) { }
-
-        /// <param name="indirizzo">id Modbus del sostituto: con un id diverso da 1 l'unita' non risponde al programma</param>
-        public UnitaAlriVan(int indirizzo, params string[] righe)
-        {
-            File.WriteAllLines(tabella, File.ReadAllLines(Path.Combine(Dispositivo.Radice, "stubs", "devices", "007.regs")).Concat(righe));
-            processo = Process.Start(new ProcessStartInfo("python3", string.Format("\"{0}\" --table \"{1}\" --link {2} --save \"{3}\" --address {4}",
-                Path.Combine(Dispositivo.Radice, "stubs", "myalarm2_slave.py"), tabella, Porta, salvataggio, indirizzo)) { UseShellExecute = false });
-            for (int i = 0; i < 100 && (!File.Exists(Porta) || new FileInfo(salvataggio).Length == 0); i++)
-                Thread.Sleep(50);
-        }
-
-        public int Registro(int indirizzo)
-        {
-            foreach (string riga in File.ReadAllLines(salvataggio))
-            {
-                string[] campi = riga.Split(' ');
-                if (int.Parse(campi[0]) == indirizzo) return int.Parse(campi[1]);
-            }
-            return -1;
-        }
-
-        public void Dispose()
-        {
-            if (!processo.HasExited)
-            {
-                Process.Start("kill", processo.Id.ToString()).WaitForExit();
-                processo.WaitForExit(3000);
-            }
-            File.Delete(salvataggio);
-            File.Delete(tabella);
-        }
-    }
-
-    /// <summary>
     /// Easy AlriVan (007): la procedura guidata come la crea il suo avvio, contro il sostituto dell'unita' su /dev/ttyUSB9.
     /// </summary>
     public class EasyAlriVanTests : IDisposable
     {
         procedura_guidata f;
+
+        /// <summary>
+        /// Il sostituto dell'unita' Z-GPRS2 / MyAlarm2 (stubs/myalarm2_slave.py, con la casella dei comandi a 9000) su
+        /// /dev/ttyUSB9, con la tabella stubs/devices/007.regs (Z-GPRS2) e le righe date in piu' (l'ultima vince); con un id
+        /// diverso da 1 l'unita' non risponde al programma.
+        /// </summary>
+        static Dispositivo UnitaAlriVan(params string[] righe) { return UnitaAlriVan(1, righe); }
+        static Dispositivo UnitaAlriVan(int indirizzo, params string[] righe) { return new Dispositivo("007.regs", 9, indirizzo, "myalarm2_slave.py", righe); }
+        const string Porta = "/dev/ttyUSB9";
+        static readonly string[] MyAlarm2 = { "0 0x4D01", "1 2474" };
         readonly string cartella = Path.Combine(Path.GetTempPath(), "alrivan" + Guid.NewGuid().ToString("N"));
         static readonly Dictionary<string, int> mappa = File.ReadAllLines(Path.Combine(Dispositivo.Radice, "006_EasyMyAlarm2", "src", "default", "reg_modbus_myalarm2.csv"))
             .Concat(File.ReadAllLines(Path.Combine(Dispositivo.Radice, "006_EasyMyAlarm2", "src", "default", "controlli_myalarm2.csv")))
@@ -210,7 +173,7 @@ namespace CSTests
             Dispositivo_(zgprs2);
             Cerca(zgprs2);
             Assert.Equal(zgprs2 ? 5 : 6, Stato);
-            Assert.Equal(UnitaAlriVan.Porta, Campo<string>("com"));
+            Assert.Equal(Porta, Campo<string>("com"));
             Clic(app);
             Assert.Equal(8, Stato);
         }
@@ -240,7 +203,7 @@ namespace CSTests
         [Fact]
         public void Ricerca_Stop_FuoriLinea()
         {
-            using (var u = new UnitaAlriVan())
+            using (var u = UnitaAlriVan())
             {
                 Avvia();
                 Dispositivo_(true);
@@ -253,7 +216,7 @@ namespace CSTests
                 var testi = Cerca(true);
                 Assert.Equal(5, Stato);
                 Messaggio(testi, "Z-GPRS2 found");
-                Assert.Equal(UnitaAlriVan.Porta, Campo<string>("com"));
+                Assert.Equal(Porta, Campo<string>("com"));
                 Assert.Equal("Connected Z-GPRS2 FW:2497", Campo<TextBox>("txtStato").Text);
                 Assert.True(Campo<Button>("btnSendStrum").Enabled);
                 Clic("btnIndietro");
@@ -270,7 +233,7 @@ namespace CSTests
         public void Ricerca_IdentitaEFirmware()
         {
             // MyAlarm2 quando si cerca un Z-GPRS2: nessuna unita'
-            using (var u = new UnitaAlriVan(UnitaAlriVan.MyAlarm2))
+            using (var u = UnitaAlriVan(MyAlarm2))
             {
                 Avvia();
                 Dispositivo_(true);
@@ -279,13 +242,13 @@ namespace CSTests
                 Messaggio(testi, "No unit found");
             }
             // firmware piu' vecchio o piu' nuovo di quello che la configurazione richiede
-            using (var u = new UnitaAlriVan("1 2496"))
+            using (var u = UnitaAlriVan("1 2496"))
             {
                 var testi = Cerca(true);
                 Assert.Equal(2, Stato);
                 Messaggio(testi, "required build: 2497");
             }
-            using (var u = new UnitaAlriVan("1 2498"))
+            using (var u = UnitaAlriVan("1 2498"))
             {
                 var testi = Cerca(true);
                 Assert.Equal(2, Stato);
@@ -421,7 +384,7 @@ namespace CSTests
         public void ScriviELeggiUnita()
         {
             // l'ultimo registro del ventesimo indirizzo e-mail (20 x 26 registri) scritto da prima
-            using (var u = new UnitaAlriVan((mappa["MailContact"] + 20 * 26 - 1) + " 0x4141"))
+            using (var u = UnitaAlriVan((mappa["MailContact"] + 20 * 26 - 1) + " 0x4141"))
             {
                 InLinea(true, "ButtonAvanzata_zgprs2");
                 Assert.Empty(Finestre.ConDialoghi(() => Clic("btnNuovaCfg")));
@@ -468,12 +431,12 @@ namespace CSTests
         [Fact]
         public void UnitaCheNonRisponde()
         {
-            using (var u = new UnitaAlriVan())
+            using (var u = UnitaAlriVan())
             {
                 InLinea(true, "ButtonAvanzata_zgprs2");
             }
             // l'unita' trovata ora tace (risponde a un altro id)
-            using (var u = new UnitaAlriVan(2))
+            using (var u = UnitaAlriVan(2))
             {
                 Clic("btnReadCfg");
                 var testi = Finestre.ConDialoghi(() => Clic("btnLoadStrum"));
@@ -691,7 +654,7 @@ namespace CSTests
         [Fact]
         public void TestDalVivo()
         {
-            using (var u = new UnitaAlriVan(UnitaAlriVan.MyAlarm2))
+            using (var u = UnitaAlriVan(MyAlarm2))
             {
                 Test(false);
                 Assert.Equal(new DateTime(2024, 6, 15, 10, 30, 5), Campo<DateTimePicker>("dateTimeRTC").Value);
@@ -719,11 +682,11 @@ namespace CSTests
         [Fact]
         public void TestDalVivo_UnitaCheNonRisponde()
         {
-            using (var u = new UnitaAlriVan())
+            using (var u = UnitaAlriVan())
             {
                 InLinea(true, "ButtonAvanzata_zgprs2");
             }
-            using (var u = new UnitaAlriVan(2))
+            using (var u = UnitaAlriVan(2))
             {
                 var testi = Finestre.ConDialoghi(() => Clic("btnTestCfg"));
                 Messaggio(testi, "no answer from the unit");
@@ -735,7 +698,7 @@ namespace CSTests
         [Fact]
         public void AzioniDiTest()
         {
-            using (var u = new UnitaAlriVan(UnitaAlriVan.MyAlarm2))
+            using (var u = UnitaAlriVan(MyAlarm2))
             {
                 Test(false);
                 Campo<DateTimePicker>("dateTimeTestSet").Value = new DateTime(2025, 3, 5, 14, 7, 9);
@@ -753,7 +716,7 @@ namespace CSTests
                 Campo<Timer>("timerTest").Stop();
             }
             // Z-GPRS2: le uscite hanno l'altro comando
-            using (var u = new UnitaAlriVan())
+            using (var u = UnitaAlriVan())
             {
                 f.Dispose();
                 Test(true);
@@ -766,7 +729,7 @@ namespace CSTests
         [Fact]
         public void PuliziaDelLog_ChiudeIlProgramma()
         {
-            using (var u = new UnitaAlriVan(UnitaAlriVan.MyAlarm2))
+            using (var u = UnitaAlriVan(MyAlarm2))
             {
                 Test(false);
                 var testi = Finestre.ConDialoghi(() =>
@@ -787,7 +750,7 @@ namespace CSTests
         {
             string esporta = Path.Combine(cartella, "rubrica.mySIM"), importa = Path.Combine(cartella, "nuovi.mySIM");
             File.WriteAllLines(importa, new[] { "+39444", "+39555" });
-            using (var u = new UnitaAlriVan(UnitaAlriVan.MyAlarm2))
+            using (var u = UnitaAlriVan(MyAlarm2))
             {
                 InLinea(false, "ButtonAvanzata_myalarm2");
                 Pagina(37);
@@ -823,7 +786,7 @@ namespace CSTests
             dati[0] = 0x12; dati[1] = 0x34;
             dati[520184] = 2474 & 0xFF; dati[520185] = 2474 >> 8;
             File.WriteAllBytes(bin, dati);
-            using (var u = new UnitaAlriVan(UnitaAlriVan.MyAlarm2))
+            using (var u = UnitaAlriVan(MyAlarm2))
             {
                 Avvia();
                 Dispositivo_(false);

@@ -19,6 +19,7 @@ namespace CSTests
     {
         public readonly string Porta;
         readonly string salvataggio = Path.GetTempFileName();
+        readonly string tabellaModificata = Path.GetTempFileName();
         readonly Process processo;
 
         public static string Radice
@@ -30,12 +31,19 @@ namespace CSTests
             }
         }
 
-        public Dispositivo(string tabella, int n = 0, int indirizzo = 1)
+        /// <param name="stub">il sostituto in stubs/ (myalarm2_slave.py per le unita' MyAlarm2)</param>
+        /// <param name="righe">righe aggiunte in fondo alla tabella (l'ultima vince)</param>
+        public Dispositivo(string tabella, int n = 0, int indirizzo = 1, string stub = "modbus_slave.py", params string[] righe)
         {
             Porta = "/dev/ttyUSB" + n;
             string file = File.Exists(tabella) ? tabella : Path.Combine(Radice, "stubs", "devices", tabella);
+            if (righe.Length > 0)
+            {
+                File.WriteAllLines(tabellaModificata, File.ReadAllLines(file).Concat(righe));
+                file = tabellaModificata;
+            }
             processo = Process.Start(new ProcessStartInfo("python3", string.Format("\"{0}\" --table \"{1}\" --link {2} --address {3} --save \"{4}\"",
-                Path.Combine(Radice, "stubs", "modbus_slave.py"), file, Porta, indirizzo, salvataggio)) { UseShellExecute = false });
+                Path.Combine(Radice, "stubs", stub), file, Porta, indirizzo, salvataggio)) { UseShellExecute = false });
             for (int i = 0; i < 100 && (!File.Exists(Porta) || new FileInfo(salvataggio).Length == 0); i++)
                 Thread.Sleep(50);
         }
@@ -59,6 +67,7 @@ namespace CSTests
                 processo.WaitForExit(3000);
             }
             File.Delete(salvataggio);
+            File.Delete(tabellaModificata);
         }
     }
 }
