@@ -30,10 +30,7 @@ namespace CSTests
 
         public EasyMyAlarm2Tests()
         {
-            // Il programma cerca default/ accanto all'eseguibile, che qui e' l'host dei test.
-            string d = Path.Combine(Application.StartupPath, "default");
-            if (!Directory.Exists(d) || new FileInfo(d).Attributes.HasFlag(FileAttributes.ReparsePoint))
-                Process.Start("ln", "-sfn \"" + Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "default") + "\" \"" + d + "\"").WaitForExit();
+            Dispositivo.CollegaDefault();
         }
 
         public void Dispose()

@@ -36,11 +36,7 @@ namespace CSTests
         public EasyAlriVanTests()
         {
             Directory.CreateDirectory(cartella);
-            // Il programma cerca default/ accanto all'eseguibile, che qui e' l'host dei test.
-            string d = Path.Combine(Application.StartupPath, "default");
-            string origine = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "default");
-            if (!File.Exists(Path.Combine(d, "parametriZGPRS2.xml")) || !File.Exists(Path.Combine(d, "default.advanced_zgprs2_en")))
-                Process.Start("ln", "-sfn \"" + origine + "\" \"" + d + "\"").WaitForExit();
+            Dispositivo.CollegaDefault();
         }
 
         public void Dispose()

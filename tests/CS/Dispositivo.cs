@@ -3,7 +3,9 @@ using System.Diagnostics;
 using System.IO;
 using System.Linq;
 using System.Reflection;
+using System.Runtime.InteropServices;
 using System.Threading;
+using System.Windows.Forms;
 using Xunit;
 
 // I test non girano in parallelo: condividono le porte /dev/ttyUSB<N> e lo schermo.
@@ -61,13 +63,37 @@ namespace CSTests
 
         public void Dispose()
         {
-            if (!processo.HasExited)
-            {
-                Process.Start("kill", processo.Id.ToString()).WaitForExit();
-                processo.WaitForExit(3000);
-            }
+            Termina(processo);
             File.Delete(salvataggio);
             File.Delete(tabellaModificata);
+        }
+
+        // Segnali e collegamenti con le chiamate di sistema: un processo "kill" o "ln" per ognuno, a centinaia in una
+        // esecuzione, a volte fa cadere l'host dei test sotto Mono.
+        [DllImport("libc")] static extern int kill(int pid, int sig);
+        [DllImport("libc")] static extern int symlink(string origine, string collegamento);
+        [DllImport("libc")] static extern int unlink(string percorso);
+
+        /// <summary>Ferma un sostituto con SIGTERM (toglie il suo collegamento /dev/ttyUSB&lt;n&gt; e salva) e ne attende la fine.</summary>
+        public static void Termina(Process p)
+        {
+            if (!p.HasExited)
+            {
+                kill(p.Id, 15);
+                p.WaitForExit(3000);
+            }
+            p.Dispose();
+        }
+
+        /// <summary>
+        /// I programmi cercano default/ accanto all'eseguibile, che qui e' l'host dei test: lo si collega a default/
+        /// dell'uscita dei test, dove le parti copiano i loro file.
+        /// </summary>
+        public static void CollegaDefault()
+        {
+            string d = Path.Combine(Application.StartupPath, "default");
+            unlink(d);
+            symlink(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "default"), d);
         }
     }
 }

@@ -889,10 +889,7 @@ Public Class EasyZGPRSTests
         End Function
 
         Public Sub Dispose() Implements IDisposable.Dispose
-            If Not mProcesso.HasExited Then
-                Process.Start("kill", mProcesso.Id.ToString()).WaitForExit()
-                mProcesso.WaitForExit(3000)
-            End If
+            Dispositivo.Termina(mProcesso)
         End Sub
     End Class
 

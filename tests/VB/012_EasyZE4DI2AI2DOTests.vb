@@ -170,7 +170,7 @@ Public Class EasyZE4DI2AI2DOTests
         Dim collegamenti As List(Of String) = Enumerable.Range(0, 10).Select(Function(i) "/dev/ttyUSB" & N & "-012-" & i).ToList()
         Dim togli As Action = Sub() collegamenti.ForEach(Sub(l) File.Delete(l))
         For Each l As String In collegamenti
-            Process.Start("ln", "-sf /dev/null " & l).WaitForExit()
+            Dispositivo.Collega("/dev/null", l)
         Next
         Try
             ' La scelta manuale: si sceglie la porta del modulo, poi la procedura legge da quella.
@@ -191,7 +191,7 @@ Public Class EasyZE4DI2AI2DOTests
 
             ' Annullata la scelta, si torna alla pagina 1.
             For Each l As String In collegamenti
-                Process.Start("ln", "-sf /dev/null " & l).WaitForExit()
+                Dispositivo.Collega("/dev/null", l)
             Next
             Clic("ButtonHome", "btnStartConfigurazione")
             testi = Rispondi(Sub()

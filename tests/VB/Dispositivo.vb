@@ -45,11 +45,33 @@ Public Class Dispositivo
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        If Not mProcesso.HasExited Then
-            Process.Start("kill", mProcesso.Id.ToString()).WaitForExit()
-            mProcesso.WaitForExit(3000)
-        End If
+        Termina(mProcesso)
         File.Delete(mSalvataggio)
+    End Sub
+
+    ' Segnali e collegamenti con le chiamate di sistema: un processo "kill" o "ln" per ognuno, a centinaia in una
+    ' esecuzione, a volte fa cadere l'host dei test sotto Mono.
+    Private Declare Function kill Lib "libc" (ByVal pid As Integer, ByVal sig As Integer) As Integer
+    Private Declare Function symlink Lib "libc" (ByVal origine As String, ByVal collegamento As String) As Integer
+    Private Declare Function unlink Lib "libc" (ByVal percorso As String) As Integer
+
+    ''' <summary>
+    ''' Ferma un sostituto con SIGTERM (toglie il suo collegamento /dev/ttyUSB&lt;n&gt; e salva) e ne attende la fine.
+    ''' </summary>
+    Public Shared Sub Termina(ByVal p As Process)
+        If Not p.HasExited Then
+            kill(p.Id, 15)
+            p.WaitForExit(3000)
+        End If
+        p.Dispose()
+    End Sub
+
+    ''' <summary>
+    ''' Crea (o rifa') il collegamento simbolico collegamento -&gt; origine.
+    ''' </summary>
+    Public Shared Sub Collega(ByVal origine As String, ByVal collegamento As String)
+        unlink(collegamento)
+        symlink(origine, collegamento)
     End Sub
 
 End Class
