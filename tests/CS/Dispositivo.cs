@@ -23,6 +23,7 @@ namespace CSTests
         readonly string salvataggio = Path.GetTempFileName();
         readonly string tabellaModificata = Path.GetTempFileName();
         readonly Process processo;
+        bool fermato;
 
         public static string Radice
         {
@@ -63,6 +64,8 @@ namespace CSTests
 
         public void Dispose()
         {
+            if (fermato) return;
+            fermato = true;
             Termina(processo);
             File.Delete(salvataggio);
             File.Delete(tabellaModificata);

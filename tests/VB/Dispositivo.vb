@@ -13,6 +13,7 @@ Public Class Dispositivo
     Public ReadOnly Porta As String
     Private ReadOnly mSalvataggio As String = Path.GetTempFileName()
     Private ReadOnly mProcesso As Process
+    Private mFermato As Boolean
 
     Public Shared ReadOnly Property Radice() As String
         Get
@@ -45,6 +46,8 @@ Public Class Dispositivo
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        If mFermato Then Return
+        mFermato = True
         Termina(mProcesso)
         File.Delete(mSalvataggio)
     End Sub
