@@ -21,7 +21,7 @@ namespace CSTests
         public EasyZ8TCTests()
         {
             Directory.CreateDirectory(cartella);
-            Procedura_guidata.default_ini = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "default.z8tc");
+            Procedura_guidata.default_ini = Path.Combine(Dispositivo.Uscita, "default.z8tc");
             f = new Procedura_guidata();
             f.inifile = Path.Combine(cartella, "Easy_Z_8TC.ini");
             f.Show();

@@ -356,7 +356,7 @@ namespace CSTests
             FuoriLinea(true, "ButtonAvanzata_zgprs2");
             // un file del MyAlarm2 (la radice nomina l'altro modello) e uno che non e' XML
             string myalarm2 = Path.Combine(cartella, "a.advanced_zgprs2");
-            File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "default", "default.advanced_myAlarm2_en"), myalarm2);
+            File.Copy(Path.Combine(Dispositivo.Uscita, "default", "default.advanced_myAlarm2_en"), myalarm2);
             string rotto = Path.Combine(cartella, "b.advanced_zgprs2");
             File.WriteAllText(rotto, "non e' una configurazione");
             foreach (string file in new[] { myalarm2, rotto })

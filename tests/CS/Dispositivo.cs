@@ -34,6 +34,12 @@ namespace CSTests
             }
         }
 
+        /// <summary>La cartella dei test compilati (l'host dei test sta altrove).</summary>
+        public static string Uscita
+        {
+            get { return Path.GetDirectoryName(typeof(Dispositivo).Assembly.Location); }
+        }
+
         /// <param name="stub">il sostituto in stubs/ (myalarm2_slave.py per le unita' MyAlarm2)</param>
         /// <param name="righe">righe aggiunte in fondo alla tabella (l'ultima vince)</param>
         public Dispositivo(string tabella, int n = 0, int indirizzo = 1, string stub = "modbus_slave.py", params string[] righe)
@@ -96,7 +102,7 @@ namespace CSTests
         {
             string d = Path.Combine(Application.StartupPath, "default");
             unlink(d);
-            symlink(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "default"), d);
+            symlink(Path.Combine(Uscita, "default"), d);
         }
     }
 }
