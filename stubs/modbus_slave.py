@@ -97,6 +97,27 @@ class Slave:
         return with_crc(bytes([self.address, fc | 0x80, code]))
 
 
+def open_link(link, save):
+    """Opens a raw pty linked as link and returns its master side; SIGTERM/SIGINT save, remove the link and exit."""
+    master, slave_fd = pty.openpty()
+    tty.setraw(slave_fd)
+    tty.setraw(master)
+    if os.path.lexists(link):
+        os.remove(link)
+    os.symlink(os.ttyname(slave_fd), link)
+
+    def stop(*_):
+        save()
+        if os.path.islink(link):
+            os.remove(link)
+        sys.exit(0)
+
+    signal.signal(signal.SIGTERM, stop)
+    signal.signal(signal.SIGINT, stop)
+    save()
+    return master
+
+
 def main():
     ap = argparse.ArgumentParser()
     ap.add_argument("--table", required=True)
@@ -105,22 +126,7 @@ def main():
     ap.add_argument("--save")
     args = ap.parse_args()
     slave = Slave(load_table(args.table), args.address, args.save)
-    master, slave_fd = pty.openpty()
-    tty.setraw(slave_fd)
-    tty.setraw(master)
-    if os.path.lexists(args.link):
-        os.remove(args.link)
-    os.symlink(os.ttyname(slave_fd), args.link)
-
-    def stop(*_):
-        slave.write_save()
-        if os.path.islink(args.link):
-            os.remove(args.link)
-        sys.exit(0)
-
-    signal.signal(signal.SIGTERM, stop)
-    signal.signal(signal.SIGINT, stop)
-    slave.write_save()
+    master = open_link(args.link, slave.write_save)
     buf, last = bytearray(), time.monotonic()
     while True:
         ready, _, _ = select.select([master], [], [], 0.05)

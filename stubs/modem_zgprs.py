@@ -9,7 +9,9 @@ every change (files/<name>, stato.txt) and on exit.
 
   modem_zgprs.py --link /dev/ttyUSB7 [--files DIR] [--save DIR]
 """
-import argparse, os, pty, select, shutil, signal, sys, time, tty
+import argparse, os, select, shutil, sys, time
+sys.path.insert(0, os.path.dirname(os.path.abspath(__file__)))
+import modbus_slave
 
 BAUDS = (115200, 57600, 38400, 19200, 9600, 4800, 2400, 1200, 300)
 
@@ -149,22 +151,7 @@ def main():
     ap.add_argument("--save")
     args = ap.parse_args()
     modem = Modem(args.files, args.save)
-    master, slave_fd = pty.openpty()
-    tty.setraw(slave_fd)
-    tty.setraw(master)
-    if os.path.lexists(args.link):
-        os.remove(args.link)
-    os.symlink(os.ttyname(slave_fd), args.link)
-
-    def stop(*_):
-        modem.write_save()
-        if os.path.islink(args.link):
-            os.remove(args.link)
-        sys.exit(0)
-
-    signal.signal(signal.SIGTERM, stop)
-    signal.signal(signal.SIGINT, stop)
-    modem.write_save()
+    master = modbus_slave.open_link(args.link, modem.write_save)
     buf, last = bytearray(), time.monotonic()
     while True:
         ready, _, _ = select.select([master], [], [], 0.5)
