@@ -1858,7 +1858,10 @@ Partial Class Procedura_guidata
         'btnTestCfg
         '
         resources.ApplyResources(Me.btnTestCfg, "btnTestCfg")
+        Me.btnTestCfg.BackColor = Color.LightSkyBlue
+        Me.btnTestCfg.Cursor = Cursors.Hand
         Me.btnTestCfg.Name = "btnTestCfg"
+        Me.btnTestCfg.UseVisualStyleBackColor = False
         '
         'TabPage28
         '
@@ -3063,12 +3066,18 @@ Partial Class Procedura_guidata
         'btnSelZE4DI2AI2DO
         '
         resources.ApplyResources(Me.btnSelZE4DI2AI2DO, "btnSelZE4DI2AI2DO")
+        Me.btnSelZE4DI2AI2DO.BackColor = Color.LightSkyBlue
+        Me.btnSelZE4DI2AI2DO.Cursor = Cursors.Hand
         Me.btnSelZE4DI2AI2DO.Name = "btnSelZE4DI2AI2DO"
+        Me.btnSelZE4DI2AI2DO.UseVisualStyleBackColor = False
         '
         'btnSelZE2AI
         '
         resources.ApplyResources(Me.btnSelZE2AI, "btnSelZE2AI")
+        Me.btnSelZE2AI.BackColor = Color.LightSkyBlue
+        Me.btnSelZE2AI.Cursor = Cursors.Hand
         Me.btnSelZE2AI.Name = "btnSelZE2AI"
+        Me.btnSelZE2AI.UseVisualStyleBackColor = False
         '
         'Label66
         '

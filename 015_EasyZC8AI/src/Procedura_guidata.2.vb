@@ -289,6 +289,7 @@ Partial Public Class Procedura_guidata
         Catch Exc As Exception
             ' This also catches errors raised by loadCfgFromFile, such as a missing key or an
             ' out-of-range value.
+            enChange = True
             visualizzaMsgErrore(My.Resources.Resources.ErrLoadFile, Exc)
 
 

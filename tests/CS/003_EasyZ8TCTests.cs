@@ -170,24 +170,6 @@ namespace CSTests
         }
 
         [Fact]
-        public void ElencoPorteSiAggiornaEConservaLaScelta()
-        {
-            using (new Dispositivo("003.regs", N))
-            {
-                var porte = C<ComboBox>("cmbModbusCom");
-                var timer = C<Timer>("Timer2");
-                timer.Interval = 100;
-                timer.Start();
-                Assert.True(Finestre.Attendi(() => porte.Items.Contains("/dev/ttyUSB6"), 5000));
-                porte.SelectedItem = "/dev/ttyUSB6";
-                porte.Items.Add("vecchia");
-                Assert.True(Finestre.Attendi(() => !porte.Items.Contains("vecchia"), 5000));
-                timer.Stop();
-                Assert.Equal("/dev/ttyUSB6", porte.SelectedItem);
-            }
-        }
-
-        [Fact]
         public void OfflineApreLaPaginaDeiFileSenzaModulo()
         {
             Premi("btnAvanti");

@@ -389,9 +389,15 @@ namespace CSTests
                 f.inifile = ini;
                 clsINI.INI_SCRIVI(ini, "GENERAL", "UPDATE", Path.Combine(Dispositivo.Radice, "stubs", "update", "006.xml"));
                 clsINI.INI_SCRIVI(ini, "GENERAL", "UPDATE-NAME", "EasyMyAlarm2");
-                var testi = Rispondi(() => Campo<ToolStripMenuItem>("LinguaToolStripMenuItem1").PerformClick(), m => { var b = Tutti(m).OfType<Button>().FirstOrDefault(x => x.Name == "btnOK"); if (b != null) b.PerformClick(); });
+                // scelto l'italiano: resta nell'ini
+                var testi = Rispondi(() => Campo<ToolStripMenuItem>("LinguaToolStripMenuItem1").PerformClick(), m =>
+                {
+                    var l = Tutti(m).OfType<ComboBox>().FirstOrDefault(x => x.Name == "cmbL");
+                    if (l != null) l.SelectedIndex = 0;
+                    var b = Tutti(m).OfType<Button>().FirstOrDefault(x => x.Name == "btnOK"); if (b != null) b.PerformClick();
+                });
                 Assert.Contains(testi, t => t.Contains("next start"));
-                Assert.True("" != clsINI.INI_LEGGI(ini, "GENERAL", "LANGUAGE", ""), string.Join("|", testi));
+                Assert.Equal("it", clsINI.INI_LEGGI(ini, "GENERAL", "LANGUAGE", ""));
                 testi = Finestre.ConDialoghi(() => Campo<ToolStripMenuItem>("controllaAggiornamentoToolStripMenuItem").PerformClick());
                 Assert.Contains(testi, t => t.Contains("up to date"));
                 testi = Finestre.ConDialoghi(() => Campo<ToolStripMenuItem>("infoToolStripMenuItem").PerformClick());

@@ -668,8 +668,9 @@ namespace CSTests
                 Assert.Equal("0000", Campo<TextBox>("textBoxPWTest").Text);
                 Assert.Equal(100, Campo<ProgressBar>("pBarTest").Value);
                 // il timer rilegge dopo 2 s; Indietro lo ferma
+                Campo<TextBox>("textBoxGSMValue").Text = "";
                 Campo<Timer>("timerTest").Start();
-                Assert.True(Finestre.Attendi(() => Campo<ProgressBar>("pBarTest").Value == 0, 3000) || Campo<ProgressBar>("pBarTest").Value == 100);
+                Assert.True(Finestre.Attendi(() => Campo<TextBox>("textBoxGSMValue").Text == "5", 3000));
                 Clic("btnIndietro");
                 Assert.False(Campo<Timer>("timerTest").Enabled);
             }

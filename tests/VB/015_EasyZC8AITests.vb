@@ -215,6 +215,9 @@ Public Class EasyZC8AITests
         Dim testi As List(Of String) = Rispondi(Sub() Clic("btnLoadFile"), nomeFile)
         Assert.Contains("Error loading the file", testi(0))
         Assert.Equal("TabPage28", Pagina())
+        ' Dopo l'errore il tipo d'ingresso aggiorna ancora la pagina.
+        C("cmbIN2tipo").SelectedIndex = 1
+        Assert.True(C("gbIN2").Enabled)
     End Sub
 
     <Fact>
