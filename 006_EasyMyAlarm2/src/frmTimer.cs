@@ -86,6 +86,7 @@ namespace Easy_MyAlarm2
             // The combos have to be filled before readTimer, because findActionCode selects
             // entries in them.
             fillActions();
+            normOpen = normallyOpen == 1;
             readTimer(conf.timers[index]);
 
             // Setting these raises SyncTimeValue and SyncTimeValue2, which copy the value to the
@@ -119,11 +120,15 @@ namespace Easy_MyAlarm2
 
         private void btnOK_Click(object sender, EventArgs e)
         {
-            if (index == 0)
+            try
             {
-                index = conf.timers.Count;
+                saveTimer(index);
             }
-            saveTimer(index);
+            catch (ArgumentOutOfRangeException ex)
+            {
+                EasyUtil.visualizzaMsgErrore(ex.Message, this);
+                return;
+            }
             this.DialogResult = DialogResult.OK;
             this.Close();
         }
@@ -196,7 +201,14 @@ namespace Easy_MyAlarm2
                 NumUpDownStartSecond.Value = d.Second;
 
                 d = EasyUtil.UnixTimestampToDateTime(timer.stop);
-                NumUpDownStopYear.Value = d.Year - 2000;
+                if (d.Year < 2000)
+                {
+                    NumUpDownStopYear.Value = 0;
+                }
+                else
+                {
+                    NumUpDownStopYear.Value = d.Year - 2000;
+                }
                 NumUpDownStopMonth.Value = d.Month;
                 NumUpDownStopDay.Value = d.Day;
                 NumUpDownStopHour.Value = d.Hour;
