@@ -480,6 +480,7 @@ namespace Easy_MyAlarm2
         {
             DataTypes.clsTimerPeriodo t = ((DataTypes.clsTimerPeriodo)(conf.timers[0]));
             int val = 0x4000; //scrivi solo se ci sono variabili loggate
+            t.enabled = false;
 
             // Because | does not short-circuit, checkUsoTimerLogger is evaluated in every case.
             if (ComboBoxEnableLogger.SelectedIndex == 1 | checkUsoTimerLogger())
