@@ -165,10 +165,19 @@ namespace Easy_MyAlarm2
 
             }
         }
+        private bool nessunTimerProtetto()
+        {
+            foreach (DataGridViewRow riga in dataGridViewTimers.SelectedRows)
+            {
+                if (conf.timers[riga.Index].getProtection())
+                    return false;
+            }
+            return true;
+        }
         private void buttonChangeEnableTimer_Click(object sender, EventArgs e)
         {
-            // Protection is checked only on the row at SelectedRows[0], not on every selected row.
-            if (dataGridViewTimers.SelectedRows.Count > 0 && !conf.timers[dataGridViewTimers.SelectedRows[0].Index].getProtection())
+            // Protection is checked on every selected row.
+            if (dataGridViewTimers.SelectedRows.Count > 0 && nessunTimerProtetto())
             {
                 // copio gli indici delle righe selezionate dentro il vettore delle righe selezionate
                 int[] rigaElimina = new int[dataGridViewTimers.SelectedRows.Count];
