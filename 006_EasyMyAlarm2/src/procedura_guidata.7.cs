@@ -54,7 +54,7 @@ namespace Easy_MyAlarm2
             // Slots are scanned from position 1 upwards, and the scan stops as soon as numRes
             // occupied slots have been found. Empty slots after the last used one are therefore
             // never queried. maxSim bounds the scan if the count is never reached.
-            while ((conta < numRes) & (posiz < maxSim))
+            while ((conta < numRes) & (posiz <= maxSim))
             {
                 send[0] = SIM_GET;
                 send[1] = posiz;
