@@ -188,37 +188,37 @@ namespace Easy_MyAlarm2
 
 		private void checkBoxDelta2EseguiComandoAl_CheckedChanged(object sender, EventArgs e)
 		{
-			if (this.checkBoxDelta1EseguiComandoAl.Checked)
+			if (this.checkBoxDelta2EseguiComandoAl.Checked)
 			{
-				this.groupBoxDelta1Azioni.Enabled = true;
+				this.groupBoxDelta2Azioni.Enabled = true;
 			}
 			else
 			{
-				this.groupBoxDelta1Azioni.Enabled = false;
+				this.groupBoxDelta2Azioni.Enabled = false;
 			}
 		}
 
 		private void checkBoxDelta3EseguiComandoAl_CheckedChanged(object sender, EventArgs e)
 		{
-			if (this.checkBoxDelta1EseguiComandoAl.Checked)
+			if (this.checkBoxDelta3EseguiComandoAl.Checked)
 			{
-				this.groupBoxDelta1Azioni.Enabled = true;
+				this.groupBoxDelta3Azioni.Enabled = true;
 			}
 			else
 			{
-				this.groupBoxDelta1Azioni.Enabled = false;
+				this.groupBoxDelta3Azioni.Enabled = false;
 			}
 		}
 
 		private void checkBoxDelta4EseguiComandoAl_CheckedChanged(object sender, EventArgs e)
 		{
-			if (this.checkBoxDelta1EseguiComandoAl.Checked)
+			if (this.checkBoxDelta4EseguiComandoAl.Checked)
 			{
-				this.groupBoxDelta1Azioni.Enabled = true;
+				this.groupBoxDelta4Azioni.Enabled = true;
 			}
 			else
 			{
-				this.groupBoxDelta1Azioni.Enabled = false;
+				this.groupBoxDelta4Azioni.Enabled = false;
 			}
 		}
 
