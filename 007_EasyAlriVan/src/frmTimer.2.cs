@@ -314,6 +314,10 @@ namespace Easy_AlriVan
 
             // incremento al multiplo successivo
             int tempo = (numMinuti / slot + 1) * slot;
+            if (tempo / 60 > ore.Maximum)
+            {
+                tempo -= slot;
+            }
             // For example, 08:07 with a 15-minute slot is 487 minutes, which rounds up to (32 + 1)
             // * 15 = 495, giving 08:15. Exact multiples, including zero, return earlier and show
             // no message.
