@@ -223,6 +223,7 @@ namespace Easy_AlriVan
 			Tab.TabPages[0].Text = "";
 
 			fillActions();
+			this.normOpen = (normallyOpen == 1);
 			readTimer(conf.timers[index]);
 			// These are set after readTimer. Both action groups start from the same shared
 			// timeouts.
@@ -343,7 +344,14 @@ namespace Easy_AlriVan
 				this.NumUpDownStartSecond.Value = dtPeriod.Second;
 
 				dtPeriod = EasyUtil.UnixTimestampToDateTime(tmrPer.stop);
-				this.NumUpDownStopYear.Value = (dtPeriod.Year - 2000);
+				if (dtPeriod.Year < 2000)
+				{
+					this.NumUpDownStopYear.Value = 0;
+				}
+				else
+				{
+					this.NumUpDownStopYear.Value = (dtPeriod.Year - 2000);
+				}
 				this.NumUpDownStopMonth.Value = dtPeriod.Month;
 				this.NumUpDownStopDay.Value = dtPeriod.Day;
 				this.NumUpDownStopHour.Value = dtPeriod.Hour;
