@@ -434,9 +434,10 @@ namespace Easy_AlriVan {
         private void buttonSetCont1_Click(object sender, EventArgs e) {
             timerTest.Stop();
             // Polling is stopped while the dialog is open so the text box cannot change under it.
-            // Convert.ToInt32 throws on text that is not an integer, for example an empty box
-            // before the first poll.
-            Int32 oldValue = Convert.ToInt32(TextBoxCont1.Text); // uso string temporanea per convertire il valore in int32
+            // Text that is not an integer, for example an empty box before the first poll,
+            // starts the dialog at 0.
+            Int32 oldValue;
+            Int32.TryParse(TextBoxCont1.Text, out oldValue); // uso string temporanea per convertire il valore in int32
             frmSetTest newWin = new frmSetTest(Easy_AlriVan.Properties.Resources.Contatore + " 1", oldValue);
             if (newWin.ShowDialog() == DialogResult.OK) {
                 oldValue = newWin.valore;
