@@ -642,7 +642,7 @@ namespace Easy_AlriVan {
 		/// <summary>
 		/// Slot counts come from the low bytes of the two registers at "simNumbers": the first is
 		/// the slot total, the second the number of filled slots. Slots are queried from 1 upward.
-		/// The loop stops once every filled slot is found or the slot number reaches the total.
+		/// The loop stops once every filled slot is found or every slot up to the total is queried.
 		/// </summary>
 		private bool leggiRubricaSim (ref ProgressBar bar)
 		{
@@ -665,7 +665,7 @@ namespace Easy_AlriVan {
 			index = 0;
 			query = new int[2];
 			bar.Value = 5;
-			while (index < matchedTot & numberFound < total) {
+			while (index < matchedTot & numberFound <= total) {
 				query [0] = SIM_GET;
 				query [1] = numberFound;
 				//se la query restituisce qualcosa, incrementa 
