@@ -76,7 +76,7 @@ namespace Easy_ZE_4DI2AI2DO
 			// Every designer page is moved into tabs, so the control only ever shows one page, the
 			// one for the current stato.
 			this.tabs = new TabPage[Tab.TabCount - 1 + 1];
-			for (i = 0; i <= Tab.TabCount - 1; i++)
+			for (i = 0; i <= this.tabs.Length - 1; i++)
 			{
 				// Index 0 is taken each time because RemoveAt(0) shifts the remaining pages down.
 				this.tabs[i] = Tab.TabPages[0];
