@@ -343,7 +343,14 @@ namespace Easy_MyAlarm2
 
                 //Imposto tempi
                 DateTime d = EasyUtil.UnixTimestampToDateTime(timer.start);
-                NumUpDownStartYear.Value = d.Year - 2000;
+                if (d.Year < 2000)
+                {
+                    NumUpDownStartYear.Value = 0;
+                }
+                else
+                {
+                    NumUpDownStartYear.Value = d.Year - 2000;
+                }
                 NumUpDownStartMonth.Value = d.Month;
                 NumUpDownStartDay.Value = d.Day;
                 NumUpDownStartHour.Value = d.Hour;
@@ -351,7 +358,14 @@ namespace Easy_MyAlarm2
                 NumUpDownStartSecond.Value = d.Second;
 
                 d = EasyUtil.UnixTimestampToDateTime(timer.stop);
-                NumUpDownStopYear.Value = d.Year - 2000;
+                if (d.Year < 2000)
+                {
+                    NumUpDownStopYear.Value = 0;
+                }
+                else
+                {
+                    NumUpDownStopYear.Value = d.Year - 2000;
+                }
                 NumUpDownStopMonth.Value = d.Month;
                 NumUpDownStopDay.Value = d.Day;
                 NumUpDownStopHour.Value = d.Hour;

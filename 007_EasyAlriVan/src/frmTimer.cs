@@ -512,7 +512,14 @@ namespace Easy_AlriVan
 				comboBoxTipologiaTimer.SelectedIndex = 1;
 
 				DateTime valore = EasyUtil.UnixTimestampToDateTime(tmrCal.start);
-				this.NumUpDownStartYear.Value = (valore.Year - 2000);
+				if (valore.Year < 2000)
+				{
+					this.NumUpDownStartYear.Value = 0;
+				}
+				else
+				{
+					this.NumUpDownStartYear.Value = (valore.Year - 2000);
+				}
 				this.NumUpDownStartMonth.Value = valore.Month;
 				this.NumUpDownStartDay.Value = valore.Day;
 				this.NumUpDownStartHour.Value = valore.Hour;
@@ -520,7 +527,14 @@ namespace Easy_AlriVan
 				this.NumUpDownStartSecond.Value = valore.Second;
 
 				valore = EasyUtil.UnixTimestampToDateTime(tmrCal.stop);
-				this.NumUpDownStopYear.Value = (valore.Year - 2000);
+				if (valore.Year < 2000)
+				{
+					this.NumUpDownStopYear.Value = 0;
+				}
+				else
+				{
+					this.NumUpDownStopYear.Value = (valore.Year - 2000);
+				}
 				this.NumUpDownStopMonth.Value = valore.Month;
 				this.NumUpDownStopDay.Value = valore.Day;
 				this.NumUpDownStopHour.Value = valore.Hour;
