@@ -262,7 +262,15 @@ namespace Easy_AlriVan
 				index = conf.timers.Count;
 			}
 
-			saveTimer(index);
+			try
+			{
+				saveTimer(index);
+			}
+			catch (ArgumentOutOfRangeException ex)
+			{
+				EasyUtil.visualizzaMsgErrore(ex.Message, this);
+				return;
+			}
 
 			this.DialogResult = DialogResult.OK;
 			this.Close();
@@ -578,7 +586,6 @@ namespace Easy_AlriVan
 				// from the form. It goes back in at the same index, so the timer keeps its place
 				// in the list.
 				clsTimerPeriodo tmrPer = new clsTimerPeriodo(conf.timers[index].getlabel());
-				conf.timers.RemoveAt(index);
 
 				DateTime dtPeriod = new DateTime(
 					 (int)(this.NumUpDownStartYear.Value + 2000),
@@ -682,6 +689,7 @@ namespace Easy_AlriVan
 
 				tmrPer.setEnabled(true);
 
+				conf.timers.RemoveAt(index);
 				conf.timers.Insert(index, tmrPer);
 			}
 			else
@@ -689,7 +697,6 @@ namespace Easy_AlriVan
 				// The existing calendar object is reused; its day arrays are cleared and refilled
 				// from ActList.
 				clsTimerCalendario tmrCal = (clsTimerCalendario)conf.timers[index];
-				conf.timers.RemoveAt(index);
 
 				DateTime dtPeriod = new DateTime(
 					(int)(this.NumUpDownStartYear.Value + 2000),
@@ -721,6 +728,7 @@ namespace Easy_AlriVan
 
 				tmrCal.setEnabled(true);
 
+				conf.timers.RemoveAt(index);
 				conf.timers.Insert(index, tmrCal);
 			}
 
