@@ -992,6 +992,10 @@ namespace Easy_MyAlarm2
             if ((tot_intervallo % campionamento) != 0)
             {
                 int y = ((tot_intervallo / campionamento) + 1) * campionamento;
+                if (y / 60 > ore.Maximum)
+                {
+                    y -= campionamento;
+                }
                 ore.Value = y / 60;
                 minuti.Value = y % 60;
                 EasyUtil.visualizzaMsg(Properties.Resources.tempoCampionamentoErr3, this);

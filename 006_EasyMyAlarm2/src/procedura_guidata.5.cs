@@ -80,10 +80,13 @@ namespace Easy_MyAlarm2
             int tempoCampionamento = (int)NumericUpDownTempoAcquisizioneLogger.Value;
             if (tempoSlot % tempoCampionamento != 0)
             {
-                // Rounds up to the next multiple of the sampling time, never down. With sampling
-                // 15, 1 h 10 min (70 min) becomes 75 min, stored as 1 h 15 min. Hours are not
-                // wrapped here.
+                // Rounds up to the next multiple of the sampling time. With sampling 15, 1 h 10 min
+                // (70 min) becomes 75 min, stored as 1 h 15 min. Past the last hour it rounds down.
                 int correzione = ((tempoSlot / tempoCampionamento) + 1) * tempoCampionamento;
+                if (correzione / 60 > ore.Maximum)
+                {
+                    correzione -= tempoCampionamento;
+                }
                 ore.Value = (decimal)(correzione / 60);
                 minuti.Value = (decimal)(correzione % 60);
                 EasyUtil.visualizzaMsg(Easy_MyAlarm2.Properties.Resources.tempoCampionamentoErr3, this);

@@ -47,11 +47,15 @@ namespace Easy_AlriVan
             int mint = (int)(this.NumericUpDownTempoAcquisizioneLogger.Value);
             if (((campionamento % mint) != 0))
             {
-                // The time is rounded up to the next multiple of the period, never down. With 425
-                // minutes and a period of 15, 425 % 15 = 5, so the result is 15 * (28 + 1) = 435,
-                // which is 7 h 15. A time that is already on a multiple is left as it is and shows
-                // no message.
+                // The time is rounded up to the next multiple of the period, or down past the last
+                // hour. With 425 minutes and a period of 15, 425 % 15 = 5, so the result is
+                // 15 * (28 + 1) = 435, which is 7 h 15. A time that is already on a multiple is
+                // left as it is and shows no message.
                 int old_min = (int)(mint * ((campionamento / mint) + 1));
+                if (old_min / 60 > ore.Maximum)
+                {
+                    old_min -= mint;
+                }
                 // Integer division splits the rounded total back into hours and minutes, so 435
                 // becomes 7 and 15. Hours are written before minutes, and both come from the same
                 // total.
