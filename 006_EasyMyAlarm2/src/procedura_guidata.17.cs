@@ -566,10 +566,11 @@ namespace Easy_MyAlarm2
 		private void buttonSetCont1_Click(object sender, EventArgs e)
 		{
 			timerTest.Stop();
-			// The box must hold an integer from a previous poll, or Convert.ToInt32 throws.
-			// Polling is stopped for the length of the dialog and the write, and is restarted even
-			// when the dialog is cancelled.
-			int valore = Convert.ToInt32(TextBoxCont1.Text);
+			// Text that is not an integer, for example an empty box before the first poll,
+			// starts the dialog at 0. Polling is stopped for the length of the dialog and the
+			// write, and is restarted even when the dialog is cancelled.
+			int valore;
+			int.TryParse(TextBoxCont1.Text, out valore);
 			frmSetTest form = new frmSetTest(Properties.Resources.Contatore + " 1", valore);
 			if (form.ShowDialog() == DialogResult.OK)
 			{
@@ -589,7 +590,8 @@ namespace Easy_MyAlarm2
         private void buttonSetCont2_Click(object sender, EventArgs e)
 		{
 			timerTest.Stop();
-			int valore = Convert.ToInt32(TextBoxCont2.Text);
+			int valore;
+			int.TryParse(TextBoxCont2.Text, out valore);
 			frmSetTest form = new frmSetTest(Properties.Resources.Contatore + " 2", valore);
 			if (form.ShowDialog() == DialogResult.OK)
 			{
@@ -607,7 +609,8 @@ namespace Easy_MyAlarm2
         private void buttonSetCont3_Click(object sender, EventArgs e)
 		{
 			timerTest.Stop();
-			int valore = Convert.ToInt32(TextBoxCont3.Text);
+			int valore;
+			int.TryParse(TextBoxCont3.Text, out valore);
 			frmSetTest form = new frmSetTest(Properties.Resources.Contatore + " 3", valore);
 			if (form.ShowDialog() == DialogResult.OK)
 			{
@@ -625,7 +628,8 @@ namespace Easy_MyAlarm2
         private void buttonSetCont4_Click(object sender, EventArgs e)
 		{
 			timerTest.Stop();
-			int valore = Convert.ToInt32(TextBoxCont4.Text);
+			int valore;
+			int.TryParse(TextBoxCont4.Text, out valore);
 			frmSetTest form = new frmSetTest(Properties.Resources.Contatore + " 4", valore);
 			if (form.ShowDialog() == DialogResult.OK)
 			{
@@ -643,7 +647,8 @@ namespace Easy_MyAlarm2
         private void buttonSetTot1_Click(object sender, EventArgs e)
 		{
 			timerTest.Stop();
-			int valore = Convert.ToInt32(TextBoxTot1.Text);
+			int valore;
+			int.TryParse(TextBoxTot1.Text, out valore);
 			frmSetTest form = new frmSetTest(Properties.Resources.Totalizzatore + " 1", valore);
 			if (form.ShowDialog() == DialogResult.OK)
 			{
@@ -661,7 +666,8 @@ namespace Easy_MyAlarm2
         private void buttonSetTot2_Click(object sender, EventArgs e)
 		{
 			timerTest.Stop();
-			int valore = Convert.ToInt32(TextBoxTot2.Text);
+			int valore;
+			int.TryParse(TextBoxTot2.Text, out valore);
 			frmSetTest form = new frmSetTest(Properties.Resources.Totalizzatore + " 2", valore);
 			if (form.ShowDialog() == DialogResult.OK)
 			{
@@ -679,7 +685,8 @@ namespace Easy_MyAlarm2
         private void buttonSetTot3_Click(object sender, EventArgs e)
 		{
 			timerTest.Stop();
-			int valore = Convert.ToInt32(TextBoxTot3.Text);
+			int valore;
+			int.TryParse(TextBoxTot3.Text, out valore);
 			frmSetTest form = new frmSetTest(Properties.Resources.Totalizzatore + " 3", valore);
 			if (form.ShowDialog() == DialogResult.OK)
 			{
@@ -697,7 +704,8 @@ namespace Easy_MyAlarm2
         private void buttonSetTot4_Click(object sender, EventArgs e)
 		{
 			timerTest.Stop();
-			int valore = Convert.ToInt32(TextBoxTot4.Text);
+			int valore;
+			int.TryParse(TextBoxTot4.Text, out valore);
 			frmSetTest form = new frmSetTest(Properties.Resources.Totalizzatore + " 4", valore);
 			if (form.ShowDialog() == DialogResult.OK)
 			{

@@ -452,7 +452,8 @@ namespace Easy_AlriVan {
 
         private void buttonSetCont2_Click(object sender, EventArgs e) {
             timerTest.Stop();
-            Int32 oldValue = Convert.ToInt32(TextBoxCont2.Text); // uso string temporanea per convertire il valore in int32
+            Int32 oldValue;
+            Int32.TryParse(TextBoxCont2.Text, out oldValue); // uso string temporanea per convertire il valore in int32
             frmSetTest newWin = new frmSetTest(Easy_AlriVan.Properties.Resources.Contatore + " 2", oldValue);
             if (newWin.ShowDialog() == DialogResult.OK) {
                 oldValue = newWin.valore;
@@ -465,7 +466,8 @@ namespace Easy_AlriVan {
 
         private void buttonSetCont3_Click(object sender, EventArgs e) {
             timerTest.Stop();
-            Int32 oldValue = Convert.ToInt32(TextBoxCont3.Text); // uso string temporanea per convertire il valore in int32
+            Int32 oldValue;
+            Int32.TryParse(TextBoxCont3.Text, out oldValue); // uso string temporanea per convertire il valore in int32
             frmSetTest newWin = new frmSetTest(Easy_AlriVan.Properties.Resources.Contatore + " 3", oldValue);
             if (newWin.ShowDialog() == DialogResult.OK) {
                 oldValue = newWin.valore;
@@ -478,7 +480,8 @@ namespace Easy_AlriVan {
 
         private void buttonSetCont4_Click(object sender, EventArgs e) {
             timerTest.Stop();
-            Int32 oldValue = Convert.ToInt32(TextBoxCont4.Text); // uso string temporanea per convertire il valore in int32
+            Int32 oldValue;
+            Int32.TryParse(TextBoxCont4.Text, out oldValue); // uso string temporanea per convertire il valore in int32
             frmSetTest newWin = new frmSetTest(Easy_AlriVan.Properties.Resources.Contatore + " 4", oldValue);
             if (newWin.ShowDialog() == DialogResult.OK) {
                 oldValue = newWin.valore;
@@ -491,7 +494,8 @@ namespace Easy_AlriVan {
 
         private void buttonSetTot1_Click(object sender, EventArgs e) {
             timerTest.Stop();
-            Int32 oldValue = Convert.ToInt32(TextBoxTot1.Text); // uso string temporanea per convertire il valore in int32
+            Int32 oldValue;
+            Int32.TryParse(TextBoxTot1.Text, out oldValue); // uso string temporanea per convertire il valore in int32
             frmSetTest newWin = new frmSetTest(Easy_AlriVan.Properties.Resources.Totalizzatore + " 1", oldValue);
             if (newWin.ShowDialog() == DialogResult.OK) {
                 oldValue = newWin.valore;
@@ -504,7 +508,8 @@ namespace Easy_AlriVan {
 
         private void buttonSetTot2_Click(object sender, EventArgs e) {
             timerTest.Stop();
-            Int32 oldValue = Convert.ToInt32(TextBoxTot2.Text); // uso string temporanea per convertire il valore in int32
+            Int32 oldValue;
+            Int32.TryParse(TextBoxTot2.Text, out oldValue); // uso string temporanea per convertire il valore in int32
             frmSetTest newWin = new frmSetTest(Easy_AlriVan.Properties.Resources.Totalizzatore + " 2", oldValue);
             if (newWin.ShowDialog() == DialogResult.OK) {
                 oldValue = newWin.valore;
@@ -517,7 +522,8 @@ namespace Easy_AlriVan {
 
         private void buttonSetTot3_Click(object sender, EventArgs e) {
             timerTest.Stop();
-            Int32 oldValue = Convert.ToInt32(TextBoxTot3.Text); // uso string temporanea per convertire il valore in int32
+            Int32 oldValue;
+            Int32.TryParse(TextBoxTot3.Text, out oldValue); // uso string temporanea per convertire il valore in int32
             frmSetTest newWin = new frmSetTest(Easy_AlriVan.Properties.Resources.Totalizzatore + " 3", oldValue);
             if (newWin.ShowDialog() == DialogResult.OK) {
                 oldValue = newWin.valore;
@@ -530,7 +536,8 @@ namespace Easy_AlriVan {
 
         private void buttonSetTot4_Click(object sender, EventArgs e) {
             timerTest.Stop();
-            Int32 oldValue = Convert.ToInt32(TextBoxTot4.Text); // uso string temporanea per convertire il valore in int32
+            Int32 oldValue;
+            Int32.TryParse(TextBoxTot4.Text, out oldValue); // uso string temporanea per convertire il valore in int32
             frmSetTest newWin = new frmSetTest(Easy_AlriVan.Properties.Resources.Totalizzatore + " 4", oldValue);
             if (newWin.ShowDialog() == DialogResult.OK) {
                 oldValue = newWin.valore;
