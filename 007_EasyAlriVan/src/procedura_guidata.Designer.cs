@@ -263,6 +263,7 @@ namespace Easy_AlriVan
 
 			//Abilito il timer 1 con le impostazioni selezionate
 			int valFlag = 0x4000;
+			temp.enabled = false;
 			if (ComboBoxEnableLogger.SelectedIndex == 1 | this.checkUsoTimerLogger())
 			{
 				valFlag |= 0x8000;
