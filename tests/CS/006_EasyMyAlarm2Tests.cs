@@ -264,6 +264,13 @@ namespace CSTests
             Campo<ComboBox>("ComboBoxInAn1EnableAlHigh").SelectedIndex = 1;
             Rispondi(() => Campo<Button>("ButtonInAn1DestinatariAlHigh").PerformClick(), m => ((CheckedListBox)Tutti(m).First(c => c is CheckedListBox)).SetItemChecked(0, true));
             Assert.Equal(4u, Conf.AnIn1High);
+            // le azioni del delta 2 (allarme abilitato) seguono la sua casella
+            Campo<ComboBox>("comboBoxDelta2EnableAl").SelectedIndex = 1;
+            Campo<CheckBox>("checkBoxDelta1EseguiComandoAl").Checked = false;
+            Campo<CheckBox>("checkBoxDelta2EseguiComandoAl").Checked = true;
+            Assert.True(Campo<GroupBox>("groupBoxDelta2Azioni").Enabled);
+            Campo<CheckBox>("checkBoxDelta2EseguiComandoAl").Checked = false;
+            Assert.False(Campo<GroupBox>("groupBoxDelta2Azioni").Enabled);
 
             Pagina(12);
             grid.Rows[0].Selected = true;
@@ -286,6 +293,22 @@ namespace CSTests
             testi = Finestre.ConDialoghi(() => Clic("buttonEditTimer"));
             Assert.Contains(testi, t => t.StartsWith("Timer"));
             Assert.Equal(10, Conf.timers.Count);
+            // un timer che finisce prima del 2000 si apre; il 31 aprile da' un errore e lascia il timer com'era
+            var timer1 = (Easy_MyAlarm2.DataTypes.clsTimerPeriodo)Conf.timers[1];
+            timer1.stop = 0;
+            timers.ClearSelection();
+            timers.Rows[1].Selected = true;
+            var errore = new List<string>();
+            Rispondi(() => Clic("buttonEditTimer"), m =>
+            {
+                Func<string, object> c = n => typeof(frmTimer).GetField(n, BindingFlags.NonPublic | BindingFlags.Instance).GetValue(m);
+                ((Button)c("btnAvanti")).PerformClick();
+                ((NumericUpDown)c("NumUpDownStartMonth")).Value = 4;
+                ((NumericUpDown)c("NumUpDownStartDay")).Value = 31;
+                errore = Finestre.ConDialoghi(() => ((Button)c("btnOK")).PerformClick());
+            });
+            Assert.Contains(errore, t => t.StartsWith("Error"));
+            Assert.Same(timer1, Conf.timers[1]);
         }
 
         [Fact]
@@ -347,6 +370,12 @@ namespace CSTests
                     Assert.Equal(2, grid.Rows.Count);
                 }
                 finally { File.Delete(file); }
+            }
+            // un numero nell'ultima posizione della SIM (2 posizioni)
+            using (var u = new Dispositivo("006.regs", 8, 1, "myalarm2_slave.py", "7283 2", "# @sim 2 +39222"))
+            {
+                Finestre.ConDialoghi(() => Clic("btnLeggiTuttaRubrica"));
+                Assert.Equal(new object[] { "+393331234567", "+39222" }, Campo<DataGridView>("dataGridViewSimEstesa").Rows.Cast<DataGridViewRow>().Select(r => r.Cells[1].Value));
             }
         }
 

@@ -705,6 +705,10 @@ namespace CSTests
                 Assert.Equal(new[] { 0x40, 0 }, new[] { u.Registro(9001), u.Registro(9002) });
                 Rispondi(() => Clic("buttonSetCont1"), m => Tutti(m).OfType<NumericUpDown>().First().Value = 1234);
                 Assert.Equal(new[] { 1234, 0 }, new[] { u.Registro(mappa["contatore1"]), u.Registro(mappa["contatore1"] + 1) });
+                // con la casella vuota (prima di una lettura) il dialogo parte da 0
+                Campo<TextBox>("TextBoxCont1").Text = "";
+                Rispondi(() => Clic("buttonSetCont1"), m => Tutti(m).OfType<NumericUpDown>().First().Value = 99);
+                Assert.Equal(99, u.Registro(mappa["contatore1"]));
                 Rispondi(() => Clic("buttonSetTot2"), m => Tutti(m).OfType<NumericUpDown>().First().Value = 70000);
                 Assert.Equal(new[] { 70000 & 0xFFFF, 1 }, new[] { u.Registro(mappa["totalizzatore2"]), u.Registro(mappa["totalizzatore2"] + 1) });
                 // la password torna alle ultime 4 cifre dell'IMEI
@@ -771,6 +775,12 @@ namespace CSTests
                 Assert.Equal(3, u.Registro(mappa["simNumbers"] + 1) & 0xFF);
                 Messaggio(Finestre.ConDialoghi(() => Clic("btnCancellaTuttaRubrica")), "SIM phone book updated");
                 Assert.Equal(0, u.Registro(mappa["simNumbers"] + 1) & 0xFF);
+            }
+            // un numero nell'ultima posizione della SIM (2 posizioni)
+            using (var u = UnitaAlriVan(MyAlarm2.Concat(new[] { "7283 2", "# @sim 2 +39222" }).ToArray()))
+            {
+                Messaggio(Finestre.ConDialoghi(() => Clic("btnLeggiTuttaRubrica")), "SIM phone book read");
+                Assert.Equal(new[] { "+393331234567", "+39222" }, Conf.simBook.Select(c => c.contatto));
             }
         }
 
