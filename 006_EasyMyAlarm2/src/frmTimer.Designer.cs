@@ -1,5 +1,5 @@
 // Layout di frmTimer, condiviso con 007 (Easy AlriVan, che lo compila con EASY_ALRIVAN: i suoi campi,
-// components e Dispose stanno in 007_EasyAlriVan/src/frmTimer.cs e frmTimer.2.cs).
+// components e Dispose stanno in 007_EasyAlriVan/src/frmTimer.cs e frmTimer_eventi.cs).
 #if EASY_ALRIVAN
 namespace Easy_AlriVan
 #else
