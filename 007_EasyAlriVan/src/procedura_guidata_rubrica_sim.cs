@@ -649,7 +649,7 @@ namespace Easy_AlriVan {
 			startComm ();
 			bar.Value = 0;
 			int[] resQuery, query;
-			int total, matchedTot, numberFound, index;
+			int total, matchedTot, slot, index;
 			int[] num = new int[10];
 			resQuery = new int[12];
 			index = registri.getRegFromLabel ("simNumbers");
@@ -661,13 +661,13 @@ namespace Easy_AlriVan {
 			matchedTot = resQuery [1] & 0xFF;
 
 			EasyUtil.redim (ref resQuery, 12);
-			numberFound = 1;
+			slot = 1;
 			index = 0;
 			query = new int[2];
 			bar.Value = 5;
-			while (index < matchedTot & numberFound <= total) {
+			while (index < matchedTot & slot <= total) {
 				query [0] = SIM_GET;
-				query [1] = numberFound;
+				query [1] = slot;
 				//se la query restituisce qualcosa, incrementa 
 				if (getNumeroRubrica (query, ref resQuery)) {
 					Array.Copy (resQuery, 2, num, 0, 10);
@@ -681,13 +681,13 @@ namespace Easy_AlriVan {
 						if ((resQuery [0] & 256) == 256) {
 							enable = false;
 						}
-						aggiungiSIMDatagrid (EasyUtil.registroToStringa (10, ref num), numberFound, enable);
+						aggiungiSIMDatagrid (EasyUtil.registroToStringa (10, ref num), slot, enable);
 					}
 					
 					// Progress grows with the slot number. For example, slot 250 gives 5 + 90 =
 					// 95.
-					bar.Value = 5 + (int)((double)numberFound * 0.36);
-					numberFound++;
+					bar.Value = 5 + (int)(slot * 0.36);
+					slot++;
 					Thread.Sleep (100);
 
 				} else {
