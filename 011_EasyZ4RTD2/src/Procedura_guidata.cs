@@ -72,8 +72,8 @@ namespace EasyZ4RTD2
                 // The baud item text starts with the number followed by a space, and only that
                 // number is kept. An item with no space would make Substring throw, which ends in
                 // the catch below.
-                var strParity = Conversions.ToString(cmbModbusBaud.Items[cmbModbusBaud.SelectedIndex]);
-                strParity = strParity.Substring(0, strParity.IndexOf(" "));
+                var strBaud = Conversions.ToString(cmbModbusBaud.Items[cmbModbusBaud.SelectedIndex]);
+                strBaud = strBaud.Substring(0, strBaud.IndexOf(" "));
                 // MODBUS SERIAL: PARITY BIT
                 System.IO.Ports.Parity parityBit;
 
@@ -92,7 +92,7 @@ namespace EasyZ4RTD2
 
                 // The frame is fixed at 8 data bits, one stop bit and no handshake; only port,
                 // speed and parity come from the form.
-                mCom.Serial_Open(Conversions.ToString(cmbModbusCom.Items[cmbModbusCom.SelectedIndex]), Conversions.ToInteger(strParity), parityBit, 8, System.IO.Ports.StopBits.One, 300, System.IO.Ports.Handshake.None);
+                mCom.Serial_Open(Conversions.ToString(cmbModbusCom.Items[cmbModbusCom.SelectedIndex]), Conversions.ToInteger(strBaud), parityBit, 8, System.IO.Ports.StopBits.One, 300, System.IO.Ports.Handshake.None);
 
 
                 mRtu.Modbus_setSerial(ref mCom);
@@ -469,8 +469,8 @@ namespace EasyZ4RTD2
                 {
                     mCom.Serial_Close();
                 }
-                var strParity = Conversions.ToString(cmbModbusBaud.Items[cmbModbusBaud.SelectedIndex]);
-                strParity = strParity.Substring(0, strParity.IndexOf(" "));
+                var strBaud = Conversions.ToString(cmbModbusBaud.Items[cmbModbusBaud.SelectedIndex]);
+                strBaud = strBaud.Substring(0, strBaud.IndexOf(" "));
                 System.IO.Ports.Parity parityBit;
 
                 if (cmbModbusParity.SelectedIndex == 0)
@@ -486,7 +486,7 @@ namespace EasyZ4RTD2
                     parityBit = System.IO.Ports.Parity.Odd;
                 }
 
-                mCom.Serial_Open(Conversions.ToString(cmbModbusCom.Items[cmbModbusCom.SelectedIndex]), Conversions.ToInteger(strParity), parityBit, 8, System.IO.Ports.StopBits.One, 300, System.IO.Ports.Handshake.None);
+                mCom.Serial_Open(Conversions.ToString(cmbModbusCom.Items[cmbModbusCom.SelectedIndex]), Conversions.ToInteger(strBaud), parityBit, 8, System.IO.Ports.StopBits.One, 300, System.IO.Ports.Handshake.None);
 
                 mRtu.Modbus_setSerial(ref mCom);
 
