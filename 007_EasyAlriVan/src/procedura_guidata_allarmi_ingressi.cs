@@ -41,26 +41,26 @@ namespace Easy_AlriVan
         {
             // This is the total timer time in minutes, built from the hour and minute controls.
             // For example, 7 h 05 gives 7 * 60 + 5 = 425.
-            int campionamento = (int)(ore.Value * 60 + minuti.Value);
+            int tempoSlot = (int)(ore.Value * 60 + minuti.Value);
             // The period is compared in the same minute unit as the total above. A timer time
             // counts as valid only when it is an exact multiple of this value.
-            int mint = (int)(this.NumericUpDownTempoAcquisizioneLogger.Value);
-            if (((campionamento % mint) != 0))
+            int tempoCampionamento = (int)(this.NumericUpDownTempoAcquisizioneLogger.Value);
+            if (((tempoSlot % tempoCampionamento) != 0))
             {
                 // The time is rounded up to the next multiple of the period, or down past the last
                 // hour. With 425 minutes and a period of 15, 425 % 15 = 5, so the result is
                 // 15 * (28 + 1) = 435, which is 7 h 15. A time that is already on a multiple is
                 // left as it is and shows no message.
-                int old_min = (int)(mint * ((campionamento / mint) + 1));
-                if (old_min / 60 > ore.Maximum)
+                int correzione = tempoCampionamento * ((tempoSlot / tempoCampionamento) + 1);
+                if (correzione / 60 > ore.Maximum)
                 {
-                    old_min -= mint;
+                    correzione -= tempoCampionamento;
                 }
                 // Integer division splits the rounded total back into hours and minutes, so 435
                 // becomes 7 and 15. Hours are written before minutes, and both come from the same
                 // total.
-                ore.Value = (int)(old_min / 60);
-                minuti.Value = (int)(old_min % 60);
+                ore.Value = correzione / 60;
+                minuti.Value = correzione % 60;
 
                 // The message appears after both controls already hold the corrected time, so the
                 // user sees the new value when closing it.
