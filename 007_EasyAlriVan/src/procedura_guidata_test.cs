@@ -436,15 +436,15 @@ namespace Easy_AlriVan {
             // Polling is stopped while the dialog is open so the text box cannot change under it.
             // Text that is not an integer, for example an empty box before the first poll,
             // starts the dialog at 0.
-            Int32 oldValue;
-            Int32.TryParse(TextBoxCont1.Text, out oldValue); // uso string temporanea per convertire il valore in int32
-            frmSetTest newWin = new frmSetTest(Easy_AlriVan.Properties.Resources.Contatore + " 1", oldValue);
+            Int32 valore;
+            Int32.TryParse(TextBoxCont1.Text, out valore); // uso string temporanea per convertire il valore in int32
+            frmSetTest newWin = new frmSetTest(Easy_AlriVan.Properties.Resources.Contatore + " 1", valore);
             if (newWin.ShowDialog() == DialogResult.OK) {
-                oldValue = newWin.valore;
+                valore = newWin.valore;
                 // The value is saved as two registers from the chosen register, and polling
                 // restarts whether the dialog was confirmed or not.
                 Int32 reg = registri.getRegFromLabel("contatore1");
-                saveTestValue(reg, oldValue);
+                saveTestValue(reg, valore);
                 newWin.Close();
             }
             timerTest.Start();
@@ -452,13 +452,13 @@ namespace Easy_AlriVan {
 
         private void buttonSetCont2_Click(object sender, EventArgs e) {
             timerTest.Stop();
-            Int32 oldValue;
-            Int32.TryParse(TextBoxCont2.Text, out oldValue); // uso string temporanea per convertire il valore in int32
-            frmSetTest newWin = new frmSetTest(Easy_AlriVan.Properties.Resources.Contatore + " 2", oldValue);
+            Int32 valore;
+            Int32.TryParse(TextBoxCont2.Text, out valore); // uso string temporanea per convertire il valore in int32
+            frmSetTest newWin = new frmSetTest(Easy_AlriVan.Properties.Resources.Contatore + " 2", valore);
             if (newWin.ShowDialog() == DialogResult.OK) {
-                oldValue = newWin.valore;
+                valore = newWin.valore;
                 Int32 reg = registri.getRegFromLabel("contatore2");
-                saveTestValue(reg, oldValue);
+                saveTestValue(reg, valore);
                 newWin.Close();
             }
             timerTest.Start();
@@ -466,13 +466,13 @@ namespace Easy_AlriVan {
 
         private void buttonSetCont3_Click(object sender, EventArgs e) {
             timerTest.Stop();
-            Int32 oldValue;
-            Int32.TryParse(TextBoxCont3.Text, out oldValue); // uso string temporanea per convertire il valore in int32
-            frmSetTest newWin = new frmSetTest(Easy_AlriVan.Properties.Resources.Contatore + " 3", oldValue);
+            Int32 valore;
+            Int32.TryParse(TextBoxCont3.Text, out valore); // uso string temporanea per convertire il valore in int32
+            frmSetTest newWin = new frmSetTest(Easy_AlriVan.Properties.Resources.Contatore + " 3", valore);
             if (newWin.ShowDialog() == DialogResult.OK) {
-                oldValue = newWin.valore;
+                valore = newWin.valore;
                 Int32 reg = registri.getRegFromLabel("contatore3");
-                saveTestValue(reg, oldValue);
+                saveTestValue(reg, valore);
                 newWin.Close();
             }
             timerTest.Start();
@@ -480,13 +480,13 @@ namespace Easy_AlriVan {
 
         private void buttonSetCont4_Click(object sender, EventArgs e) {
             timerTest.Stop();
-            Int32 oldValue;
-            Int32.TryParse(TextBoxCont4.Text, out oldValue); // uso string temporanea per convertire il valore in int32
-            frmSetTest newWin = new frmSetTest(Easy_AlriVan.Properties.Resources.Contatore + " 4", oldValue);
+            Int32 valore;
+            Int32.TryParse(TextBoxCont4.Text, out valore); // uso string temporanea per convertire il valore in int32
+            frmSetTest newWin = new frmSetTest(Easy_AlriVan.Properties.Resources.Contatore + " 4", valore);
             if (newWin.ShowDialog() == DialogResult.OK) {
-                oldValue = newWin.valore;
+                valore = newWin.valore;
                 Int32 reg = registri.getRegFromLabel("contatore4");
-                saveTestValue(reg, oldValue);
+                saveTestValue(reg, valore);
                 newWin.Close();
             }
             timerTest.Start();
@@ -494,13 +494,13 @@ namespace Easy_AlriVan {
 
         private void buttonSetTot1_Click(object sender, EventArgs e) {
             timerTest.Stop();
-            Int32 oldValue;
-            Int32.TryParse(TextBoxTot1.Text, out oldValue); // uso string temporanea per convertire il valore in int32
-            frmSetTest newWin = new frmSetTest(Easy_AlriVan.Properties.Resources.Totalizzatore + " 1", oldValue);
+            Int32 valore;
+            Int32.TryParse(TextBoxTot1.Text, out valore); // uso string temporanea per convertire il valore in int32
+            frmSetTest newWin = new frmSetTest(Easy_AlriVan.Properties.Resources.Totalizzatore + " 1", valore);
             if (newWin.ShowDialog() == DialogResult.OK) {
-                oldValue = newWin.valore;
+                valore = newWin.valore;
                 Int32 reg = registri.getRegFromLabel("totalizzatore1");
-                saveTestValue(reg, oldValue);
+                saveTestValue(reg, valore);
                 newWin.Close();
             }
             timerTest.Start();
@@ -508,13 +508,13 @@ namespace Easy_AlriVan {
 
         private void buttonSetTot2_Click(object sender, EventArgs e) {
             timerTest.Stop();
-            Int32 oldValue;
-            Int32.TryParse(TextBoxTot2.Text, out oldValue); // uso string temporanea per convertire il valore in int32
-            frmSetTest newWin = new frmSetTest(Easy_AlriVan.Properties.Resources.Totalizzatore + " 2", oldValue);
+            Int32 valore;
+            Int32.TryParse(TextBoxTot2.Text, out valore); // uso string temporanea per convertire il valore in int32
+            frmSetTest newWin = new frmSetTest(Easy_AlriVan.Properties.Resources.Totalizzatore + " 2", valore);
             if (newWin.ShowDialog() == DialogResult.OK) {
-                oldValue = newWin.valore;
+                valore = newWin.valore;
                 Int32 reg = registri.getRegFromLabel("totalizzatore2");
-                saveTestValue(reg, oldValue);
+                saveTestValue(reg, valore);
                 newWin.Close();
             }
             timerTest.Start();
@@ -522,13 +522,13 @@ namespace Easy_AlriVan {
 
         private void buttonSetTot3_Click(object sender, EventArgs e) {
             timerTest.Stop();
-            Int32 oldValue;
-            Int32.TryParse(TextBoxTot3.Text, out oldValue); // uso string temporanea per convertire il valore in int32
-            frmSetTest newWin = new frmSetTest(Easy_AlriVan.Properties.Resources.Totalizzatore + " 3", oldValue);
+            Int32 valore;
+            Int32.TryParse(TextBoxTot3.Text, out valore); // uso string temporanea per convertire il valore in int32
+            frmSetTest newWin = new frmSetTest(Easy_AlriVan.Properties.Resources.Totalizzatore + " 3", valore);
             if (newWin.ShowDialog() == DialogResult.OK) {
-                oldValue = newWin.valore;
+                valore = newWin.valore;
                 Int32 reg = registri.getRegFromLabel("totalizzatore3");
-                saveTestValue(reg, oldValue);
+                saveTestValue(reg, valore);
                 newWin.Close();
             }
             timerTest.Start();
@@ -536,13 +536,13 @@ namespace Easy_AlriVan {
 
         private void buttonSetTot4_Click(object sender, EventArgs e) {
             timerTest.Stop();
-            Int32 oldValue;
-            Int32.TryParse(TextBoxTot4.Text, out oldValue); // uso string temporanea per convertire il valore in int32
-            frmSetTest newWin = new frmSetTest(Easy_AlriVan.Properties.Resources.Totalizzatore + " 4", oldValue);
+            Int32 valore;
+            Int32.TryParse(TextBoxTot4.Text, out valore); // uso string temporanea per convertire il valore in int32
+            frmSetTest newWin = new frmSetTest(Easy_AlriVan.Properties.Resources.Totalizzatore + " 4", valore);
             if (newWin.ShowDialog() == DialogResult.OK) {
-                oldValue = newWin.valore;
+                valore = newWin.valore;
                 Int32 reg = registri.getRegFromLabel("totalizzatore4");
-                saveTestValue(reg, oldValue);
+                saveTestValue(reg, valore);
                 newWin.Close();
             }
             timerTest.Start();
