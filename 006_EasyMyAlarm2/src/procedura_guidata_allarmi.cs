@@ -1051,8 +1051,8 @@ namespace Easy_MyAlarm2
                 }
                 // The count is the high byte of the second register: 0x0512 gives 5, and 0x00FF
                 // gives 0.
-                int num3 = (array[1] & 65280) >> 8;
-                if (num3 == 0)
+                int contattiResidui = (array[1] & 65280) >> 8;
+                if (contattiResidui == 0)
                 {
                     return true;
                 }

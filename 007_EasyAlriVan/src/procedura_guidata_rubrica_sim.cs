@@ -622,7 +622,7 @@ namespace Easy_AlriVan {
 				return false;
 			}
 			bar.Value = 10;
-			int matchedBook = 1;
+			int contattiResidui = 1;
 			for (int n = 0; n < 20; n++) {
 				Thread.Sleep (500);
 				int index = registri.getRegFromLabel ("simNumbers");
@@ -630,8 +630,8 @@ namespace Easy_AlriVan {
 				if (values.Length == 0) {
 					return false;
 				}
-				matchedBook = (values [1] & 0xFF00) >> 8;
-				if (matchedBook == 0) {
+				contattiResidui = (values [1] & 0xFF00) >> 8;
+				if (contattiResidui == 0) {
 					return true;
 				}
 				bar.Value += 8;
