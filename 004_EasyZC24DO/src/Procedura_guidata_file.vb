@@ -17,48 +17,48 @@ Partial Public Class Procedura_guidata
         ra_tent = ra_tent + 1
 
         Dim s As String = ra_values(ra_index)
-        Dim t0 As String
-        Dim t1 As String
-        Dim t2 As String
-        Dim n1 As Integer
-        '-- t0
-        t0 = s.Substring(0, s.IndexOf(","))
+        Dim str_baud As String
+        Dim str_parity As String
+        Dim str_addr As String
+        Dim baud_index As Integer
+        '-- str_baud
+        str_baud = s.Substring(0, s.IndexOf(","))
         ' Kept as an Integer so a hit can select the same baud entry in cmbModbusBaud.
-        n1 = Integer.Parse(t0)
+        baud_index = Integer.Parse(str_baud)
 
         s = s.Substring(s.IndexOf(",") + 1)
-        '-- t0
-        t0 = CType(cmbModbusBaud.Items(Integer.Parse(t0)), String)
+        '-- str_baud
+        str_baud = CType(cmbModbusBaud.Items(Integer.Parse(str_baud)), String)
         ' Keeps the text before the first space, e.g. "9600 bps" gives "9600". Every baud item
         ' needs a space, or Substring gets -1 and throws.
-        t0 = t0.Substring(0, t0.IndexOf(" "))
+        str_baud = str_baud.Substring(0, str_baud.IndexOf(" "))
 
-        '-- t1
-        t1 = s.Substring(0, s.IndexOf(","))
+        '-- str_parity
+        str_parity = s.Substring(0, s.IndexOf(","))
 
         s = s.Substring(s.IndexOf(",") + 1)
-        '-- t2
-        t2 = s.Substring(0, s.IndexOf("-"))
-        '-- t3
-        Dim t3 As String = s.Substring(s.IndexOf("-") + 1)
+        '-- str_addr
+        str_addr = s.Substring(0, s.IndexOf("-"))
+        '-- str_maxaddr
+        Dim str_maxaddr As String = s.Substring(s.IndexOf("-") + 1)
 
         ' The address range is read only on the first tick of each entry. After that ra_addr
         ' counts up on its own until it passes ra_addr_max.
         If Not ra_newAddr Then
-            ra_addr = t2
-            ra_addr_max = t3
+            ra_addr = str_addr
+            ra_addr_max = str_maxaddr
             ra_newAddr = True
         End If
 
-        If checkConnected(ricautComs(ricautIndCom), t0, t1, ra_addr) Then
+        If checkConnected(ricautComs(ricautIndCom), str_baud, str_parity, ra_addr) Then
             ' The port list is replaced with the scanned array so SelectedIndex = ricautIndCom
             ' points at the port that answered.
             Me.cmbModbusCom.Items.Clear()
             Me.cmbModbusCom.Items.AddRange(ricautComs)
             Me.cmbModbusCom.SelectedIndex = ricautIndCom
-            Me.cmbModbusBaud.SelectedIndex = n1
-            ' t1 is the parity index as text and is converted implicitly to the index.
-            Me.cmbModbusParity.SelectedIndex = t1
+            Me.cmbModbusBaud.SelectedIndex = baud_index
+            ' str_parity is the parity index as text and is converted implicitly to the index.
+            Me.cmbModbusParity.SelectedIndex = str_parity
             Me.numModbusAddr.Value = ra_addr
 
             ' Found: the wizard moves to state 8, and Next stays disabled until the user goes on
@@ -70,7 +70,7 @@ Partial Public Class Procedura_guidata
 
             nuovaTab()
 
-            visualizzaMsg(My.Resources.ConnessoaZC24DO + " : " + Me.cmbModbusCom.SelectedItem + " Addr : " + String.Format("{0}", numModbusAddr.Value) + " Baud : " + t0 + " Parity : " + cmbModbusParity.SelectedItem)
+            visualizzaMsg(My.Resources.ConnessoaZC24DO + " : " + Me.cmbModbusCom.SelectedItem + " Addr : " + String.Format("{0}", numModbusAddr.Value) + " Baud : " + str_baud + " Parity : " + cmbModbusParity.SelectedItem)
             showStatoConnesso()
         Else
             ' Miss: try the next address. Once past the range, move to the next entry; once past
