@@ -427,8 +427,8 @@ Partial Public Class Procedura_guidata
             ' Only a reply of exactly two registers whose first register has a high byte of 33
             ' counts as the module; the low byte is ignored. For example, 8453 \ 256 = 33 is
             ' accepted. The second register is kept in fw and shown by showStatoConnesso.
-            If ((reply.Length = 2) AndAlso (((CType(reply(0), Integer) \ 256) = 33))) Then
-                fw = CType(reply(1), Integer)
+            If ((reply.Length = 2) AndAlso (((reply(0) \ 256) = 33))) Then
+                fw = reply(1)
                 Return True
             Else
                 ' On failure the port is closed here. On success it stays open for later traffic

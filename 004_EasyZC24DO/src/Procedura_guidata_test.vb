@@ -25,7 +25,7 @@ Partial Public Class Procedura_guidata
          End If
          ' The frame format is fixed at 8 data bits, one stop bit and no handshake. Only port,
          ' baud and parity come from the user.
-         mCom.Serial_Open(cmbModbusCom.Items.Item(cmbModbusCom.SelectedIndex), CInt(tempStr2), CType(pari, Ports.Parity), 8, Ports.StopBits.One, 300, Ports.Handshake.None)
+         mCom.Serial_Open(cmbModbusCom.Items.Item(cmbModbusCom.SelectedIndex), CInt(tempStr2), pari, 8, Ports.StopBits.One, 300, Ports.Handshake.None)
          mRtu.Modbus_setSerial(mCom)
          mRtu.nRetry = 3
          mRtu.Address = numModbusAddr.Value

@@ -237,8 +237,8 @@ Partial Public Class Procedura_guidata
             numAna1scalaFine.Value = reply(4)
             ' Engineering scale limits are signed 16-bit values, so they are sign-extended here.
             ' For example, 65535 becomes -1. The raw scale limits above are used as read.
-            numAna1scalaEngInizio.Value = CInt(Me.getint(reply(5)))
-            numAna1scalaEngFine.Value = CInt(Me.getint(reply(6)))
+            numAna1scalaEngInizio.Value = Me.getint(reply(5))
+            numAna1scalaEngFine.Value = Me.getint(reply(6))
             If reply(8) <> 0 Then
                 cmbAna2Tipo.SelectedIndex = 1
             Else
@@ -246,8 +246,8 @@ Partial Public Class Procedura_guidata
             End If
             numAna2scalaInizio.Value = reply(9)
             numAna2scalaFine.Value = reply(10)
-            numAna2scalaEngInizio.Value = CInt(Me.getint(reply(11)))
-            numAna2scalaEngFine.Value = CInt(Me.getint(reply(12)))
+            numAna2scalaEngInizio.Value = Me.getint(reply(11))
+            numAna2scalaEngFine.Value = Me.getint(reply(12))
 
             pBar2.Value = 80
             reply = mRtu.Read_Holding_Registers(113, 5) ' 5 digital
