@@ -343,14 +343,7 @@ namespace Easy_MyAlarm2
 
                 //Imposto tempi
                 DateTime d = EasyUtil.UnixTimestampToDateTime(timer.start);
-                if (d.Year < 2000)
-                {
-                    NumUpDownStartYear.Value = 0;
-                }
-                else
-                {
-                    NumUpDownStartYear.Value = d.Year - 2000;
-                }
+                NumUpDownStartYear.Value = Math.Max(d.Year - 2000, 0);
                 NumUpDownStartMonth.Value = d.Month;
                 NumUpDownStartDay.Value = d.Day;
                 NumUpDownStartHour.Value = d.Hour;
@@ -358,14 +351,7 @@ namespace Easy_MyAlarm2
                 NumUpDownStartSecond.Value = d.Second;
 
                 d = EasyUtil.UnixTimestampToDateTime(timer.stop);
-                if (d.Year < 2000)
-                {
-                    NumUpDownStopYear.Value = 0;
-                }
-                else
-                {
-                    NumUpDownStopYear.Value = d.Year - 2000;
-                }
+                NumUpDownStopYear.Value = Math.Max(d.Year - 2000, 0);
                 NumUpDownStopMonth.Value = d.Month;
                 NumUpDownStopDay.Value = d.Day;
                 NumUpDownStopHour.Value = d.Hour;

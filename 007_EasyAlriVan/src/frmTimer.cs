@@ -520,14 +520,7 @@ namespace Easy_AlriVan
 				comboBoxTipologiaTimer.SelectedIndex = 1;
 
 				DateTime valore = EasyUtil.UnixTimestampToDateTime(tmrCal.start);
-				if (valore.Year < 2000)
-				{
-					this.NumUpDownStartYear.Value = 0;
-				}
-				else
-				{
-					this.NumUpDownStartYear.Value = (valore.Year - 2000);
-				}
+				this.NumUpDownStartYear.Value = Math.Max(valore.Year - 2000, 0);
 				this.NumUpDownStartMonth.Value = valore.Month;
 				this.NumUpDownStartDay.Value = valore.Day;
 				this.NumUpDownStartHour.Value = valore.Hour;
@@ -535,14 +528,7 @@ namespace Easy_AlriVan
 				this.NumUpDownStartSecond.Value = valore.Second;
 
 				valore = EasyUtil.UnixTimestampToDateTime(tmrCal.stop);
-				if (valore.Year < 2000)
-				{
-					this.NumUpDownStopYear.Value = 0;
-				}
-				else
-				{
-					this.NumUpDownStopYear.Value = (valore.Year - 2000);
-				}
+				this.NumUpDownStopYear.Value = Math.Max(valore.Year - 2000, 0);
 				this.NumUpDownStopMonth.Value = valore.Month;
 				this.NumUpDownStopDay.Value = valore.Day;
 				this.NumUpDownStopHour.Value = valore.Hour;
