@@ -588,6 +588,19 @@ namespace CSTests
             Assert.Equal(2025, Easy_AlriVan.EasyUtil.UnixTimestampToDateTime(timer.start).Year);
             Assert.Equal(Conf.azioniOut1[1].codice, timer.action1);
             Assert.Equal(10, Conf.timers.Count);
+            // il 31 aprile da' un errore; il timer resta al suo posto
+            var errore = new List<string>();
+            Seleziona("dataGridViewTimers", 1);
+            Rispondi(() => Clic("buttonEditTimer"), m =>
+            {
+                Func<string, object> c = n => typeof(frmTimer).GetField(n, BindingFlags.NonPublic | BindingFlags.Instance).GetValue(m);
+                ((Button)c("btnAvanti")).PerformClick();
+                ((NumericUpDown)c("NumUpDownStartMonth")).Value = 4;
+                ((NumericUpDown)c("NumUpDownStartDay")).Value = 31;
+                errore = Finestre.ConDialoghi(() => ((Button)c("btnOK")).PerformClick());
+            });
+            Assert.Contains(errore, t => t.StartsWith("Error"));
+            Assert.Same(timer, Conf.timers[1]);
             bool abilitato = timer.enabled;
             Seleziona("dataGridViewTimers", 1);
             Clic("buttonChangeEnableTimer");
