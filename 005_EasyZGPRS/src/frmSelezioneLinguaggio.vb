@@ -24,6 +24,7 @@ Public Class frmSelezioneLinguaggio
     End Sub
 
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
+        If cmbL.SelectedIndex < 0 Then Exit Sub
         Hide()
         cultIndex = cmbL.SelectedIndex
         cult = defcult(cultIndex)
