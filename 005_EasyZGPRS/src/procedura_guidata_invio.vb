@@ -200,7 +200,7 @@ Partial Public Class procedura_guidata
         Dim url As String = ""
         Try
             Dim u As String = clsINI.INI_LEGGI(inifile, sezGenerale, keyUpdate, "")
-            Dim xmlr As System.Xml.XmlTextReader = New System.Xml.XmlTextReader(u)
+            Using xmlr As System.Xml.XmlTextReader = New System.Xml.XmlTextReader(u)
             ' A document that contains a DTD throws and is reported as an update error.
             xmlr.DtdProcessing = Xml.DtdProcessing.Prohibit
             xmlr.MoveToContent()
@@ -227,6 +227,7 @@ Partial Public Class procedura_guidata
                 Loop
             End If
             xmlr.Close()
+            End Using
             Dim va As Version = System.Reflection.Assembly.GetExecutingAssembly().GetName().Version
             ' Version.CompareTo(Nothing) returns 1, so a missing version is reported as up to
             ' date.
