@@ -28,7 +28,7 @@ Partial Public Class procedura_guidata
 					' contenuto is never updated, so each "OK" line rewrites the file from the
 					' original lines. With several "OK" lines, the last one decides what is kept.
 					If (Equals(contenuto(i), "OK")) Then
-						Dim nuovo As String() = New String(i) {}
+						Dim nuovo As String() = New String(i - 1) {}
 						For j As Integer = 0 To i - 1
 							nuovo(j) = contenuto(j)
 						Next
@@ -79,16 +79,24 @@ Partial Public Class procedura_guidata
 			nuovaTab()
 			btnIndietro.Enabled = True
 			btnAvanti.Enabled = False
+			' Read failures of the module parameters are ignored and the project still counts as
+			' loaded, as when a project is opened from a folder.
+			Try
 			resetUsers(True)
 			readModemParam(True)
 			readZcmdParam(True)
 			readGpioParam(True)
 			readGpioextRingParam(True)
 			readDamParam(True)
-		Catch ex As Exception
+			Catch ex2 As Exception
 
+			End Try
+		Catch ex As Exception
+			confCaricata = False
+			visualizzaMsgErrore(My.Resources.nonCaricaFiles)
+			Exit Sub
 		End Try
-		' Set even when loading failed, because the exception above is swallowed.
+		' Set only when loading succeeded; the Catch above returns before reaching it.
 		confCaricata = True
 	End Sub
 
@@ -111,7 +119,9 @@ Partial Public Class procedura_guidata
 			btnAvanti.Enabled = False
 			visualizzaMsg(My.Resources.Setstart)
 		Catch ex As Exception
-
+			confCaricata = False
+			visualizzaMsgErrore(My.Resources.nonCaricaFiles)
+			Exit Sub
 		End Try
 		confCaricata = True
 	End Sub
