@@ -417,7 +417,7 @@ Partial Public Class Procedura_guidata
 
             Dim versionXmlFile As String = INI_LEGGI(inifile, sezGenerale, keyUpdate, "")
 
-            Dim reader As New Xml.XmlTextReader(versionXmlFile)
+            Using reader As New Xml.XmlTextReader(versionXmlFile)
             reader.DtdProcessing = Xml.DtdProcessing.Ignore
 
             reader.MoveToContent()
@@ -458,6 +458,7 @@ Partial Public Class Procedura_guidata
             End If
 
             reader.Close()
+            End Using
 
             Dim appVersion As Version = System.Reflection.Assembly.GetExecutingAssembly().GetName().Version
 
