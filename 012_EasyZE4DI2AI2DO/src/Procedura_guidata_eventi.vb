@@ -85,6 +85,7 @@ Partial Public Class Procedura_guidata
 
             mCom.Serial_Close()
         Catch ex As Exception
+            visualizzaMsgErrore(My.Resources.SendErr, ex)
             Try
                 mCom.Serial_Close()
             Catch ex2 As Exception
@@ -118,6 +119,7 @@ Partial Public Class Procedura_guidata
 
             mCom.Serial_Close()
         Catch ex As Exception
+            visualizzaMsgErrore(My.Resources.SendErr, ex)
             Try
                 mCom.Serial_Close()
             Catch ex2 As Exception
@@ -146,6 +148,7 @@ Partial Public Class Procedura_guidata
 
             mCom.Serial_Close()
         Catch ex As Exception
+            visualizzaMsgErrore(My.Resources.SendErr, ex)
             Try
                 mCom.Serial_Close()
             Catch ex2 As Exception
