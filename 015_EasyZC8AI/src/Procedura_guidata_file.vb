@@ -321,8 +321,9 @@ Partial Public Class Procedura_guidata
     'carica la configurazione letta da un file nei controlli della form
     Private Sub loadCfgFromFile(ByRef f As String)
         ' Handlers are muted while controls are filled, so a half-loaded combination of inputs
-        ' does not trigger reactions. It is set back to True only after every key has been read.
+        ' does not trigger reactions. It is set back to True when loading ends, even if a read fails.
         enChange = False
+        Try
 
         'globali
         decodeCmb(cmbMBon, clsINI.INI_LEGGI(f, sezMain, keyModConfiguration, ""))
@@ -399,7 +400,9 @@ Partial Public Class Procedura_guidata
         numIN8low.Value = clsINI.INI_LEGGI(f, sezMain, KeyIn8lowScala, "")
         numIN8high.Value = clsINI.INI_LEGGI(f, sezMain, KeyIn8highScala, "")
 
-        enChange = True
+        Finally
+            enChange = True
+        End Try
     End Sub
 
     ''' <summary>
