@@ -345,7 +345,7 @@ Partial Public Class Procedura_guidata
         Dim Link As String
         Try
             Link = clsINI.INI_LEGGI(inifile, sezGenerale, keyUpdate, "")
-            Dim XmlReader As New Xml.XmlTextReader(Link)
+            Using XmlReader As New Xml.XmlTextReader(Link)
             XmlReader.XmlResolver = Nothing
             Dim currentNode As String = ""
             XmlReader.MoveToContent()
@@ -364,6 +364,7 @@ Partial Public Class Procedura_guidata
                 End While
             End If
             XmlReader.Close()
+            End Using
             iVersion = System.Reflection.Assembly.GetExecutingAssembly().GetName().Version
 
             ' With no version read, CompareTo(Nothing) is 1 and the program counts as up to date.

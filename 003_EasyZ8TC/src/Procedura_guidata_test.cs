@@ -677,7 +677,8 @@ namespace EasyZ8TC
 
 				string myLab;
 				string updateFile = clsINI.INI_LEGGI(inifile, sezGenerale, keyUpdate, "");
-				var xmlTextReader1 = new System.Xml.XmlTextReader(updateFile);
+				using (var xmlTextReader1 = new System.Xml.XmlTextReader(updateFile))
+				{
 				xmlTextReader1.DtdProcessing = System.Xml.DtdProcessing.Ignore;
 				xmlTextReader1.MoveToContent();
 				myLab = "";
@@ -700,6 +701,7 @@ namespace EasyZ8TC
 					}
 				}
 				xmlTextReader1.Close();
+				}
 				var myCurVersion = System.Reflection.Assembly.GetExecutingAssembly().GetName().Version;
 				if (myCurVersion.CompareTo(myVersion) < 0)
 				{

@@ -1092,9 +1092,9 @@ Partial Public Class Procedura_guidata
         Dim url As String = ""
         Dim iVersion As Version
         Dim Link As String
+        Dim XmlReader As XmlTextReader = Nothing
         Try
             Link = clsINI.INI_LEGGI(inifile, sezGenerale, keyUpdate, "")
-            Dim XmlReader As XmlTextReader
             XmlReader = New XmlTextReader(Link)
             ' With no resolver, external DTDs and entities in the update file are not fetched.
             XmlReader.XmlResolver = Nothing
@@ -1135,6 +1135,8 @@ Partial Public Class Procedura_guidata
             End If
         Catch ex As Exception
             visualizzaMsgErrore(My.Resources.Aggiornamento, ex)
+        Finally
+            If XmlReader IsNot Nothing Then XmlReader.Close()
         End Try
     End Sub
 
