@@ -572,7 +572,9 @@ Partial Public Class Procedura_guidata
         showHelp()
     End Sub
     Private Sub loadCfg(ByRef f As String)
+        ' The checks are back on when loading ends, even if a read fails.
         enablePortCheck = False
+        Try
 
         ' decodeCmb receives the raw text stored in the file for each combo.
         decodeCmb(cmb485baud1, INI_LEGGI(f, sezMain, Key4851baud, ""))
@@ -615,7 +617,9 @@ Partial Public Class Procedura_guidata
         decodeCmb(cmbOut1Fail, INI_LEGGI(f, sezMain, KeyOut1Fail, ""))
         decodeCmb(cmbOut2Fail, INI_LEGGI(f, sezMain, KeyOut2Fail, ""))
 
-        enablePortCheck = True
+        Finally
+            enablePortCheck = True
+        End Try
     End Sub
 
 End Class
