@@ -509,6 +509,22 @@ Public Class EasyZGPRSTests
             Assert.Contains(Directory.GetFiles(Path.Combine(mUtente, "App", "custom")), Function(x) File.ReadAllLines(x).Contains("x.pyo=.\x.pyo"))
         End Using
 
+        ' un modulo di un tipo senza progetto nella sua cartella: l'errore, e la configurazione non risulta caricata
+        Dim senzaProgetto As String = Path.Combine(mTemp, "zz")
+        Directory.CreateDirectory(senzaProgetto)
+        File.WriteAllText(Path.Combine(senzaProgetto, "type.ini"), "zz" & vbLf)
+        Directory.CreateDirectory(Path.Combine(mUtente, "App", "zz"))
+        Using m As New ModuloGsm(mTemp, senzaProgetto)
+            f.btnTornaMenuCfg.PerformClick()
+            f.btnModCfg.PerformClick()
+            Dim letti As List(Of String) = Rispondi(Sub()
+                                                       f.btnLoadS311A.PerformClick()
+                                                       Finestre.Attendi(Function() Not f.Timer3.Enabled AndAlso Campo(Of Integer)("stFSM_get") = 6, 30000)
+                                                   End Sub)
+            Assert.Contains(letti, Function(t) t.Contains("could not be read from the module"))
+            Assert.False(f.confCaricata)
+        End Using
+
         ' nessun modulo sulla porta
         f.btnTornaMenuCfg.PerformClick()
         f.btnModCfg.PerformClick()

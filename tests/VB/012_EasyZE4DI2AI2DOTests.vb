@@ -274,6 +274,9 @@ Public Class EasyZE4DI2AI2DOTests
         testi = ConDialoghi(Sub() Clic("ButtonHome", "btnStartConfigurazione", "btnOffline", "btnSelZ4DI2AI2DO", "btnNuovaCfg"))
         Assert.Contains("Error loading the default configuration", testi(0))
         Assert.Equal("TabPage4", Pagina())
+        ' Dopo l'errore la fine segue ancora l'inizio.
+        C("numAna1scalaInizio").Value = 25000D
+        Assert.Equal(0D, CDec(C("numAna1scalaInizio").Value))
     End Sub
 
     <Fact>

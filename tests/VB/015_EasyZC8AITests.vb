@@ -169,6 +169,9 @@ Public Class EasyZC8AITests
         Dim testi As List(Of String) = ConDialoghi(Sub() Clic("ButtonHome", "btnOffline", "btnNuovaCfg"))
         Assert.Contains("Error loading the default configuration", testi(0))
         Assert.Equal("TabPage2", Pagina())
+        ' Dopo l'errore il tipo d'ingresso aggiorna ancora la pagina.
+        C("cmbIN1tipo").SelectedIndex = 2
+        Assert.False(C("gbIN1").Enabled)
     End Sub
 
     <Fact>
