@@ -85,7 +85,7 @@ Partial Public Class Procedura_guidata
 
             mCom.Serial_Close()
         Catch ex As Exception
-            visualizzaMsgErrore(My.Resources.SendErr, ex)
+            sendModbusError(ex, True)
             Try
                 mCom.Serial_Close()
             Catch ex2 As Exception
@@ -119,7 +119,7 @@ Partial Public Class Procedura_guidata
 
             mCom.Serial_Close()
         Catch ex As Exception
-            visualizzaMsgErrore(My.Resources.SendErr, ex)
+            sendModbusError(ex, True)
             Try
                 mCom.Serial_Close()
             Catch ex2 As Exception
@@ -148,7 +148,7 @@ Partial Public Class Procedura_guidata
 
             mCom.Serial_Close()
         Catch ex As Exception
-            visualizzaMsgErrore(My.Resources.SendErr, ex)
+            sendModbusError(ex, True)
             Try
                 mCom.Serial_Close()
             Catch ex2 As Exception
