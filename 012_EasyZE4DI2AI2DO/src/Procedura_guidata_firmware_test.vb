@@ -495,7 +495,7 @@ Partial Public Class Procedura_guidata
             tcp_offset = swap16(tcpCfg(2 + i * 4))
             tcp_enabled = swap16(tcpCfg(3 + i * 4)) \ 256
 
-            If c.tcp_reg_addr >= tcp_reg And c.tcp_reg_addr < n_reg Then
+            If c.tcp_reg_addr >= tcp_reg And c.tcp_reg_addr < tcp_reg + n_reg Then
                 If tcp_enabled Then
                     vs = True
                 Else
@@ -542,7 +542,7 @@ Partial Public Class Procedura_guidata
             nbyte += 1
         End If
 
-        ntcpread = (nbyte \ (120) + 1)
+        ntcpread = ((nbyte + 119) \ (120))
 
         ReDim dati(nbyte - 1)
         nread = 0
@@ -585,8 +585,8 @@ Partial Public Class Procedura_guidata
 
 
         For i = 0 To 8
-            c1 = b(i) \ 256
-            c2 = b(i) Mod 256
+            c1 = b(offset + i) \ 256
+            c2 = b(offset + i) Mod 256
             If (c1 <> 0) Then
                 ret += Chr(c1)
             Else
