@@ -568,7 +568,6 @@ namespace Easy_MyAlarm2
                         return;
                     }
                     barUpdate.Value = 100;
-                    mCom.Serial_Close();
                     stopUpdate.Visible = false;
                     ButtonHome.Enabled = true;
                     btnAvanti.Enabled = false;
@@ -577,6 +576,7 @@ namespace Easy_MyAlarm2
                     btnSendUpdateFw.Enabled = true;
 
                     _rbuf = mRtu.Write_Single_Register(9000, 1);
+                    mCom.Serial_Close();
 
                     EasyUtil.visualizzaConfermaMsg(Properties.Resources.UpdateOkMyAlm2, this);
                     fwRetry = 0;
@@ -1126,11 +1126,11 @@ namespace Easy_MyAlarm2
             }
             if((valore & 0x0008) == 0x0008)
             {
-                tipo.SelectedIndex = 0;
+                tipo.SelectedIndex = 1;
             }
             else
             {
-                tipo.SelectedIndex = 1;
+                tipo.SelectedIndex = 0;
             }
         }
         
@@ -1146,7 +1146,7 @@ namespace Easy_MyAlarm2
             }
             else
             {
-                valore = valore & (0xFFFF & 0xFFF7);
+                valore = valore & (0xFFFF & 0xFF7F);
             }
         }
 
