@@ -1006,13 +1006,13 @@ namespace Easy_AlriVan
             {
                 enable.SelectedIndex = 0;
             }
-            // Bit 3 set reads back as index 0, while setFlagsDigitalDelta sets bit 3 for index 1.
+            // Bit 3 set reads back as index 1, as setFlagsDigitalDelta sets bit 3 for index 1.
             if ((valore & 8) == 8)
             {
-                tipo.SelectedIndex = 0;
+                tipo.SelectedIndex = 1;
                 return;
             }
-            tipo.SelectedIndex = 1;
+            tipo.SelectedIndex = 0;
         }
 
         private void setFlagsLeak(ComboBox enable, ref int valore)
@@ -1020,12 +1020,12 @@ namespace Easy_AlriVan
             if (enable.SelectedIndex == 1)
             {
                 // Enabling clears bits 2 and 3 and sets bit 7. readFlagsLeak requires exactly that
-                // pattern.
+                // pattern; disabling clears bit 7.
                 valore &= 65523;
                 valore |= 128;
                 return;
             }
-            valore &= 65527;
+            valore &= 65407;
         }
 
         private void readFlagsLeak(ref ComboBox enable, int valore)
@@ -1080,13 +1080,17 @@ namespace Easy_AlriVan
         }
 
         /// <summary>
-        /// Only bit 0 set changes the combo. Otherwise the current selection stays.
+        /// Bit 0 set selects index 1, bit 0 clear index 0.
         /// </summary>
         private void readFlagsContaOre(ref ComboBox logica, int valore)
         {
             if ((valore & 1) == 1)
             {
                 logica.SelectedIndex = 1;
+            }
+            else
+            {
+                logica.SelectedIndex = 0;
             }
         }
 
