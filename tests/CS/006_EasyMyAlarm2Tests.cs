@@ -218,8 +218,9 @@ namespace CSTests
         [Fact]
         public void LeggeEScriveLaConfigurazioneDellUnita()
         {
-            int tel = mappa["PhoneContact"];
-            using (var u = UnitaMyAlarm2(new Dictionary<int, int> { { tel, 3 }, { tel + 2, 0x2B33 }, { tel + 3, 0x3933 } }))
+            int tel = mappa["PhoneContact"], di1 = mappa["DI1_flags"], di2 = mappa["DI2_flags"];
+            // ingresso 1: delta abilitato di tipo 2 (bit 3); ingresso 2: perdite abilitate (bit 7, bit 2 e 3 a zero)
+            using (var u = UnitaMyAlarm2(new Dictionary<int, int> { { tel, 3 }, { tel + 2, 0x2B33 }, { tel + 3, 0x3933 }, { di1, 0x008C }, { di2, 0x0080 } }))
             {
                 Avvia();
                 Connetti();
@@ -230,6 +231,7 @@ namespace CSTests
                 Assert.Single(Conf.phoneNum);
                 Assert.Equal("+393", Conf.phoneNum[0].contatto);
                 Assert.Equal(3u, Conf.phoneNum[0].group);
+                Assert.Equal(1, Campo<ComboBox>("comboBoxDelta1TipoAl").SelectedIndex);
 
                 Conf.phoneNum[0].contatto = "+3912";
                 Campo<TextBox>("textPinCodeSIM").Text = "1234";
@@ -239,6 +241,9 @@ namespace CSTests
                 Assert.Equal(0x3200, u.Registro(tel + 4));
                 Assert.Equal(0x3132, u.Registro(mappa["textPinCodeSIM"]));
                 Assert.Equal(0x3334, u.Registro(mappa["textPinCodeSIM"] + 1));
+                // delta e perdite spenti (come riletti): il tipo del delta resta, le perdite si spengono
+                Assert.Equal(0x0008, u.Registro(di1));
+                Assert.Equal(0, u.Registro(di2));
             }
         }
 
@@ -385,7 +390,7 @@ namespace CSTests
             string dir = Path.Combine(Path.GetTempPath(), "fw006");
             Directory.CreateDirectory(dir);
             string bin = Path.Combine(dir, "MYALM2.BIN"), sbagliato = Path.Combine(dir, "ALTRO.BIN");
-            var dati = new byte[520186];
+            var dati = new byte[520192];
             dati[520184] = 0xAC; dati[520185] = 0x09;
             File.WriteAllBytes(bin, dati);
             File.WriteAllBytes(sbagliato, dati);
@@ -404,6 +409,18 @@ namespace CSTests
                 testi = Finestre.ConDialoghi(() => Clic("stopUpdate"));
                 Assert.Contains(testi, t => t.Contains("Firmware update failed"));
                 Assert.False(Campo<Timer>("timerUpdateFW").Enabled);
+
+                // ripartito e portato all'ultimo blocco: dopo la chiusura il riavvio (9000 = 1) parte prima che si chiuda la porta
+                var log = new Controlli.clsLog(100000);
+                Campo<Controlli.clsSeriale>("mCom").setLog(log);
+                Finestre.ConDialoghi(() => Clic("btnSendUpdateFw"));
+                Assert.True(Finestre.Attendi(() => Campo<int>("firmwareUpdateIndex") > 0, 60000));
+                typeof(procedura_guidata).GetField("firmwareUpdateIndex", BindingFlags.NonPublic | BindingFlags.Instance).SetValue(f, 4063);
+                testi = Finestre.ConDialoghi(() => Finestre.Attendi(() => Stato == 0, 20000));
+                Assert.Contains(testi, t => t.Contains("Firmware updated"));
+                DateTime[] quando = null; string[] righe = null;
+                log.getLogs(ref quando, ref righe);
+                Assert.Contains(righe, r => r.StartsWith("TX 01 06 23 28 00 01 "));
             }
             Directory.Delete(dir, true);
         }

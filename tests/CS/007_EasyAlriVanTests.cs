@@ -379,8 +379,8 @@ namespace CSTests
         [Fact]
         public void ScriviELeggiUnita()
         {
-            // l'ultimo registro del ventesimo indirizzo e-mail (20 x 26 registri) scritto da prima
-            using (var u = UnitaAlriVan((mappa["MailContact"] + 20 * 26 - 1) + " 0x4141"))
+            // l'ultimo registro del ventesimo indirizzo e-mail (20 x 26 registri) scritto da prima; la perdita 3 accesa da prima (bit 7)
+            using (var u = UnitaAlriVan((mappa["MailContact"] + 20 * 26 - 1) + " 0x4141", mappa["DI3_flags"] + " 0x80"))
             {
                 InLinea(true, "ButtonAvanzata_zgprs2");
                 Assert.Empty(Finestre.ConDialoghi(() => Clic("btnNuovaCfg")));
@@ -392,10 +392,15 @@ namespace CSTests
                 var lettura = new Easy_AlriVan.DataTypes.LetturaModbus { tag = "T1", uart = 1, address = 5, tipoRichiesta = 3, tipoDato = 1, register = 100, polltime = 60, swap = 1 };
                 lettura.setBytes();
                 Conf.readModbus.Add(lettura);
+                // delta 2 di tipo 2 (bit 3), perdita 3 spenta
+                Campo<ComboBox>("comboBoxDelta2TipoAl").SelectedIndex = 1;
+                Campo<ComboBox>("comboBoxLeak3Enable").SelectedIndex = 0;
                 Campo<CheckBox>("checkSkipResetLog").Checked = true;
                 Pagina(20);
                 var testi = Finestre.ConDialoghi(() => Clic("Btn_InviaCfg"));
                 Messaggio(testi, "Configuration sent");
+                // la perdita spenta non lascia il bit 7 (letto come perdita accesa)
+                Assert.Equal(0, u.Registro(mappa["DI3_flags"]) & 0x80);
                 Assert.Equal(('a' << 8) | 'p', u.Registro(mappa["txtApnGprsSIM"]));
                 Assert.Equal(5, u.Registro(mappa["PhoneContact"]));
                 Assert.Equal(('+' << 8) | '3', u.Registro(mappa["PhoneContact"] + 2));
@@ -409,6 +414,9 @@ namespace CSTests
                 Conf.phoneNum.Clear();
                 Conf.mailAdd.Clear();
                 Conf.readModbus.Clear();
+                Campo<ComboBox>("comboBoxDelta2TipoAl").SelectedIndex = 0;
+                // la logica del contaore 1 (bit 0 spento nell'unita') non resta quella mostrata prima
+                Campo<ComboBox>("comboBoxHours1LogicaAl").SelectedIndex = 1;
                 Clic("ButtonTornaMenuCfg");
                 Clic("btnReadCfg");
                 testi = Finestre.ConDialoghi(() => Clic("btnLoadStrum"));
@@ -421,6 +429,7 @@ namespace CSTests
                 Assert.Equal(2u, Conf.mailAdd.Single().group);
                 var letta = Conf.readModbus.Single();
                 Assert.Equal(new[] { 3, 1, 1, 1, 5, 100 }, new[] { letta.tipoRichiesta, letta.tipoDato, letta.swap, letta.uart, letta.address, letta.register });
+                Assert.Equal(new[] { 1, 0 }, new[] { Campo<ComboBox>("comboBoxDelta2TipoAl").SelectedIndex, Campo<ComboBox>("comboBoxHours1LogicaAl").SelectedIndex });
             }
         }
 
